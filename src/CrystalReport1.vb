@@ -1,0 +1,3 @@
+Partial Public Class CrystalReport1
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class Form_NITEI_Sub
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NM_DIVISION_FLG As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NM_ENTRY_DAY As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NM_CHANGE_DAY As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SYAINENDFLGDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents NTIMESTARTDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NTIMEENDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NM_SET_DAY As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NDAYCLASSDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NGENBAJYUSYODataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NSYUGOUJYUSYODataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NYOTEININZUCntDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NYOTEICARCntDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NGENBABIKOUDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GENBAENDFLGDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents TORIHIKIENDFLGDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents NGTANTOUNAME1DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NGTANTOUNAME2DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NGTANTOUNAME3DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SEIKYUKOMENTODataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SEIKYUKINGAKUDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ContextMenuStrip_Del_San As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip3 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ComboBox_Yotei_Sel As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox_C_SeikuV As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_S_SeikuV As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_BI_SeikuV As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_OTH_SeikuV As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_BU_SeikuV As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents ComboBox_C_End_Time As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_C_Start_Time As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_C_Jitu_Time_End As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_C_Jitu_Time_Start As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_S_End_Time As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_S_Start_Time As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_SA_Jitu_Time_End As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_SA_Jitu_Time_Start As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_BI_TIME_END As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_BI_TIME_START As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_BI_Jitu_Time_End As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_BI_Jitu_Time_Start As System.Windows.Forms.ComboBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_Yotei_sCode5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Yotei_sName5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Yotei_sCode4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Yotei_sName4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Yotei_sCode3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Yotei_sName3 As System.Windows.Forms.TextBox
+End Class

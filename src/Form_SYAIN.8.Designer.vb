@@ -1,0 +1,5 @@
+Partial Class Form_SYAIN
+    Inherits System.Windows.Forms.Form
+
+
+End Class
