@@ -9,7 +9,7 @@ Partial Public Class PRIVIVEXDataSet
         Implements Global.System.Collections.IEnumerable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function AddJ_KAISYARow( _
+        Public Overloads Function AddJ_KAISYARow( _
                     ByVal JISYA_CODE As String,  _
                     ByVal JISYA_NAME As String,  _
                     ByVal HISTORY_FLG As String,  _
