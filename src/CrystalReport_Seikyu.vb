@@ -1,0 +1,3 @@
+Partial Public Class CrystalReport_Seikyu
+
+End Class

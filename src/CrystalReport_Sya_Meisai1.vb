@@ -1,0 +1,3 @@
+Partial Public Class CrystalReport_Sya_Meisai1
+
+End Class
