@@ -1,0 +1,221 @@
+Option Strict Off
+Option Explicit On
+
+Namespace PRIVIVEXDataSetTableAdapters
+    
+    Partial Public Class VIEW_NITEI_CAR_LISTTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.OleDb.OleDbDataAdapter
+        
+        Private _connection As Global.System.Data.OleDb.OleDbConnection
+        
+        Private _commandCollection() As Global.System.Data.OleDb.OleDbCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Property Connection() As Global.System.Data.OleDb.OleDbConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.OleDb.OleDbCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.OleDb.OleDbCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "VIEW_NITEI_CAR_LIST"
+            tableMapping.ColumnMappings.Add("ID", "ID")
+            tableMapping.ColumnMappings.Add("JISYA_CODE", "JISYA_CODE")
+            tableMapping.ColumnMappings.Add("CAR_CODE", "CAR_CODE")
+            tableMapping.ColumnMappings.Add("HISTORY_FLG", "HISTORY_FLG")
+            tableMapping.ColumnMappings.Add("DIVISION_FLG", "DIVISION_FLG")
+            tableMapping.ColumnMappings.Add("ENTRY_DAY", "ENTRY_DAY")
+            tableMapping.ColumnMappings.Add("CHANGE_DAY", "CHANGE_DAY")
+            tableMapping.ColumnMappings.Add("CAR_TYPE", "CAR_TYPE")
+            tableMapping.ColumnMappings.Add("CAR_NAME", "CAR_NAME")
+            tableMapping.ColumnMappings.Add("CAR_NO", "CAR_NO")
+            tableMapping.ColumnMappings.Add("SET_DAY", "SET_DAY")
+            tableMapping.ColumnMappings.Add("SY_YOUBI", "SY_YOUBI")
+            tableMapping.ColumnMappings.Add("SY_DAY_CLASS", "SY_DAY_CLASS")
+            tableMapping.ColumnMappings.Add("SY_YOTEI_FLG1", "SY_YOTEI_FLG1")
+            tableMapping.ColumnMappings.Add("SY_DAY_BIKOU", "SY_DAY_BIKOU")
+            tableMapping.ColumnMappings.Add("NITEI_CODE", "NITEI_CODE")
+            tableMapping.ColumnMappings.Add("N_TORIHIKI_CODE", "N_TORIHIKI_CODE")
+            tableMapping.ColumnMappings.Add("N_GENBA_CODE", "N_GENBA_CODE")
+            tableMapping.ColumnMappings.Add("N_TIME_START", "N_TIME_START")
+            tableMapping.ColumnMappings.Add("N_TIME_END", "N_TIME_END")
+            tableMapping.ColumnMappings.Add("CAR_END_FLG", "CAR_END_FLG")
+            tableMapping.ColumnMappings.Add("CAR_SHIME_FLG", "CAR_SHIME_FLG")
+            tableMapping.ColumnMappings.Add("JITU_TIME_START", "JITU_TIME_START")
+            tableMapping.ColumnMappings.Add("JITU_TIME_END", "JITU_TIME_END")
+            tableMapping.ColumnMappings.Add("JITU_TIME_KYUKEI", "JITU_TIME_KYUKEI")
+            tableMapping.ColumnMappings.Add("CHIKOKU_TIME", "CHIKOKU_TIME")
+            tableMapping.ColumnMappings.Add("ZANGYO_TIME", "ZANGYO_TIME")
+            tableMapping.ColumnMappings.Add("C_MONEY_KAI", "C_MONEY_KAI")
+            tableMapping.ColumnMappings.Add("C_MONEY_URI", "C_MONEY_URI")
+            tableMapping.ColumnMappings.Add("C_MONEY_KAI_Zan", "C_MONEY_KAI_Zan")
+            tableMapping.ColumnMappings.Add("C_MONEY_URI_Zan", "C_MONEY_URI_Zan")
+            tableMapping.ColumnMappings.Add("C_MONEY_KAI_Cikoku", "C_MONEY_KAI_Cikoku")
+            tableMapping.ColumnMappings.Add("C_MONEY_URI_Cikoku", "C_MONEY_URI_Cikoku")
+            tableMapping.ColumnMappings.Add("C_JITU_KAI", "C_JITU_KAI")
+            tableMapping.ColumnMappings.Add("C_JITU_URI", "C_JITU_URI")
+            tableMapping.ColumnMappings.Add("C_JITU_KAI_Zan", "C_JITU_KAI_Zan")
+            tableMapping.ColumnMappings.Add("C_JITU_URI_Zan", "C_JITU_URI_Zan")
+            tableMapping.ColumnMappings.Add("C_JITU_KAI_Cikoku", "C_JITU_KAI_Cikoku")
+            tableMapping.ColumnMappings.Add("C_JITU_URI_Cikoku", "C_JITU_URI_Cikoku")
+            tableMapping.ColumnMappings.Add("C_JITU__Add_NAME", "C_JITU__Add_NAME")
+            tableMapping.ColumnMappings.Add("C_JITU_KAI_Add", "C_JITU_KAI_Add")
+            tableMapping.ColumnMappings.Add("C_JITU_URI_Add", "C_JITU_URI_Add")
+            tableMapping.ColumnMappings.Add("TORIHIKI_NAME", "TORIHIKI_NAME")
+            tableMapping.ColumnMappings.Add("GENBA_NAME", "GENBA_NAME")
+            tableMapping.ColumnMappings.Add("SAGYO_NAME2", "SAGYO_NAME2")
+            tableMapping.ColumnMappings.Add("END_STATE", "END_STATE")
+            tableMapping.ColumnMappings.Add("C_SeikyuV_FLG", "C_SeikyuV_FLG")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.OleDb.OleDbConnection()
+            Me._connection.ConnectionString = Global.PRIVIVEX.My.MySettings.Default.PRIVIVEXConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(1) {}
+            Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT ID, JISYA_CODE, CAR_CODE, HISTORY_FLG, DIVISION_FLG, ENTRY_DAY, CHANGE_DA" & _
+                "Y, CAR_TYPE, CAR_NAME, CAR_NO, SET_DAY, SY_YOUBI, SY_DAY_CLASS, SY_YOTEI_FLG1, S" & _
+                "Y_DAY_BIKOU, NITEI_CODE, N_TORIHIKI_CODE, N_GENBA_CODE, N_TIME_START, N_TIME_END" & _
+                ", CAR_END_FLG, CAR_SHIME_FLG, JITU_TIME_START, JITU_TIME_END, JITU_TIME_KYUKEI, " & _
+                "CHIKOKU_TIME, ZANGYO_TIME, C_MONEY_KAI, C_MONEY_URI, C_MONEY_KAI_Zan, C_MONEY_UR" & _
+                "I_Zan, C_MONEY_KAI_Cikoku, C_MONEY_URI_Cikoku, C_JITU_KAI, C_JITU_URI, C_JITU_KA" & _
+                "I_Zan, C_JITU_URI_Zan, C_JITU_KAI_Cikoku, C_JITU_URI_Cikoku, C_JITU__Add_NAME, C" & _
+                "_JITU_KAI_Add, C_JITU_URI_Add, TORIHIKI_NAME, GENBA_NAME, SAGYO_NAME2, END_STATE" & _
+                ", C_SeikyuV_FLG FROM VIEW_NITEI_CAR_LIST WHERE (SET_DAY >= ?) AND (SET_DAY <= ?)"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SET_DAY", Global.System.Data.OleDb.OleDbType.VarWChar, 10, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SET_DAY", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SET_DAY1", Global.System.Data.OleDb.OleDbType.VarWChar, 10, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SET_DAY", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(1) = New Global.System.Data.OleDb.OleDbCommand()
+            Me._commandCollection(1).Connection = Me.Connection
+            Me._commandCollection(1).CommandText = "SELECT ID, JISYA_CODE, CAR_CODE, HISTORY_FLG, DIVISION_FLG, ENTRY_DAY, CHANGE_DA" & _
+                "Y, CAR_TYPE, CAR_NAME, CAR_NO, SET_DAY, SY_YOUBI, SY_DAY_CLASS, SY_YOTEI_FLG1, S" & _
+                "Y_DAY_BIKOU, NITEI_CODE, N_TORIHIKI_CODE, N_GENBA_CODE, N_TIME_START, N_TIME_END" & _
+                ", CAR_END_FLG, CAR_SHIME_FLG, JITU_TIME_START, JITU_TIME_END, JITU_TIME_KYUKEI, " & _
+                "CHIKOKU_TIME, ZANGYO_TIME, C_MONEY_KAI, C_MONEY_URI, C_MONEY_KAI_Zan, C_MONEY_UR" & _
+                "I_Zan, C_MONEY_KAI_Cikoku, C_MONEY_URI_Cikoku, C_JITU_KAI, C_JITU_URI, C_JITU_KA" & _
+                "I_Zan, C_JITU_URI_Zan, C_JITU_KAI_Cikoku, C_JITU_URI_Cikoku, C_JITU__Add_NAME, C" & _
+                "_JITU_KAI_Add, C_JITU_URI_Add, TORIHIKI_NAME, GENBA_NAME, SAGYO_NAME2, END_STATE" & _
+                ", C_SeikyuV_FLG FROM VIEW_NITEI_CAR_LIST WHERE (CAR_CODE = ?) AND (SET_DAY >= ?)" & _
+                " AND (SET_DAY < ?)"
+            Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("CAR_CODE", Global.System.Data.OleDb.OleDbType.VarWChar, 20, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "CAR_CODE", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SET_DAY", Global.System.Data.OleDb.OleDbType.VarWChar, 10, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SET_DAY", Global.System.Data.DataRowVersion.Current, false, Nothing))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SET_DAY1", Global.System.Data.OleDb.OleDbType.VarWChar, 10, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SET_DAY", Global.System.Data.DataRowVersion.Current, false, Nothing))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillByDayDay(ByVal dataTable As PRIVIVEXDataSet.VIEW_NITEI_CAR_LISTDataTable, ByVal SET_DAY As String, ByVal SET_DAY1 As String) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (SET_DAY Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(SET_DAY,String)
+            End If
+            If (SET_DAY1 Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(SET_DAY1,String)
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
+        Public Overloads Overridable Function FillBy_cCodeDayDay(ByVal dataTable As PRIVIVEXDataSet.VIEW_NITEI_CAR_LISTDataTable, ByVal CAR_CODE As String, ByVal SET_DAY As String, ByVal SET_DAY1 As String) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            If (CAR_CODE Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(CAR_CODE,String)
+            End If
+            If (SET_DAY Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(1).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(SET_DAY,String)
+            End If
+            If (SET_DAY1 Is Nothing) Then
+                Me.Adapter.SelectCommand.Parameters(2).Value = Global.System.DBNull.Value
+            Else
+                Me.Adapter.SelectCommand.Parameters(2).Value = CType(SET_DAY1,String)
+            End If
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+    End Class
+    
+End Namespace
