@@ -26,7 +26,7 @@ Partial Public Class Form_NITEI_Sub
             End If
         ElseIf pName = "DataGridView_Sitauke" Then
             If DataGridView_Sitauke.CurrentRow.Index >= 0 Then                                  '下請け他
-                vSybTORIHIKI_CODE = DataGridView_Sitauke.CurrentRow.Cells("YS_TORIHIKI_CODE").Value
+                vSybTORIHIKI_CODE = DataGridView_Sitauke.CurrentRow.Cells("NU_TORIHIKI_CODE").Value
                 Form_Main.Kaisya_Open("参照", vSybTORIHIKI_CODE)
             End If
         ElseIf pName = "Button_Kaisya" Then

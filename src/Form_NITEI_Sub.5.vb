@@ -427,7 +427,7 @@ Partial Public Class Form_NITEI_Sub
         If ViewWrite_Flg <> "" Or nSub_vFlg = False Then
             Exit Sub
         End If
-        With DataGridView_N_Main
+        With DataGridView_Main
             If IsNumeric(TextBox_YC_URI.Text) Then
                 KINGAKU += CDbl(TextBox_YC_URI.Text)               '請求金額の合計計算(車両)
             End If
