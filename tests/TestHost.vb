@@ -87,7 +87,7 @@ Public Module TestHost
         PRIVIVEX.Module_PRIVIVEX.BAN_ID = Nothing : PRIVIVEX.Module_PRIVIVEX.BAN_Pass = Nothing
         PRIVIVEX.Module_PRIVIVEX.BAN_INS_DAY = Nothing : PRIVIVEX.Module_PRIVIVEX.LOGIN_Pass = Nothing
         PRIVIVEX.Module_PRIVIVEX.BAN_Share_FLG = Nothing : PRIVIVEX.Module_PRIVIVEX.BAN_Use_FLG = Nothing
-        Dim template = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "template")
+        Dim template = Path.Combine(Path.GetDirectoryName(GetType(TestHost).Assembly.Location), "template")
         Folder = Path.Combine(Path.GetTempPath(), "privivex-tests", Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Folder)
         For Each f In Directory.GetFiles(template)
