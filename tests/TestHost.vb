@@ -14,6 +14,7 @@ Public Module TestHost
     Private WithEvents modalTimer As Windows.Forms.Timer
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Answers As New Queue(Of DialogResult)
+    Public ReadOnly FileAnswers As New Queue(Of String)
     Public Folder As String
 
     ''' <summary>Runs the action on the UI thread and waits for it; an exception is thrown again here.</summary>
@@ -54,9 +55,19 @@ Public Module TestHost
         ready.WaitOne()
     End Sub
 
-    ' A modal message box is answered with the next queued answer, else Yes where it asks, else OK.
+    ' A modal message box is answered with the next queued answer, else Yes where it asks, else OK. An open or save
+    ' file dialog is given the next queued file name and OK, else Cancel.
     Private Sub modalTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles modalTimer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal AndAlso f.GetType().Name = "DialogForm" Then
+                Dim dialog = TryCast(f.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), FileDialog)
+                If dialog IsNot Nothing AndAlso FileAnswers.Count > 0 Then
+                    dialog.FileName = FileAnswers.Dequeue()
+                    f.DialogResult = DialogResult.OK
+                ElseIf dialog IsNot Nothing Then
+                    f.DialogResult = DialogResult.Cancel
+                End If
+            End If
             If f.Modal AndAlso f.GetType().Name = "MessageBoxForm" Then
                 Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
                 Messages.Add(CStr(text))
@@ -83,6 +94,7 @@ Public Module TestHost
            End Sub)
         Messages.Clear()
         Answers.Clear()
+        FileAnswers.Clear()
         ' What a new process would hold: the module keeps these from the system row of the previous test's database.
         PRIVIVEX.Module_PRIVIVEX.BAN_ID = Nothing : PRIVIVEX.Module_PRIVIVEX.BAN_Pass = Nothing
         PRIVIVEX.Module_PRIVIVEX.BAN_INS_DAY = Nothing : PRIVIVEX.Module_PRIVIVEX.LOGIN_Pass = Nothing
