@@ -163,13 +163,20 @@ Namespace Global.System.Data.OleDb
             Using cmd As SqliteCommand = _connection.Sqlite.CreateCommand()
                 cmd.CommandText = sql
                 For Each p As OleDbParameter In _parameters
-                    cmd.Parameters.Add(New SqliteParameter() With {.Value = SqliteValue(p.Value)})
+                    cmd.Parameters.Add(New SqliteParameter() With {.Value = SqliteValue(Sized(p))})
                 Next
                 If writes Then Return New OleDbDataReader(cmd.ExecuteNonQuery())
                 Using reader As SqliteDataReader = cmd.ExecuteReader()
                     Return New OleDbDataReader(reader)
                 End Using
             End Using
+        End Function
+
+        ' A text value longer than the parameter's Size is cut to it, as the provider sends it.
+        Private Shared Function Sized(ByVal p As OleDbParameter) As Object
+            Dim text As String = TryCast(p.Value, String)
+            If text IsNot Nothing AndAlso p.Size > 0 AndAlso text.Length > p.Size Then Return text.Substring(0, p.Size)
+            Return p.Value
         End Function
 
         ' A parameter value in the form in which SQLite stores it: dates as the text of JetSql.DateText,
