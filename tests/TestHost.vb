@@ -15,11 +15,16 @@ Public Module TestHost
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Answers As New Queue(Of DialogResult)
     Public ReadOnly FileAnswers As New Queue(Of String)
+    Public ReadOnly Errors As New List(Of Exception)
     Public Folder As String
 
-    ''' <summary>Runs the action on the UI thread and waits for it; an exception is thrown again here.</summary>
+    ''' <summary>
+    ''' Runs the action on the UI thread and waits for it; an exception is thrown again here, and so is one that an event
+    ''' handler of the program threw meanwhile (WinForms hands those to Application.ThreadException).
+    ''' </summary>
     Public Sub UI(ByVal action As Action)
         Start()
+        Errors.Clear()
         Dim failure As Exception = Nothing
         marshal.Invoke(New MethodInvoker(Sub()
                                              Try
@@ -28,6 +33,7 @@ Public Module TestHost
                                                  failure = ex
                                              End Try
                                          End Sub))
+        If failure Is Nothing AndAlso Errors.Count > 0 Then failure = Errors(0)
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -41,6 +47,7 @@ Public Module TestHost
         If marshal IsNot Nothing Then Exit Sub
         Dim ready As New ManualResetEvent(False)
         uiThread = New Thread(Sub()
+                                  AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
                                   marshal = New Control()
                                   marshal.CreateControl()
                                   Dim h = marshal.Handle

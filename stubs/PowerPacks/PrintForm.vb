@@ -69,12 +69,13 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
         ' Prints the client area of printForm (its controls drawn back to front on its back colour) as one page, placed
         ' at the page's margins. ClientAreaOnly is the only option there is here.
         Public Sub Print(ByVal printForm As System.Windows.Forms.Form, ByVal printFormOption As PrintOption)
-            Dim image As New System.Drawing.Bitmap(printForm.ClientSize.Width, printForm.ClientSize.Height)
+            ' The framework's Bitmap (on Mono the program's own name stands for stubs/MonoWinForms/Bitmap.vb).
+            Dim image As System.Drawing.Image = CType(System.Activator.CreateInstance(GetType(System.Drawing.Image).Assembly.GetType("System.Drawing.Bitmap"), printForm.ClientSize.Width, printForm.ClientSize.Height), System.Drawing.Image)
             Using g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(image)
                 g.Clear(printForm.BackColor)
             End Using
             For i As Integer = printForm.Controls.Count - 1 To 0 Step -1
-                If printForm.Controls(i).Visible Then printForm.Controls(i).DrawToBitmap(image, printForm.Controls(i).Bounds)
+                If printForm.Controls(i).Visible Then printForm.Controls(i).DrawToBitmap(CObj(image), printForm.Controls(i).Bounds)
             Next
 
             Using doc As New System.Drawing.Printing.PrintDocument
