@@ -59,5 +59,16 @@ Namespace Global.System.Windows.Forms
             Next
             Return String.Join(",", parts)
         End Function
+
+        ' Once the list is empty, the bound controls show no value, as .NET's bindings then do (Mono's keep the values
+        ' of the last row shown, so a form would go on showing a row that its list no longer holds).
+        Protected Overrides Sub OnListChanged(ByVal e As Global.System.ComponentModel.ListChangedEventArgs)
+            MyBase.OnListChanged(e)
+            If Count > 0 OrElse CurrencyManager Is Nothing Then Exit Sub
+            For Each b As Global.System.Windows.Forms.Binding In CurrencyManager.Bindings
+                Dim shown = Global.System.ComponentModel.TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True)
+                If shown IsNot Nothing Then shown.SetValue(b.BindableComponent, Nothing)
+            Next
+        End Sub
     End Class
 End Namespace
