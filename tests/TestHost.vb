@@ -126,6 +126,14 @@ Public Module TestHost
                   End Function)
     End Function
 
+    ''' <summary>Types into a control as a user does: the text, then leaving the field, which writes it to the bound row.</summary>
+    Public Sub TypeInto(ByVal control As Control, ByVal text As String)
+        control.Text = text
+        For Each bound As Binding In control.DataBindings
+            bound.WriteValue()
+        Next
+    End Sub
+
     ''' <summary>Reads the test's PRIVIVEX.mdb outside the program, as it stands on disk.</summary>
     Public Function Query(ByVal sql As String) As DataTable
         Dim table As New DataTable

@@ -3,6 +3,8 @@
 ' It also raises PositionChanged only when the position has changed, as .NET does: Mono raises it on every reset of
 ' the list (a new Filter, say), and a handler that sets the Filter again would never return. And it finds the columns
 ' that a Sort names without regard to case, as .NET does (Mono's is case-sensitive: "Set_Day Asc" for SET_DAY).
+' After AddNew it makes the new row current, as .NET does: Mono leaves the position where it was (so a grid's
+' CurrentRow is another row), or, on an empty list, moves it before the grid has the row (so CurrentRow is Nothing).
 Namespace Global.System.Windows.Forms
     Public Class BindingSource
         Inherits Global.MonoWinForms.FrameworkBindingSource
@@ -39,6 +41,17 @@ Namespace Global.System.Windows.Forms
             lastPosition = Position
             MyBase.OnPositionChanged(e)
         End Sub
+
+        Public Overrides Function AddNew() As Object
+            AddNew = MyBase.AddNew()
+            Dim index As Integer = IndexOf(AddNew)
+            If Position <> index Then
+                Position = index
+            Else
+                Dim manager = CurrencyManager
+                manager.GetType().GetMethod("OnPositionChanged", Global.System.Reflection.BindingFlags.Instance Or Global.System.Reflection.BindingFlags.NonPublic).Invoke(manager, New Object() {Global.System.EventArgs.Empty})
+            End If
+        End Function
 
         Private Sub ApplySort(ByVal sender As Object, ByVal e As Global.System.EventArgs)
             If pendingSort Is Nothing Then Exit Sub

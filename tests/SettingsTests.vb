@@ -1,0 +1,28 @@
+' Jobs of 初期: the day classes of 管理ステータス (J69), products (J65–J68), starter data (J75) and the notices (J76).
+Public Class SettingsTests
+
+    ' J69: two day classes with their default start and end times, added through 管理ステータス, are saved to
+    ' J_STATUS_MST in order and offered by the list the schedule forms read.
+    <Fact>
+    Public Sub DayClassesAreAddedWithTheirTimes()
+        Dim main = StartMain()
+        UI(Sub()
+               main.ToolStripMenuItem_Status.PerformClick()
+               Dim status = main.MDIChild_St
+               For Each day In {New String() {"平日", "08:00", "17:00"}, New String() {"休日", "09:00", "15:00"}}
+                   status.Button_Add.PerformClick()
+                   TypeInto(status.TextBox_Class_S, day(0))
+                   TypeInto(status.ComboBox_Start_Time, day(1))
+                   TypeInto(status.ComboBox_End_Time, day(2))
+                   status.Button_Save.PerformClick()
+               Next
+           End Sub)
+        Dim rows = Query("SELECT CLASS_B, CLASS_S, VIEW_S, TIME_START, TIME_END, VIEW_ORDER, DIVISION_FLG FROM J_STATUS_MST ORDER BY VIEW_ORDER")
+        Assert.Equal(2, rows.Rows.Count)
+        Assert.Equal({"Day_Class", "日付区分", "平日", "08:00", "17:00", "1", "0"}, rows.Rows(0).ItemArray.Select(Function(v) CStr(v)).ToArray())
+        Assert.Equal("休日", CStr(rows.Rows(1)("VIEW_S")))
+        Assert.Equal("2", CStr(rows.Rows(1)("VIEW_ORDER")))
+        Assert.Equal({"保存しました", "保存しました"}, Messages.ToArray())
+    End Sub
+
+End Class
