@@ -25,4 +25,26 @@ Public Class SettingsTests
         Assert.Equal({"保存しました", "保存しました"}, Messages.ToArray())
     End Sub
 
+    ' J75: 初期商品設定 opens the starter-data screen on ZALREVAN_MAKE.mdb's SYOKUSYU, with its notice; J76: the items
+    ' still being made only tell so.
+    <Fact>
+    Public Sub StarterDataScreenAndNoticesShowTheirMessages()
+        Dim main = StartMain()
+        UI(Sub()
+               main.ToolStripMenuItem7.PerformClick()
+               Dim init = PRIVIVEX.My.MyProject.Forms.Form_Data_Init
+               Assert.True(init.Visible)
+               Assert.Same(main, init.MdiParent)
+               Assert.Equal(0, init.ZalreVan_MAKEDataSet1.SYOKUSYU.Rows.Count)
+               main.スキル設定ToolStripMenuItem.PerformClick()
+               main.備品設定ToolStripMenuItem.PerformClick()
+               main.ダイレクトメニュー表示ToolStripMenuItem.PerformClick()
+           End Sub)
+        Assert.Equal(4, Messages.Count)
+        Assert.StartsWith("この画面は作成中です", Messages(0))
+        Assert.Contains("スキル", Messages(1))
+        Assert.Contains("備品", Messages(2))
+        Assert.StartsWith("開発中です。", Messages(3))
+    End Sub
+
 End Class
