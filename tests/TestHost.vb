@@ -129,7 +129,7 @@ Public Module TestHost
     ''' <summary>Types into a control as a user does: the text, then leaving the field, which writes it to the bound row.</summary>
     Public Sub TypeInto(ByVal control As Control, ByVal text As String)
         control.Text = text
-        For Each bound As Binding In control.DataBindings
+        For Each bound As Object In control.DataBindings
             bound.WriteValue()
         Next
     End Sub

@@ -19,7 +19,7 @@ Namespace Global.System.Windows.Forms
 
         Public Sub New()
             MyBase.New()
-            AddHandler CType(Me, Global.System.ComponentModel.ISupportInitializeNotification).Initialized, AddressOf ApplySort
+            AddHandler CType(Me, Global.System.ComponentModel.ISupportInitializeNotification).Initialized, AddressOf SortOnceInitialized
             AddHandler CurrencyManager.Bindings.CollectionChanged, AddressOf WatchBindings
         End Sub
 
@@ -127,7 +127,7 @@ Namespace Global.System.Windows.Forms
             Return item
         End Function
 
-        Private Sub ApplySort(ByVal sender As Object, ByVal e As Global.System.EventArgs)
+        Private Sub SortOnceInitialized(ByVal sender As Object, ByVal e As Global.System.EventArgs)
             If pendingSort Is Nothing Then Exit Sub
             Dim value As String = pendingSort
             pendingSort = Nothing
