@@ -9,6 +9,9 @@
 ' And EndEdit (and AddNew, which ends the current edit first) writes to the current row the values that code or user
 ' has put into its bound controls since they were last filled, as .NET's EndCurrentEdit does: Mono's writes a control's
 ' value only when the control is validated, so a value set by code (a box ticked, a text filled in) never reached it.
+' When the list is reset (a new Filter) to fewer rows than the position, Mono's keeps the position beyond the end and
+' its bindings throw; the position is brought within the list first, as .NET's CurrencyManager does, and told to the
+' grid, which has made its rows anew and, as in .NET, shows the row at the position as the current one.
 Namespace Global.System.Windows.Forms
     Public Class BindingSource
         Inherits Global.MonoWinForms.FrameworkBindingSource
@@ -46,6 +49,18 @@ Namespace Global.System.Windows.Forms
             If Position = lastPosition Then Exit Sub
             lastPosition = Position
             MyBase.OnPositionChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnListChanged(ByVal e As Global.System.ComponentModel.ListChangedEventArgs)
+            Dim flags = Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance
+            Dim reset As Boolean = e.ListChangedType = Global.System.ComponentModel.ListChangedType.Reset AndAlso CurrencyManager IsNot Nothing
+            If reset Then
+                Dim field = GetType(CurrencyManager).GetField("listposition", flags)
+                Dim was = CInt(field.GetValue(CurrencyManager))
+                field.SetValue(CurrencyManager, If(Count = 0, -1, Math.Min(Math.Max(was, 0), Count - 1)))
+            End If
+            MyBase.OnListChanged(e)
+            If reset Then GetType(CurrencyManager).GetMethod("OnPositionChanged", flags).Invoke(CurrencyManager, New Object() {Global.System.EventArgs.Empty})
         End Sub
 
         Public Shadows Sub EndEdit()
