@@ -70,6 +70,8 @@ Public Module TestHost
                 Dim dialog = TryCast(f.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), FileDialog)
                 If dialog IsNot Nothing AndAlso FileAnswers.Count > 0 Then
                     dialog.FileName = FileAnswers.Dequeue()
+                    ' As its Open/Save button does: else Mono's dialog turns the closing into Cancel.
+                    GetType(FileDialog).GetField("disable_form_closed_event", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(dialog, True)
                     f.DialogResult = DialogResult.OK
                 ElseIf dialog IsNot Nothing Then
                     f.DialogResult = DialogResult.Cancel
@@ -125,6 +127,14 @@ Public Module TestHost
                       Return main
                   End Function)
     End Function
+
+    ''' <summary>Types into a control as a user does: the text, then leaving the field, which writes it to the bound row.</summary>
+    Public Sub TypeInto(ByVal control As Control, ByVal text As String)
+        control.Text = text
+        For Each bound As Object In control.DataBindings
+            bound.WriteValue()
+        Next
+    End Sub
 
     ''' <summary>Reads the test's PRIVIVEX.mdb outside the program, as it stands on disk.</summary>
     Public Function Query(ByVal sql As String) As DataTable

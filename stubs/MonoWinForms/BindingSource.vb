@@ -3,16 +3,27 @@
 ' It also raises PositionChanged only when the position has changed, as .NET does: Mono raises it on every reset of
 ' the list (a new Filter, say), and a handler that sets the Filter again would never return. And it finds the columns
 ' that a Sort names without regard to case, as .NET does (Mono's is case-sensitive: "Set_Day Asc" for SET_DAY).
+' And AddNew makes the new row the current one (the grid's current row too), as .NET does: Mono's stays on the row it
+' was on, and on an empty list its CurrencyManager raises PositionChanged for the first item before it passes ItemAdded
+' on, so a DataGridView has no row to make current yet.
+' And EndEdit (and AddNew, which ends the current edit first) writes to the current row the values that code or user
+' has put into its bound controls since they were last filled, as .NET's EndCurrentEdit does: Mono's writes a control's
+' value only when the control is validated, so a value set by code (a box ticked, a text filled in) never reached it.
+' When the list is reset (a new Filter) to fewer rows than the position, Mono's keeps the position beyond the end and
+' its bindings throw; the position is brought within the list first, as .NET's CurrencyManager does, and told to the
+' grid, which has made its rows anew and, as in .NET, shows the row at the position as the current one.
 Namespace Global.System.Windows.Forms
     Public Class BindingSource
         Inherits Global.MonoWinForms.FrameworkBindingSource
 
         Private pendingSort As String
+        Private ReadOnly filled As New Global.System.Collections.Generic.Dictionary(Of Global.System.Windows.Forms.Binding, Object)
         Private lastPosition As Integer = -1
 
         Public Sub New()
             MyBase.New()
-            AddHandler CType(Me, Global.System.ComponentModel.ISupportInitializeNotification).Initialized, AddressOf ApplySort
+            AddHandler CType(Me, Global.System.ComponentModel.ISupportInitializeNotification).Initialized, AddressOf SortOnceInitialized
+            AddHandler CurrencyManager.Bindings.CollectionChanged, AddressOf WatchBindings
         End Sub
 
         Public Sub New(ByVal container As Global.System.ComponentModel.IContainer)
@@ -40,7 +51,98 @@ Namespace Global.System.Windows.Forms
             MyBase.OnPositionChanged(e)
         End Sub
 
-        Private Sub ApplySort(ByVal sender As Object, ByVal e As Global.System.EventArgs)
+        Protected Overrides Sub OnListChanged(ByVal e As Global.System.ComponentModel.ListChangedEventArgs)
+            Dim flags = Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance
+            Dim reset As Boolean = e.ListChangedType = Global.System.ComponentModel.ListChangedType.Reset AndAlso CurrencyManager IsNot Nothing
+            If reset Then
+                Dim field = GetType(CurrencyManager).GetField("listposition", flags)
+                Dim was = CInt(field.GetValue(CurrencyManager))
+                field.SetValue(CurrencyManager, If(Count = 0, -1, Math.Min(Math.Max(was, 0), Count - 1)))
+            End If
+            MyBase.OnListChanged(e)
+            If reset Then GetType(CurrencyManager).GetMethod("OnPositionChanged", flags).Invoke(CurrencyManager, New Object() {Global.System.EventArgs.Empty})
+        End Sub
+
+        Public Shadows Sub EndEdit()
+            WriteChangedValues()
+            MyBase.EndEdit()
+        End Sub
+
+        ' What each bound control showed when it was last filled from the row: a control that shows something else now has
+        ' been changed by code or user since (Mono's ComboBox does not always raise TextChanged, so its events would miss it).
+        Private Sub WatchBindings(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+            For Each item As Object In CurrencyManager.Bindings
+                Dim b = TryCast(item, Global.System.Windows.Forms.Binding)
+                If b Is Nothing OrElse filled.ContainsKey(b) Then Continue For
+                filled(b) = ControlValue(b)
+                AddHandler b.BindingComplete, AddressOf Filled_Control
+            Next
+        End Sub
+
+        Private Sub Filled_Control(ByVal sender As Object, ByVal e As Global.System.Windows.Forms.BindingCompleteEventArgs)
+            If e.BindingCompleteContext = Global.System.Windows.Forms.BindingCompleteContext.ControlUpdate Then filled(e.Binding) = ControlValue(e.Binding)
+        End Sub
+
+        Private Shared Function ControlValue(ByVal b As Global.System.Windows.Forms.Binding) As Object
+            Dim control = Global.System.ComponentModel.TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True)
+            If control Is Nothing Then Return Nothing
+            Return control.GetValue(b.BindableComponent)
+        End Function
+
+        ' Changed since it was filled, and not what the current row holds.
+        Private Function Changed(ByVal b As Global.System.Windows.Forms.Binding) As Boolean
+            If Position < 0 OrElse Position >= Count Then Return False
+            Dim shown As Object = ControlValue(b)
+            If Equals(shown, filled(b)) Then Return False
+            Dim column = CurrencyManager.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
+            If column Is Nothing Then Return False
+            Dim held As Object = column.GetValue(Current)
+            If Global.System.Convert.IsDBNull(held) OrElse held Is Nothing Then
+                Return Not (shown Is Nothing OrElse Equals(shown, "") OrElse Equals(shown, False))
+            End If
+            Return shown Is Nothing OrElse held.ToString() <> shown.ToString()
+        End Function
+
+        ' While the values are written, no bound control is filled from the row again (Mono refills them all on each
+        ' write, which would lose the values not yet written).
+        Private Sub WriteChangedValues()
+            Dim bindings = filled.Keys.Where(Function(b) b.BindingManagerBase Is CurrencyManager).ToArray()
+            Dim pending = bindings.Where(AddressOf Changed).ToArray()
+            If pending.Length = 0 Then Exit Sub
+            Dim modes = bindings.Select(Function(b) b.ControlUpdateMode).ToArray()
+            Try
+                For Each b In bindings
+                    b.ControlUpdateMode = Global.System.Windows.Forms.ControlUpdateMode.Never
+                Next
+                For Each b In pending
+                    b.WriteValue()
+                    filled(b) = ControlValue(b)
+                Next
+            Finally
+                For i As Integer = 0 To bindings.Length - 1
+                    bindings(i).ControlUpdateMode = modes(i)
+                Next
+            End Try
+        End Sub
+
+        Public Overrides Function AddNew() As Object
+            WriteChangedValues()
+            Dim item As Object = MyBase.AddNew()
+            Dim index As Integer = IndexOf(item)
+            If index >= 0 AndAlso Position <> index Then
+                Position = index
+            ElseIf index >= 0 Then
+                Dim handlers = CType(GetType(Global.System.Windows.Forms.BindingManagerBase).GetField("onPositionChangedHandler", Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance).GetValue(CurrencyManager), Global.System.EventHandler)
+                If handlers IsNot Nothing Then
+                    For Each handler In handlers.GetInvocationList()
+                        If TypeOf handler.Target Is Global.System.Windows.Forms.DataGridView Then handler.DynamicInvoke(CurrencyManager, Global.System.EventArgs.Empty)
+                    Next
+                End If
+            End If
+            Return item
+        End Function
+
+        Private Sub SortOnceInitialized(ByVal sender As Object, ByVal e As Global.System.EventArgs)
             If pendingSort Is Nothing Then Exit Sub
             Dim value As String = pendingSort
             pendingSort = Nothing
