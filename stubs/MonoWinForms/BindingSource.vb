@@ -12,6 +12,8 @@
 ' When the list is reset (a new Filter) to fewer rows than the position, Mono's keeps the position beyond the end and
 ' its bindings throw; the position is brought within the list first, as .NET's CurrencyManager does, and told to the
 ' grid, which has made its rows anew and, as in .NET, shows the row at the position as the current one.
+' Once the list is empty, the bound controls show no value, as .NET's bindings then do (Mono's keep the values of the
+' last row shown, so a form would go on showing a row that its list no longer holds).
 Namespace Global.System.Windows.Forms
     Public Class BindingSource
         Inherits Global.MonoWinForms.FrameworkBindingSource
@@ -61,6 +63,12 @@ Namespace Global.System.Windows.Forms
             End If
             MyBase.OnListChanged(e)
             If reset Then GetType(CurrencyManager).GetMethod("OnPositionChanged", flags).Invoke(CurrencyManager, New Object() {Global.System.EventArgs.Empty})
+            If Count > 0 OrElse CurrencyManager Is Nothing Then Exit Sub
+            For Each item As Object In CurrencyManager.Bindings
+                Dim b = TryCast(item, Global.System.Windows.Forms.Binding)
+                Dim shown = If(b Is Nothing, Nothing, Global.System.ComponentModel.TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True))
+                If shown IsNot Nothing Then shown.SetValue(b.BindableComponent, Nothing)
+            Next
         End Sub
 
         Public Shadows Sub EndEdit()
@@ -161,16 +169,5 @@ Namespace Global.System.Windows.Forms
             Next
             Return String.Join(",", parts)
         End Function
-
-        ' Once the list is empty, the bound controls show no value, as .NET's bindings then do (Mono's keep the values
-        ' of the last row shown, so a form would go on showing a row that its list no longer holds).
-        Protected Overrides Sub OnListChanged(ByVal e As Global.System.ComponentModel.ListChangedEventArgs)
-            MyBase.OnListChanged(e)
-            If Count > 0 OrElse CurrencyManager Is Nothing Then Exit Sub
-            For Each b As Global.System.Windows.Forms.Binding In CurrencyManager.Bindings
-                Dim shown = Global.System.ComponentModel.TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True)
-                If shown IsNot Nothing Then shown.SetValue(b.BindableComponent, Nothing)
-            Next
-        End Sub
     End Class
 End Namespace
