@@ -129,6 +129,7 @@ Partial Public Class Form_NITEI
 
         ' Order matters: the job list is loaded first, then the detail lists for the current code,
         ' then the filter.
+        nit_vFlg = True
         Main_Data_Load()
         NITEI_CODE_ViewSet()
         Filter_Cng()
