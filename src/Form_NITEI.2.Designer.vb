@@ -1090,7 +1090,7 @@ Partial Class Form_NITEI
         Me.TextBox_Kaisya_Name.BackColor = System.Drawing.Color.White
         Me.TextBox_Kaisya_Name.ContextMenuStrip = Me.ContextMenuStrip1
         Me.TextBox_Kaisya_Name.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BindingSource_NITEI_MST, "TORIHIKI_NAME", True))
-        Me.TextBox_Kaisya_Name.Enabled = False
+        Me.TextBox_Kaisya_Name.ReadOnly = True
         Me.TextBox_Kaisya_Name.Location = New System.Drawing.Point(57, 32)
         Me.TextBox_Kaisya_Name.Multiline = True
         Me.TextBox_Kaisya_Name.Name = "TextBox_Kaisya_Name"

@@ -7,7 +7,7 @@ Partial Public Class Form_NITEI
         'TextBox_Genba_Name
         '
         Me.TextBox_Genba_Name.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BindingSource_NITEI_MST, "GENBA_NAME", True))
-        Me.TextBox_Genba_Name.Enabled = False
+        Me.TextBox_Genba_Name.ReadOnly = True
         Me.TextBox_Genba_Name.Location = New System.Drawing.Point(57, 65)
         Me.TextBox_Genba_Name.Name = "TextBox_Genba_Name"
         Me.TextBox_Genba_Name.Size = New System.Drawing.Size(221, 19)
