@@ -78,8 +78,10 @@ Public Class NiteiTests
         Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(name).FormattedValue)).ToArray()
     End Function
 
-    ' A right click on the control (the WM_CONTEXTMENU it gets opens its menu) and a click on 「詳細参照」.
+    ' A right click on the control (the WM_CONTEXTMENU it gets opens its menu; a disabled control gets none) and a click
+    ' on 「詳細参照」.
     Private Shared Sub DetailReference(ByVal list As PRIVIVEX.Form_NITEI, ByVal control As Control)
+        Assert.True(control.Enabled, control.Name)
         Dim m = Message.Create(control.Handle, &H7B, control.Handle, New IntPtr(-1))
         GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, New Object() {m})
         list.詳細参照ToolStripMenuItem.PerformClick()
