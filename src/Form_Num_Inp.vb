@@ -201,7 +201,7 @@ Public Class Form_Num_Inp
 
     '* 消費税＋
     Private Sub Button_Zei_P_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_Zei_P.Click
-        Dim vSuuchi1 As DueDate
+        Dim vSuuchi1 As Double
         vSuuchi1 = MaskedTextBox1.Text
         ' The rate is a percentage: 1000 at rate 10 gives 1100.
         MaskedTextBox1.Text = vSuuchi1 + (vSuuchi1 * (sData_Syohi_Zei / 100))
@@ -209,7 +209,7 @@ Public Class Form_Num_Inp
 
     '* 消費税－
     Private Sub Button_Zei_M_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_Zei_M.Click
-        Dim vSuuchi1 As DueDate
+        Dim vSuuchi1 As Double
         vSuuchi1 = MaskedTextBox1.Text
         ' Subtracts the rate's share of the shown value: 1000 at rate 10 gives 900.
         MaskedTextBox1.Text = vSuuchi1 - (vSuuchi1 * (sData_Syohi_Zei / 100))
