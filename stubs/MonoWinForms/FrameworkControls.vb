@@ -1,0 +1,12 @@
+' Stand-in support for Mono's System.Windows.Forms (not part of the program): see Controls.vb. This assembly only gives
+' Mono's TabControl and MaskedTextBox a second name, because inside the program the framework's names stand for the
+' replacements.
+Namespace MonoWinForms
+    Public Class FrameworkTabControl
+        Inherits System.Windows.Forms.TabControl
+    End Class
+
+    Public Class FrameworkMaskedTextBox
+        Inherits System.Windows.Forms.MaskedTextBox
+    End Class
+End Namespace
