@@ -6,6 +6,9 @@
 ' - MaskedTextBox: the text is laid out by TextAlign, as .NET does; Mono's keeps the value but draws the text from the
 '   left (the calculator's right-aligned display then hides the number under its コピー button). The value goes where
 '   Mono's TextBox puts its own TextAlign.
+' - TextBox: once a ContextMenuStrip is set, Mono's own cut/copy/paste ContextMenu is dropped, so that a right click
+'   opens the strip (日程表's 「詳細参照」 on 会社名, 担当 and 現場名), as .NET does; Mono shows its own menu before any
+'   ContextMenuStrip.
 Namespace Global.System.Windows.Forms
     Public Class TabControl
         Inherits Global.MonoWinForms.FrameworkTabControl
@@ -25,6 +28,15 @@ Namespace Global.System.Windows.Forms
             GetType(Global.System.Windows.Forms.TextBoxBase).GetField("alignment", flags).SetValue(Me, TextAlign)
             Dim document As Object = GetType(Global.System.Windows.Forms.TextBoxBase).GetField("document", flags).GetValue(Me)
             document.GetType().GetField("alignment", flags).SetValue(document, TextAlign)
+        End Sub
+    End Class
+
+    Public Class TextBox
+        Inherits Global.MonoWinForms.FrameworkTextBox
+
+        Protected Overrides Sub OnContextMenuStripChanged(ByVal e As Global.System.EventArgs)
+            If ContextMenuStrip IsNot Nothing Then ContextMenu = Nothing
+            MyBase.OnContextMenuStripChanged(e)
         End Sub
     End Class
 End Namespace

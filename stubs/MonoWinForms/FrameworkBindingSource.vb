@@ -32,11 +32,3 @@ Namespace MonoWinForms
         End Sub
     End Class
 End Namespace
-
-' Mono's TextBox under a second name, for the same reason: the program's stubs/MonoWinForms/TextBox.vb puts a TextBox of
-' the same name in front of it that lets a ContextMenuStrip open on a right click.
-Namespace MonoWinForms
-    Public Class FrameworkTextBox
-        Inherits System.Windows.Forms.TextBox
-    End Class
-End Namespace

@@ -1,5 +1,5 @@
 ' Stand-in support for Mono's System.Windows.Forms (not part of the program): see Controls.vb. This assembly only gives
-' Mono's TabControl and MaskedTextBox a second name, because inside the program the framework's names stand for the
+' Mono's TabControl, MaskedTextBox and TextBox a second name, because inside the program the framework's names stand for the
 ' replacements.
 Namespace MonoWinForms
     Public Class FrameworkTabControl
@@ -8,5 +8,9 @@ Namespace MonoWinForms
 
     Public Class FrameworkMaskedTextBox
         Inherits System.Windows.Forms.MaskedTextBox
+    End Class
+
+    Public Class FrameworkTextBox
+        Inherits System.Windows.Forms.TextBox
     End Class
 End Namespace
