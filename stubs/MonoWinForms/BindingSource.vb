@@ -52,6 +52,15 @@ Namespace Global.System.Windows.Forms
         End Sub
 
         Protected Overrides Sub OnListChanged(ByVal e As Global.System.ComponentModel.ListChangedEventArgs)
+            If e.ListChangedType = Global.System.ComponentModel.ListChangedType.ItemAdded AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < Count Then
+                Dim view = TryCast(Me(e.NewIndex), Global.System.Data.DataRowView)
+                If view IsNot Nothing AndAlso view.IsNew Then
+                    newRow = view.Row
+                ElseIf view IsNot Nothing AndAlso view.Row Is newRow Then
+                    newRow = Nothing
+                    Exit Sub
+                End If
+            End If
             Dim flags = Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance
             Dim reset As Boolean = e.ListChangedType = Global.System.ComponentModel.ListChangedType.Reset AndAlso CurrencyManager IsNot Nothing
             If reset Then
@@ -62,6 +71,10 @@ Namespace Global.System.Windows.Forms
             MyBase.OnListChanged(e)
             If reset Then GetType(CurrencyManager).GetMethod("OnPositionChanged", flags).Invoke(CurrencyManager, New Object() {Global.System.EventArgs.Empty})
         End Sub
+
+        ' The row that AddNew put into a DataView: Mono's DataView reports it again (ItemAdded) when it is committed, and a
+        ' grid then shows it twice; .NET's reports the commit as no change (or as a move), so that report is dropped.
+        Private newRow As Global.System.Data.DataRow
 
         Public Shadows Sub EndEdit()
             WriteChangedValues()
