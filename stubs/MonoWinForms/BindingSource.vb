@@ -46,6 +46,7 @@ Namespace Global.System.Windows.Forms
         End Property
 
         Protected Overrides Sub OnPositionChanged(ByVal e As Global.System.EventArgs)
+            WatchCurrent()
             If Position = lastPosition Then Exit Sub
             lastPosition = Position
             MyBase.OnPositionChanged(e)
@@ -70,6 +71,42 @@ Namespace Global.System.Windows.Forms
             End If
             MyBase.OnListChanged(e)
             If reset Then GetType(CurrencyManager).GetMethod("OnPositionChanged", flags).Invoke(CurrencyManager, New Object() {Global.System.EventArgs.Empty})
+            WatchCurrent()
+        End Sub
+
+        ' And a control bound to a field of the current item shows a value written to that field elsewhere (in a grid
+        ' cell, say) at once, as .NET's bindings do through the item's ValueChanged; Mono's bindings do not listen.
+        Private watched As Object
+        Private watchers As New Global.System.Collections.Generic.List(Of Global.System.Collections.Generic.KeyValuePair(Of Global.System.ComponentModel.PropertyDescriptor, Global.System.EventHandler))
+
+        Protected Overrides Sub OnCurrentChanged(ByVal e As Global.System.EventArgs)
+            WatchCurrent()
+            MyBase.OnCurrentChanged(e)
+        End Sub
+
+        Private Sub WatchCurrent()
+            If watchers Is Nothing Then Exit Sub
+            Dim item As Object = Nothing
+            If Position >= 0 AndAlso Position < Count Then item = Me(Position)
+            If item Is watched Then Exit Sub
+            For Each w In watchers
+                w.Key.RemoveValueChanged(watched, w.Value)
+            Next
+            watchers.Clear()
+            watched = item
+            If item Is Nothing Then Exit Sub
+            For Each pd As Global.System.ComponentModel.PropertyDescriptor In GetItemProperties(Nothing)
+                Dim field As String = pd.Name
+                Dim handler As Global.System.EventHandler = Sub(sender, args) ReadBindings(field)
+                pd.AddValueChanged(item, handler)
+                watchers.Add(New Global.System.Collections.Generic.KeyValuePair(Of Global.System.ComponentModel.PropertyDescriptor, Global.System.EventHandler)(pd, handler))
+            Next
+        End Sub
+
+        Private Sub ReadBindings(ByVal field As String)
+            For Each b As Global.System.Windows.Forms.Binding In CurrencyManager.Bindings
+                If String.Equals(b.BindingMemberInfo.BindingField, field, Global.System.StringComparison.OrdinalIgnoreCase) Then b.ReadValue()
+            Next
         End Sub
 
         ' The row that AddNew put into a DataView: Mono's DataView reports it again (ItemAdded) when it is committed, and a
