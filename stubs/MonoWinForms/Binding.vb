@@ -3,7 +3,9 @@
 ' its FormatString ("N0"), and a new row's DBNull pushed into a CheckBox's Checked throws, which stops the list's
 ' ItemAdded from reaching the grid. This Binding of the same name (the program's own type wins over the framework's)
 ' keeps the argument, as .NET does, and like .NET's formats a DBNull for a property of a value type as its default
-' (an unticked CheckBox), where Mono's leaves the control showing the previous row.
+' (an unticked CheckBox), where Mono's leaves the control showing the previous row. And like .NET's it stores the
+' DataSourceNullValue (DBNull) for an empty text bound to a field that is no string: Mono's tries to convert the empty
+' text, fails, and its validation keeps the focus and cancels the closing of the window.
 Namespace Global.System.Windows.Forms
     Public Class Binding
         Inherits Global.MonoWinForms.FrameworkBinding
@@ -23,6 +25,13 @@ Namespace Global.System.Windows.Forms
             If FormattingEnabled AndAlso NullValue Is Nothing AndAlso (cevent.Value Is Nothing OrElse Global.System.Convert.IsDBNull(cevent.Value)) _
                AndAlso cevent.DesiredType IsNot Nothing AndAlso cevent.DesiredType.IsValueType Then
                 cevent.Value = Global.System.Activator.CreateInstance(cevent.DesiredType)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnParse(ByVal cevent As Global.System.Windows.Forms.ConvertEventArgs)
+            MyBase.OnParse(cevent)
+            If FormattingEnabled AndAlso Equals(cevent.Value, "") AndAlso cevent.DesiredType IsNot Nothing AndAlso cevent.DesiredType IsNot GetType(String) Then
+                cevent.Value = DataSourceNullValue
             End If
         End Sub
     End Class
