@@ -176,11 +176,13 @@ Partial Public Class Form_Genba_Mst
 
 
         'タブの選択を変更した時の処理
+        BindingSource_Tanka.Filter = ""
+        BindingSource_SHO.Filter = "HISTORY_FLG='0'"
         If TabControl_Mny_Sel.SelectedIndex > 0 Then
-            ' The tab condition is appended to the filters already on both binding sources; the
-            ' first tab and the one titled 全て add nothing.
+            ' The tab condition is added to the base filters set just above; the first tab and the
+            ' one titled 全て add nothing.
             If TabControl_Mny_Sel.SelectedTab.Text <> "全て" Then
-                BindingSource_Tanka.Filter += " And OYA='" + TabControl_Mny_Sel.SelectedTab.Text + "'"
+                BindingSource_Tanka.Filter = "OYA='" + TabControl_Mny_Sel.SelectedTab.Text + "'"
                 BindingSource_SHO.Filter += " And OYA='" + TabControl_Mny_Sel.SelectedTab.Text + "'"
             End If
         End If
