@@ -6,7 +6,9 @@
 ' (an unticked CheckBox), where Mono's leaves the control showing the previous row.
 ' And a control still showing what it was filled with is not parsed back (the row keeps its value), as .NET's binding
 ' takes a value back only from a control changed since: Mono's parses every bound control when a form closes (it
-' validates them all), and an untouched empty box of a number column then stops the form from closing.
+' validates them all), and an untouched empty box of a number column then stops the form from closing. And like
+' .NET's it stores the DataSourceNullValue (DBNull) for an empty text bound to a field that is no string: Mono's tries
+' to convert the empty text, fails, and its validation keeps the focus and cancels the closing of the window.
 ' And when the list of a made control's binding changes while the binding has no list yet, every control of its form
 ' is told anew of the form's binding context (once per form): Mono's controls take their parent's context without
 ' being told (no BindingContextChanged), so on a form shown after its MdiParent was set most bindings and grids never
@@ -50,9 +52,16 @@ Namespace Global.System.Windows.Forms
 
         Protected Overrides Sub OnParse(ByVal cevent As Global.System.Windows.Forms.ConvertEventArgs)
             MyBase.OnParse(cevent)
-            If filled Is Nothing OrElse Not Equals(cevent.Value, filled) OrElse BindingManagerBase Is Nothing OrElse BindingManagerBase.Position < 0 Then Exit Sub
-            Dim column = BindingManagerBase.GetItemProperties().Find(BindingMemberInfo.BindingField, True)
-            If column IsNot Nothing Then cevent.Value = column.GetValue(BindingManagerBase.Current)
+            If filled IsNot Nothing AndAlso Equals(cevent.Value, filled) AndAlso BindingManagerBase IsNot Nothing AndAlso BindingManagerBase.Position >= 0 Then
+                Dim column = BindingManagerBase.GetItemProperties().Find(BindingMemberInfo.BindingField, True)
+                If column IsNot Nothing Then
+                    cevent.Value = column.GetValue(BindingManagerBase.Current)
+                    Exit Sub
+                End If
+            End If
+            If FormattingEnabled AndAlso Equals(cevent.Value, "") AndAlso cevent.DesiredType IsNot Nothing AndAlso cevent.DesiredType IsNot GetType(String) Then
+                cevent.Value = DataSourceNullValue
+            End If
         End Sub
 
         Private Sub List_Changed(ByVal sender As Object, ByVal e As Global.System.ComponentModel.ListChangedEventArgs)
