@@ -3,6 +3,13 @@
 ' It also raises PositionChanged only when the position has changed, as .NET does: Mono raises it on every reset of
 ' the list (a new Filter, say), and a handler that sets the Filter again would never return. And it finds the columns
 ' that a Sort names without regard to case, as .NET does (Mono's is case-sensitive: "Set_Day Asc" for SET_DAY).
+' When a row is added to an empty list, Mono's CurrencyManager moves to it before telling a bound grid of the row, so
+' the grid gets no current row; the move is told again once the grid has it, as .NET's grid then has the row current.
+' EndEdit first takes the values of the bound controls into the current row, as .NET's does; Mono's takes only what a
+' control's validation has handed on, so a value the code puts into a bound TextBox would be lost.
+' Binding, below, shows a null field in a property of a value type as that type's default (an unchecked CheckBox for a
+' BIT field that holds no value), as .NET does; Mono's throws InvalidCastException, and a row added to the list then
+' never reaches the grid.
 Namespace Global.System.Windows.Forms
     Public Class BindingSource
         Inherits Global.MonoWinForms.FrameworkBindingSource
@@ -40,6 +47,18 @@ Namespace Global.System.Windows.Forms
             MyBase.OnPositionChanged(e)
         End Sub
 
+        Public Shadows Sub EndEdit()
+            PullBoundValues()
+            MyBase.EndEdit()
+        End Sub
+
+        Protected Overrides Sub OnListChanged(ByVal e As Global.System.ComponentModel.ListChangedEventArgs)
+            MyBase.OnListChanged(e)
+            If e.ListChangedType = Global.System.ComponentModel.ListChangedType.ItemAdded AndAlso Count = 1 Then
+                GetType(CurrencyManager).GetMethod("OnPositionChanged", Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance).Invoke(CurrencyManager, New Object() {Global.System.EventArgs.Empty})
+            End If
+        End Sub
+
         Private Sub ApplySort(ByVal sender As Object, ByVal e As Global.System.EventArgs)
             If pendingSort Is Nothing Then Exit Sub
             Dim value As String = pendingSort
@@ -59,5 +78,24 @@ Namespace Global.System.Windows.Forms
             Next
             Return String.Join(",", parts)
         End Function
+    End Class
+
+    Public Class Binding
+        Inherits Global.MonoWinForms.FrameworkBinding
+
+        Public Sub New(ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String, ByVal formattingEnabled As Boolean)
+            MyBase.New(propertyName, dataSource, dataMember, formattingEnabled)
+        End Sub
+
+        Public Sub New(ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String, ByVal formattingEnabled As Boolean, ByVal dataSourceUpdateMode As Global.System.Windows.Forms.DataSourceUpdateMode, ByVal nullValue As Object, ByVal formatString As String)
+            MyBase.New(propertyName, dataSource, dataMember, formattingEnabled, dataSourceUpdateMode, nullValue, formatString)
+        End Sub
+
+        Protected Overrides Sub OnFormat(ByVal cevent As Global.System.Windows.Forms.ConvertEventArgs)
+            MyBase.OnFormat(cevent)
+            If (cevent.Value Is Nothing OrElse TypeOf cevent.Value Is Global.System.DBNull) AndAlso cevent.DesiredType IsNot Nothing AndAlso cevent.DesiredType.IsValueType Then
+                cevent.Value = Global.System.Activator.CreateInstance(cevent.DesiredType)
+            End If
+        End Sub
     End Class
 End Namespace
