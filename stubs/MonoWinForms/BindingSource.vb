@@ -5,6 +5,7 @@
 ' that a Sort names without regard to case, as .NET does (Mono's is case-sensitive: "Set_Day Asc" for SET_DAY).
 ' When a row is added to an empty list, Mono's CurrencyManager moves to it before telling a bound grid of the row, so
 ' the grid gets no current row; the move is told again once the grid has it, as .NET's grid then has the row current.
+' AddNew makes the new item the current one, as .NET's does (Mono's leaves the position on the item before).
 ' EndEdit first takes the values of the bound controls into the current row, as .NET's does; Mono's takes only what a
 ' control's validation has handed on, so a value the code puts into a bound TextBox would be lost.
 ' Binding, below, shows a null field in a property of a value type as that type's default (an unchecked CheckBox for a
@@ -46,6 +47,12 @@ Namespace Global.System.Windows.Forms
             lastPosition = Position
             MyBase.OnPositionChanged(e)
         End Sub
+
+        Public Overrides Function AddNew() As Object
+            Dim item As Object = MyBase.AddNew()
+            Position = List.IndexOf(item)
+            Return item
+        End Function
 
         Public Shadows Sub EndEdit()
             PullBoundValues()
