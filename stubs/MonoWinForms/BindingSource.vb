@@ -5,6 +5,9 @@
 ' that a Sort names without regard to case, as .NET does (Mono's is case-sensitive: "Set_Day Asc" for SET_DAY).
 ' When a row is added to an empty list, Mono's CurrencyManager moves to it before telling a bound grid of the row, so
 ' the grid gets no current row; the move is told again once the grid has it, as .NET's grid then has the row current.
+' When the list is reset (a new Filter) to fewer rows than the position, Mono's keeps the position beyond the end and
+' its bindings throw; the position is brought within the list first, as .NET's CurrencyManager does, and told to the
+' grid, which has made its rows anew and, as in .NET, shows the row at the position as the current one.
 ' AddNew makes the new item the current one, as .NET's does (Mono's leaves the position on the item before).
 ' EndEdit first takes the values of the bound controls into the current row, as .NET's does; Mono's takes only what a
 ' control's validation has handed on, so a value the code puts into a bound TextBox would be lost.
@@ -60,10 +63,17 @@ Namespace Global.System.Windows.Forms
         End Sub
 
         Protected Overrides Sub OnListChanged(ByVal e As Global.System.ComponentModel.ListChangedEventArgs)
-            MyBase.OnListChanged(e)
-            If e.ListChangedType = Global.System.ComponentModel.ListChangedType.ItemAdded AndAlso Count = 1 Then
-                GetType(CurrencyManager).GetMethod("OnPositionChanged", Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance).Invoke(CurrencyManager, New Object() {Global.System.EventArgs.Empty})
+            Dim flags = Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance
+            Dim moved As Boolean = e.ListChangedType = Global.System.ComponentModel.ListChangedType.ItemAdded AndAlso Count = 1
+            If e.ListChangedType = Global.System.ComponentModel.ListChangedType.Reset AndAlso CurrencyManager IsNot Nothing Then
+                Dim field = GetType(CurrencyManager).GetField("listposition", flags)
+                Dim was = CInt(field.GetValue(CurrencyManager))
+                Dim fits = If(Count = 0, -1, Math.Min(Math.Max(was, 0), Count - 1))
+                field.SetValue(CurrencyManager, fits)
+                moved = True
             End If
+            MyBase.OnListChanged(e)
+            If moved Then GetType(CurrencyManager).GetMethod("OnPositionChanged", flags).Invoke(CurrencyManager, New Object() {Global.System.EventArgs.Empty})
         End Sub
 
         Private Sub ApplySort(ByVal sender As Object, ByVal e As Global.System.EventArgs)
