@@ -1,9 +1,8 @@
 ' Stand-in support for Mono's System.Windows.Forms (not part of the program): Mono's BindingSource throws
 ' ArgumentException when Sort is set between BeginInit and EndInit, which is what every designer-generated form does.
 ' The program's stubs/MonoWinForms/BindingSource.vb puts a BindingSource of the same name in front of it that keeps
-' a Sort set during initialisation and applies it once EndInit has bound the list; its Binding shows a null field in a
-' value-type property as .NET does. This assembly gives Mono's classes a second name, because inside the program the
-' framework's names stand for those replacements, and reads the bound controls for the replacement's EndEdit.
+' a Sort set during initialisation and applies it once EndInit has bound the list. This assembly only gives Mono's
+' class a second name, because inside the program the framework's name stands for that replacement.
 Namespace MonoWinForms
     Public Class FrameworkBindingSource
         Inherits System.Windows.Forms.BindingSource
@@ -15,15 +14,12 @@ Namespace MonoWinForms
         Public Sub New(ByVal container As System.ComponentModel.IContainer)
             MyBase.New(container)
         End Sub
-
-        ' Hands the value of each bound control on to the current item (the replacement's EndEdit does so first).
-        Protected Sub PullBoundValues()
-            For Each b As System.Windows.Forms.Binding In CurrencyManager.Bindings
-                If b.DataSourceUpdateMode <> System.Windows.Forms.DataSourceUpdateMode.Never Then b.WriteValue()
-            Next
-        End Sub
     End Class
+End Namespace
 
+' Mono's Binding under a second name, for the same reason: the program's stubs/MonoWinForms/Binding.vb puts a Binding of
+' the same name in front of it that keeps the formattingEnabled argument (Mono's constructors drop it).
+Namespace MonoWinForms
     Public Class FrameworkBinding
         Inherits System.Windows.Forms.Binding
 
