@@ -398,7 +398,7 @@ Partial Public Class Form_TorihikiSaki
         ''ダイアログを表示し[開く]ボタンがクリックされた場合
         If openDialog.ShowDialog() = DialogResult.OK Then
             If (openDialog.FileName) <> "" Then
-                filename = openDialog.SafeFileName
+                filename = openDialog.FileName
             End If
         End If
 
