@@ -266,9 +266,9 @@ Partial Public Class Form_TorihikiSaki
         ' The prefix is "T" plus characters 3 and 4 of the current date text, the two-digit year
         ' in a year-first format.
         W_Str = Last_Num_Get("T_KAISYA", "TORIHIKI_CODE", "T" & Mid(Now, 3, 2))
-        ' CInt needs characters 5 to 8 of the returned code to be digits; that number plus one
-        ' becomes the new code.
-        W_Num = CInt(Mid(W_Str, 5, 4))
+        ' CInt needs characters 4 to 7 of the returned code (the serial after "T" and the year) to
+        ' be digits; that number plus one becomes the new code.
+        W_Num = CInt(Mid(W_Str, 4, 4))
         TextBox_Torihiki_Code.Text = Serial_Make("T", W_Num + 1)
 
         DataGridView_Torihiki.Invalidate()
