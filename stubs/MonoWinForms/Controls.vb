@@ -9,6 +9,10 @@
 ' - TextBox: once a ContextMenuStrip is set, Mono's own cut/copy/paste ContextMenu is dropped, so that a right click
 '   opens the strip (日程表's 「詳細参照」 on 会社名, 担当 and 現場名), as .NET does; Mono shows its own menu before any
 '   ContextMenuStrip.
+' - BindingNavigator: once shown, the controls of its container are stacked again in the order of their collection (the
+'   first on top), as .NET stacks them; Mono leaves a navigator docked at the top of a form above the controls added
+'   before it, so the buttons that the designer put on the navigator's strip (担当者's 新規追加, 保存, キャンセル, 削除)
+'   cannot be seen or clicked.
 Namespace Global.System.Windows.Forms
     Public Class TabControl
         Inherits Global.MonoWinForms.FrameworkTabControl
@@ -37,6 +41,23 @@ Namespace Global.System.Windows.Forms
         Protected Overrides Sub OnContextMenuStripChanged(ByVal e As Global.System.EventArgs)
             If ContextMenuStrip IsNot Nothing Then ContextMenu = Nothing
             MyBase.OnContextMenuStripChanged(e)
+        End Sub
+    End Class
+
+    Public Class BindingNavigator
+        Inherits Global.MonoWinForms.FrameworkBindingNavigator
+
+        Public Sub New(ByVal container As Global.System.ComponentModel.IContainer)
+            MyBase.New(container)
+        End Sub
+
+        Protected Overrides Sub OnVisibleChanged(ByVal e As Global.System.EventArgs)
+            MyBase.OnVisibleChanged(e)
+            If Not Visible OrElse Parent Is Nothing OrElse Not Parent.IsHandleCreated Then Exit Sub
+            Dim zOrder = GetType(Global.System.Windows.Forms.Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("SetZOrder", Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Static)
+            For i As Integer = Parent.Controls.Count - 1 To 0 Step -1
+                If Parent.Controls(i).IsHandleCreated Then zOrder.Invoke(Nothing, New Object() {Parent.Controls(i).Handle, Global.System.IntPtr.Zero, True, False})
+            Next
         End Sub
     End Class
 End Namespace

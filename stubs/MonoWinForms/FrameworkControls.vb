@@ -1,6 +1,6 @@
 ' Stand-in support for Mono's System.Windows.Forms (not part of the program): see Controls.vb. This assembly only gives
-' Mono's TabControl, MaskedTextBox and TextBox a second name, because inside the program the framework's names stand for the
-' replacements.
+' Mono's TabControl, MaskedTextBox, TextBox and BindingNavigator a second name, because inside the program the
+' framework's names stand for the replacements.
 Namespace MonoWinForms
     Public Class FrameworkTabControl
         Inherits System.Windows.Forms.TabControl
@@ -12,5 +12,13 @@ Namespace MonoWinForms
 
     Public Class FrameworkTextBox
         Inherits System.Windows.Forms.TextBox
+    End Class
+
+    Public Class FrameworkBindingNavigator
+        Inherits System.Windows.Forms.BindingNavigator
+
+        Public Sub New(ByVal container As System.ComponentModel.IContainer)
+            MyBase.New(container)
+        End Sub
     End Class
 End Namespace
