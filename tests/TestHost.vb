@@ -100,6 +100,10 @@ Public Module TestHost
         UI(Sub()
                If PRIVIVEX.My.MyProject.Forms.m_Form_Main IsNot Nothing Then PRIVIVEX.My.MyProject.Forms.Form_Main.Close()
                PRIVIVEX.My.MyProject.Forms.Form_Main = Nothing
+               ' The previous test's forms are finalized now, while this thread waits: Mono's GDI+ frees fonts unsafely
+               ' when the finalizer thread does it while this thread draws.
+               GC.Collect()
+               GC.WaitForPendingFinalizers()
            End Sub)
         Messages.Clear()
         Answers.Clear()
