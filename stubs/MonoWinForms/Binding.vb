@@ -4,6 +4,8 @@
 ' ItemAdded from reaching the grid. This Binding of the same name (the program's own type wins over the framework's)
 ' keeps the argument, as .NET does, and like .NET's formats a DBNull for a property of a value type as its default
 ' (an unticked CheckBox), where Mono's leaves the control showing the previous row.
+' And like .NET's it puts the row into its edit before it writes a value to it, so that CancelEdit (a form's キャンセル)
+' gives the row back what it held; Mono's writes the value straight into the row, which CancelEdit then leaves as it is.
 Namespace Global.System.Windows.Forms
     Public Class Binding
         Inherits Global.MonoWinForms.FrameworkBinding
@@ -16,6 +18,12 @@ Namespace Global.System.Windows.Forms
         Public Sub New(ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String, ByVal formattingEnabled As Boolean, ByVal dataSourceUpdateMode As Global.System.Windows.Forms.DataSourceUpdateMode, ByVal nullValue As Object, ByVal formatString As String)
             MyBase.New(propertyName, dataSource, dataMember, formattingEnabled, dataSourceUpdateMode, nullValue, formatString)
             Me.FormattingEnabled = formattingEnabled
+        End Sub
+
+        Protected Overrides Sub OnParse(ByVal cevent As Global.System.Windows.Forms.ConvertEventArgs)
+            Dim row = TryCast(BindingManagerBase.Current, Global.System.ComponentModel.IEditableObject)
+            If row IsNot Nothing Then row.BeginEdit()
+            MyBase.OnParse(cevent)
         End Sub
 
         Protected Overrides Sub OnFormat(ByVal cevent As Global.System.Windows.Forms.ConvertEventArgs)
