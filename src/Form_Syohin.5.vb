@@ -34,7 +34,7 @@ Partial Public Class Form_Syohin
 
         If dlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If dlg.FileName <> "" Then
-                FileName = dlg.SafeFileName
+                FileName = dlg.FileName
             End If
         End If
 
