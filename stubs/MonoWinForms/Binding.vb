@@ -13,6 +13,8 @@
 ' is told anew of the form's binding context (once per form): Mono's controls take their parent's context without
 ' being told (no BindingContextChanged), so on a form shown after its MdiParent was set most bindings and grids never
 ' get their lists and stay empty; .NET tells a control whenever the context it inherits changes.
+' And like .NET's it puts the row into its edit before it writes a value to it, so that CancelEdit (a form's キャンセル)
+' gives the row back what it held; Mono's writes the value straight into the row, which CancelEdit then leaves as it is.
 Namespace Global.System.Windows.Forms
     Public Class Binding
         Inherits Global.MonoWinForms.FrameworkBinding
@@ -51,6 +53,9 @@ Namespace Global.System.Windows.Forms
         End Sub
 
         Protected Overrides Sub OnParse(ByVal cevent As Global.System.Windows.Forms.ConvertEventArgs)
+            If BindingManagerBase IsNot Nothing AndAlso BindingManagerBase.Position >= 0 AndAlso TypeOf BindingManagerBase.Current Is Global.System.ComponentModel.IEditableObject Then
+                CType(BindingManagerBase.Current, Global.System.ComponentModel.IEditableObject).BeginEdit()
+            End If
             MyBase.OnParse(cevent)
             If filled IsNot Nothing AndAlso Equals(cevent.Value, filled) AndAlso BindingManagerBase IsNot Nothing AndAlso BindingManagerBase.Position >= 0 Then
                 Dim column = BindingManagerBase.GetItemProperties().Find(BindingMemberInfo.BindingField, True)
