@@ -224,10 +224,10 @@ Partial Public Class Form_Bihin
         ' Mid(Now, 3, 2) takes characters 3 and 4 of the current date-time as text. The prefix
         ' therefore depends on the culture's date format.
         wkstr = Last_Num_Get("J_BIHIN", "BIHIN_CODE", "B" & Mid(Now, 3, 2))
-        ' Characters 5 to 8 of the last code are taken as the counter. For example, "ABCD0041"
-        ' gives 41 and the new serial is made from 42. If those characters are not numeric, the
-        ' implicit conversion fails.
-        wknum = Mid(wkstr, 5, 4)
+        ' Characters 4 to 7 of the last code (after B and the year) are taken as the counter. For
+        ' example, "B260041" gives 41 and the new serial is made from 42. If those characters are
+        ' not numeric, the implicit conversion fails.
+        wknum = Mid(wkstr, 4, 4)
         TextBox_bihin_Code.Text = Serial_Make("B", wknum + 1)
         DataGridView_Bihin.Invalidate()
         Bottun_Look()

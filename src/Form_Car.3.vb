@@ -455,7 +455,7 @@ Partial Public Class Form_Car
         DataGridView_Car.CurrentRow.Cells("C_DIVISION_FLG").Value = "0"
         'デフォルト項目書き込み
         LAST_KEY = Last_Num_Get("J_CAR", "CAR_CODE", "C" & Mid(Now, 3, 2))
-        LAST_NUM = Mid(LAST_KEY, 5, 4)
+        LAST_NUM = Mid(LAST_KEY, 4, 4)
         TextBox_Car_Code.Text = Serial_Make("C", LAST_NUM + 1)
         DataGridView_Car.Invalidate()
         ' Navigation, add, delete and the tabs stay locked until Save or Cancel. ope_mode "新規"

@@ -608,11 +608,11 @@ Partial Public Class Form_Genba_Mst
         DataGridView_GENBA.CurrentRow.Cells("G_History_FLG").Value = "0"
         DataGridView_GENBA.CurrentRow.Cells("G_DIVISION_FLG").Value = "0"
 
-        ' The prefix is G plus the two characters of Now at positions 3-4. Characters 5 to 8 of
-        ' the highest existing code are read as the running number, e.g. 0012 gives 12 and the new
-        ' code is made from 13.
+        ' The prefix is G plus the two characters of Now at positions 3-4. Characters 4 to 7 of
+        ' the highest existing code (after G and the year) are read as the running number, e.g.
+        ' 0012 gives 12 and the new code is made from 13.
         wstg1 = Last_Num_Get("T_GENBA", "GENBA_CODE", "G" + Mid(Now, 3, 2))
-        wint1 = CInt(Mid(wstg1, 5, 4))
+        wint1 = CInt(Mid(wstg1, 4, 4))
 
         ' Setting the code fires TextChanged, which runs Filter_Cng and enables the detail panels
         ' for the new code before the rest of the screen is locked.

@@ -455,4 +455,30 @@ Public Class GenbaTests
         Assert.True(UI(Function() main.MDIChildWeb.Visible AndAlso main.ToolStripButton_Web.Checked))
     End Sub
 
+    ' The codes of new sites, vehicles and equipment run on past the year's 999th: the serial is the four digits after
+    ' the letter and the year, so after G..1000 comes G..1001 (not a second G..0001).
+    <Fact>
+    Public Sub NewCodesRunOnPastTheThousandth()
+        Dim main = StartMain()
+        Dim yy = Now.ToString("yy")
+        Dim sites As New PRIVIVEX.PRIVIVEXDataSet.T_GENBADataTable, cars As New PRIVIVEX.PRIVIVEXDataSet.J_CARDataTable, things As New PRIVIVEX.PRIVIVEXDataSet.J_BIHINDataTable
+        sites.AddT_GENBARow(sites.NewT_GENBARow()) : sites(0).GENBA_CODE = "G" & yy & "1000" : sites(0).HISTORY_FLG = "0" : sites(0).DIVISION_FLG = "0"
+        cars.AddJ_CARRow(cars.NewJ_CARRow()) : cars(0).CAR_CODE = "C" & yy & "1000" : cars(0).HISTORY_FLG = "0" : cars(0).DIVISION_FLG = "0"
+        things.AddJ_BIHINRow(things.NewJ_BIHINRow()) : things(0).BIHIN_CODE = "B" & yy & "1000" : things(0).HISTORY_FLG = "0" : things(0).DIVISION_FLG = "0"
+        Call New PRIVIVEX.PRIVIVEXDataSetTableAdapters.T_GENBATableAdapter().Update(sites)
+        Call New PRIVIVEX.PRIVIVEXDataSetTableAdapters.J_CARTableAdapter().Update(cars)
+        Call New PRIVIVEX.PRIVIVEXDataSetTableAdapters.J_BIHINTableAdapter().Update(things)
+        UI(Sub()
+               main.ToolStripButton_Genba.PerformClick()
+               main.MDIChildGenba.Button_Add.PerformClick()
+               Assert.Equal("G" & yy & "1001", main.MDIChildGenba.TextBox_Genba_Code.Text)
+               main.ToolStripButton_Car.PerformClick()
+               main.MDIChild_Car.Button_Add.PerformClick()
+               Assert.Equal("C" & yy & "1001", main.MDIChild_Car.TextBox_Car_Code.Text)
+               main.ToolStripButton_Bihin.PerformClick()
+               main.MDIChild_Bihin.Button_Add.PerformClick()
+               Assert.Equal("B" & yy & "1001", main.MDIChild_Bihin.TextBox_bihin_Code.Text)
+           End Sub)
+    End Sub
+
 End Class
