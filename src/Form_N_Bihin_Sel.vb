@@ -132,10 +132,11 @@ Public Class Form_N_Bihin_Sel
     '*
     '*********************************************************************
     Public Sub Date_Set(ByVal setDate As String, ByVal setDayClass As String)
-        ' Setting Value reloads only if the date changes; setting Text may reload again if it
-        ' matches a list item.
+        ' Setting Value reloads only if the date changes, and the day class box has no list item
+        ' for the Text to select, so the list is loaded again for the day class set.
         Me.DateTimePicker1.Value = setDate
         Me.ComboBox_Day_Class.Text = setDayClass
+        Call Data_Load()
     End Sub
 #End Region
 
