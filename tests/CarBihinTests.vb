@@ -36,7 +36,7 @@ Public Class CarBihinTests
            End Sub)
     End Sub
 
-    ' A type-A product through 初期›商品管理, on the tab of its category.
+    ' A type-A product through 初期›商品管理, on the tab of its category, offered in the schedule (予定表示).
     Private Shared Sub Product(ByVal main As PRIVIVEX.Form_Main, ByVal category As String, ByVal name As String, ByVal work As String, ByVal dayClass As String, ByVal uri As Integer, ByVal kai As Integer)
         UI(Sub()
                main.ToolStripMenuItem_Syohin.PerformClick()
@@ -49,6 +49,7 @@ Public Class CarBihinTests
                TypeInto(f.ComboBox_Day_Class, dayClass)
                TypeInto(f.TextBox_MONEY_URI, CStr(uri))
                TypeInto(f.TextBox_MONEY_KAI, CStr(kai))
+               f.CheckBox_Yotei_Flg.Checked = True
                f.Button_Save.PerformClick()
            End Sub)
     End Sub
@@ -328,6 +329,128 @@ Public Class CarBihinTests
                f.ToolStripMenuItem6.PerformClick()
            End Sub)
         Assert.Equal({"備品|" & b2 & "|移動品|足場|夜勤|6500|3500"}, Rows("SELECT OYA, OYA_CODE, SYOHIN_NAME, SAGYO_NAME, DAY_CLASS, MONEY_URI, MONEY_KAI FROM J_SYOHIN_USE"))
+    End Sub
+
+    ' A schedule of the day for the first customer and site, entered as a user does through 台帳›日程表: 新規追加, 社名 and
+    ' 現場名 picked, the day class, the vehicle product double-clicked as the work item, its 車両 slot given the vehicle in
+    ' the vehicle selection, on the 備品 tab 追加 and the equipment picked, then 現場締め and 保存.
+    Private Shared Sub Schedule(ByVal main As PRIVIVEX.Form_Main, ByVal day As Date, ByVal dayClass As String, ByVal product As String)
+        UI(Sub()
+               main.日程表ToolStripMenuItem.PerformClick()
+               main.MDIChildNitei.MonthCalendar_Nit.SetDate(day)
+               main.MDIChildNitei.Button_Data_Add.PerformClick()
+               Dim f = main.MDIChild_N_Sub
+               f.Button_Kaisya.PerformClick()
+               Pick(main.MDIChild_Torihiki_Sel, main.MDIChild_Torihiki_Sel.DataGridView_Torihiki, "DataGridView_Torihiki_CellMouseDoubleClick", 0)
+               f.Button_Genba.PerformClick()
+               Pick(main.MDIChild_Genba_Sel, main.MDIChild_Genba_Sel.DataGridView_Gen, "DataGridView_Gen_CellMouseDoubleClick", 0)
+               f.ComboBox_Day_Class.Text = dayClass
+               f.TabControl_Yotei_Sel.SelectedTab = f.TabControl_Yotei_Sel.TabPages.Cast(Of TabPage)().First(Function(t) t.Text = "車両")
+               Dim item = f.DataGridView_Main.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("SYOHIN_NAME").Value) = product).Index
+               Handler(f, "DataGridView_Main_CellDoubleClick", f.DataGridView_Main, New DataGridViewCellEventArgs(0, item))
+               Handler(f, "Button_Yotei_C_Cls_Click", f.Button_Yotei_C_Cls, EventArgs.Empty)
+               Pick(main.MDIChild_Car_Sel, main.MDIChild_Car_Sel.DataGridView_CarSel, "DataGridView_CarSel_CellMouseDoubleClick", 0)
+               f.TabControl_Sel_Mode.SelectTab("備品")
+               f.Button_Bihin_Add.PerformClick()
+               Pick(main.MDIChild_Bihin_Sel, main.MDIChild_Bihin_Sel.DataGridView_B_Move, "DataGridView_B_Move_CellMouseDoubleClick", 0)
+               f.Button_Genba_End.PerformClick()
+               f.Button_Data_Write.PerformClick()
+           End Sub)
+    End Sub
+
+    Private Shared Sub Handler(ByVal target As Object, ByVal name As String, ByVal ParamArray args As Object())
+        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, args)
+    End Sub
+
+    ' A left double-click on a row of a selection dialog's grid.
+    Private Shared Sub Pick(ByVal form As Form, ByVal grid As DataGridView, ByVal name As String, ByVal row As Integer)
+        Handler(form, name, grid, New DataGridViewCellMouseEventArgs(0, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)))
+    End Sub
+
+    ' J60 (結果) and J64: the vehicle's and the equipment's work of two ended schedules, shown for the period 設定 gives
+    ' (its first and last day in, the day after out), with the count and the totals of sales, cost and their balance
+    ' as the schedules' end put them; a right-click 削除 (confirmed) removes a move from the equipment's history.
+    ' (The second schedule is made after a new start: a second new schedule in one session fails to save, see the
+    ' report of this job.)
+    <Fact>
+    Public Sub ScheduledWorkShowsInTheVehicleResultsAndEquipmentMoves()
+        Dim main = StartMain()
+        UseEquipment(main)
+        DayClasses(main, "日勤")
+        Product(main, "車両", "ワゴン", "運搬", "日勤", 30000, 20000)
+        Product(main, "備品", "移動品", "足場", "日勤", 5000, 3000)
+        UI(Sub()
+               main.取引先ToolStripMenuItem.PerformClick()
+               Dim t = main.MDIChildToriSaki
+               t.Button_Add.PerformClick()
+               TypeInto(t.TextBox_Kaisya_F, "山田建設")
+               TypeInto(t.TextBox_Kaisya_Furi, "ヤマダケンセツ")
+               TypeInto(t.TextBox_K_Tel1, "03-1111-1111")
+               t.CheckBox_Moto_Uke.Checked = True
+               t.Button_Save.PerformClick()
+               main.ToolStripMenuItem3.PerformClick()
+               Dim g = main.MDIChildGenba
+               g.Button_Add.PerformClick()
+               g.Button_Kaisya.PerformClick()
+               Dim sel = Application.OpenForms.OfType(Of PRIVIVEX.Form_N_Torihiki_Sel)().Last(Function(x) x.Visible)
+               Pick(sel, sel.DataGridView_Torihiki, "DataGridView_Torihiki_CellMouseDoubleClick", 0)
+               TypeInto(g.TextBox_Genba_Name, "本社ビル")
+               TypeInto(g.TextBox14, "ホンシャビル")
+               TypeInto(g.TextBox_Jyusho1, "東京都千代田区1-1")
+               TypeInto(g.ComboBox_Tantou1, "田中")
+               g.Button_Save.PerformClick()
+           End Sub)
+        Dim c = Cars(main)
+        Dim car = AddCar(c, "ワゴン", "品川500あ1234")
+        UI(Sub()
+               c.TabControl1.SelectedTab = c.TabPage2
+               c.Button_T_ADD.PerformClick()
+           End Sub)
+        Dim b = Equipment(main)
+        Dim tool = AddEquipment(b, "移動品", "足場", "A-001")
+        Schedule(main, #5/11/2026#, "日勤", "ワゴン")
+        main = Restart()
+        Schedule(main, #5/12/2026#, "日勤", "ワゴン")
+        Messages.Clear()
+        ' What the schedules' end put into the vehicle's work of each day: sales and cost.
+        Dim carWork = Query("SELECT C_JITU_URI, C_JITU_KAI FROM J_CAR_YOTEI WHERE NITEI_CODE <> '' ORDER BY SET_DAY").Rows.Cast(Of DataRow)().Select(Function(r) {CInt(r(0)), CInt(r(1))}).ToArray()
+        Assert.Equal(2, carWork.Length)
+        Assert.Equal(30000, carWork(0)(0))
+        Dim shown = Function(n As Integer, uri As Integer, kai As Integer) {CStr(n), If(uri = 0, "", CStr(uri)), If(kai = 0, "", CStr(kai)), If(uri = 0 AndAlso kai = 0, "", CStr(uri - kai))}
+        c = Cars(main)
+        Dim results = Function(first As Date, last As Date) UI(Function()
+                                                                   c.TabControl1.SelectedTab = c.TabPage1
+                                                                   c.TabControl2.SelectedTab = c.TabPage4
+                                                                   c.RadioButton_SEL_KIKAN.Checked = True
+                                                                   c.DateTimePicker_K_ST.Value = first
+                                                                   c.DateTimePicker_K_ED.Value = last
+                                                                   c.Button_Y_Day_Set.PerformClick()
+                                                                   Return {c.TextBox_K_CNT.Text, c.TextBox_JITU_URI.Text, c.TextBox_JITU_KAI.Text, c.TextBox_JITU_KEI.Text}
+                                                               End Function)
+        Assert.Equal(shown(1, carWork(0)(0), carWork(0)(1)), results(#5/1/2026#, #5/11/2026#))
+        Assert.Equal(shown(2, carWork(0)(0) + carWork(1)(0), carWork(0)(1) + carWork(1)(1)), results(#5/11/2026#, #5/12/2026#))
+        Assert.Equal(shown(0, 0, 0), results(#5/13/2026#, #5/31/2026#))
+        Dim moveWork = Query("SELECT C_JITU_URI, C_JITU_KAI FROM J_BIHIN_MOVE WHERE NITEI_CODE <> '' ORDER BY SET_DAY").Rows.Cast(Of DataRow)().Select(Function(r) {CInt(If(IsDBNull(r(0)), 0, r(0))), CInt(If(IsDBNull(r(1)), 0, r(1)))}).ToArray()
+        Assert.Equal(2, moveWork.Length)
+        Assert.Equal(5000, moveWork(0)(0))
+        b = Equipment(main)
+        Dim moves = Function(first As Date, last As Date) UI(Function()
+                                                                 b.TabControl1.SelectedTab = b.TabPage1
+                                                                 b.RadioButton_SEL_KIKAN.Checked = True
+                                                                 b.DateTimePicker_K_ST.Value = first
+                                                                 b.DateTimePicker_K_ED.Value = last
+                                                                 b.Button_Y_Day_Set.PerformClick()
+                                                                 Return {b.TextBox_K_CNT.Text, b.TextBox_JITU_URI.Text, b.TextBox_JITU_KAI.Text, b.TextBox_JITU_KEI.Text}
+                                                             End Function)
+        Assert.Equal(shown(1, moveWork(1)(0), moveWork(1)(1)), moves(#5/12/2026#, #5/31/2026#))
+        Assert.Equal(shown(2, moveWork(0)(0) + moveWork(1)(0), moveWork(0)(1) + moveWork(1)(1)), moves(#5/1/2026#, #5/12/2026#))
+        UI(Sub()
+               b.DataGridView_B_Move.CurrentCell = b.DataGridView_B_Move.Rows(0).Cells.Cast(Of DataGridViewCell)().First(Function(x) x.Visible)
+               RightClick(b.DataGridView_B_Move)
+               b.ToolStripMenuItem6.PerformClick()
+           End Sub)
+        Assert.Equal({"データを削除します、本当によろしいですか？"}, Messages.ToArray())
+        Assert.Equal({tool & "|2026/05/12"}, Rows("SELECT BIHIN_CODE, SET_DAY FROM J_BIHIN_MOVE WHERE NITEI_CODE <> ''"))
     End Sub
 
 End Class
