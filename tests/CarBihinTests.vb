@@ -453,4 +453,52 @@ Public Class CarBihinTests
         Assert.Equal({tool & "|2026/05/12"}, Rows("SELECT BIHIN_CODE, SET_DAY FROM J_BIHIN_MOVE WHERE NITEI_CODE <> ''"))
     End Sub
 
+    ' The period that 設定 gives by month: with a closing day N, from the day after N of the month before to N of the
+    ' month; with 末日 (or none), the whole month; without a month it says so. (Both screens have the rule.)
+    <Fact>
+    Public Sub MonthPeriodsRunToTheClosingDay()
+        Dim main = StartMain()
+        Dim month = Now.AddMonths(-1)
+        Dim ym = month.ToString("yyyy/MM")
+        Dim c = Cars(main)
+        Dim b = Equipment(main)
+        Dim period = UI(Function()
+                            c.RadioButton_SEL_Tuki.Checked = True
+                            c.ComboBox_Y_Month.Text = ym
+                            c.ComboBox_Y_Simebi.Text = "20"
+                            c.Button_Y_Day_Set.PerformClick()
+                            b.RadioButton_SEL_Tuki.Checked = True
+                            b.ComboBox_Y_Month.Text = ym
+                            b.ComboBox_Y_Simebi.Text = "末日"
+                            b.Button_Y_Day_Set.PerformClick()
+                            b.ComboBox_Y_Month.Text = ""
+                            b.Button_Y_Day_Set.PerformClick()
+                            Return {c.TextBox_YO_Start.Text, c.TextBox_YO_End.Text, b.TextBox_YO_Start.Text, b.TextBox_YO_End.Text}
+                        End Function)
+        Dim first = New Date(month.Year, month.Month, 1)
+        Assert.Equal({first.AddMonths(-1).AddDays(20).ToString("yyyy/MM/dd"), first.AddDays(19).ToString("yyyy/MM/dd"),
+                      first.ToString("yyyy/MM/dd"), first.AddMonths(1).AddDays(-1).ToString("yyyy/MM/dd")}, period)
+        Assert.Equal({"年月が未設定です。"}, Messages.ToArray())
+    End Sub
+
+    ' 予定日作成 makes at most 101 days, from the first day of the period on.
+    <Fact>
+    Public Sub AvailabilityDaysStopAfter101Days()
+        Dim main = StartMain()
+        DayClasses(main, "日勤")
+        Dim f = Cars(main)
+        Dim car = AddCar(f, "ワゴン", "品川500あ1234")
+        Messages.Clear()
+        UI(Sub()
+               f.RadioButton_SEL_KIKAN.Checked = True
+               f.DateTimePicker_K_ST.Value = #1/1/2026#
+               f.DateTimePicker_K_ED.Value = #6/30/2026#
+               f.Button_Y_Day_Set.PerformClick()
+               f.ComboBox_Y_Day_Kubun.SelectedItem = "日勤"
+               f.Button_Yotei_Make.PerformClick()
+           End Sub)
+        Assert.Equal({"101件の予定日を追加しました！"}, Messages.ToArray())
+        Assert.Equal({"101|2026/01/01|2026/04/11"}, Rows("SELECT COUNT(*), MIN(SET_DAY), MAX(SET_DAY) FROM J_CAR_YOTEI WHERE CAR_CODE='" & car & "'"))
+    End Sub
+
 End Class
