@@ -130,7 +130,8 @@ Public Class CarBihinTests
 
     ' J58: 新規追加 gives the next C code; 保存 checks 車種 and ナンバー, and for a new vehicle warns of a ナンバー already
     ' registered (Cancel keeps it out); an edit is saved without that check; 削除 marks the vehicle deleted, which 保存
-    ' writes, and the list no longer shows it.
+    ' writes, and the list no longer shows it. Opened to show a vehicle (参照, as 日程表 does), it goes to the vehicle,
+    ' and says so for a code it does not have.
     <Fact>
     Public Sub VehiclesAreRegisteredEditedAndDeleted()
         Dim main = StartMain()
@@ -160,8 +161,14 @@ Public Class CarBihinTests
                f.Button_Save.PerformClick()
            End Sub)
         Assert.Equal({"変更データを登録します、よろしいですか？", "保存しました"}, Messages.ToArray())
+        Messages.Clear()
         UI(Sub()
-               f.BindingSource_Car.Position = f.BindingSource_Car.Find("CAR_CODE", c2)
+               main.C_Yotei_Open("参照", c2)
+               main.C_Yotei_Open("参照", "C999999")
+           End Sub)
+        Assert.Equal(c2, UI(Function() f.TextBox_Car_Code.Text))
+        Assert.Equal({"車両情報が有りません！" & vbCrLf & "コード[C999999]"}, Messages.ToArray())
+        UI(Sub()
                f.Button_Del.PerformClick()
                f.Button_Save.PerformClick()
            End Sub)
@@ -258,7 +265,7 @@ Public Class CarBihinTests
 
     ' J62: 新規追加 gives the next B code; 保存 checks 管理属性, 名称 and 管理番号, and for a new item warns of a 管理番号
     ' already registered (Cancel keeps it out); an edit is saved without that check; 削除 marks the item deleted, which
-    ' 保存 writes, and the list no longer shows it.
+    ' 保存 writes, and the list no longer shows it. Opened to show an item (参照), it goes to the item or says so.
     <Fact>
     Public Sub EquipmentIsRegisteredEditedAndDeleted()
         Dim main = StartMain()
@@ -287,11 +294,15 @@ Public Class CarBihinTests
                f.BindingSource_Bihin.Position = f.BindingSource_Bihin.Find("BIHIN_CODE", b1)
                TypeInto(f.TextBox_Bihin_No, "A-002")
                f.Button_Save.PerformClick()
-               f.BindingSource_Bihin.Position = f.BindingSource_Bihin.Find("BIHIN_CODE", b2)
+               main.Bihin_Open("参照", b2)
+               main.Bihin_Open("参照", "B999999")
+           End Sub)
+        Assert.Equal(b2, UI(Function() f.TextBox_bihin_Code.Text))
+        UI(Sub()
                f.Button_Del.PerformClick()
                f.Button_Save.PerformClick()
            End Sub)
-        Assert.Equal({"変更データを登録します、よろしいですか？", "保存しました", "データを削除します、よろしいですか？", "変更データを登録します、よろしいですか？", "保存しました"}, Messages.ToArray())
+        Assert.Equal({"変更データを登録します、よろしいですか？", "保存しました", "備品情報が有りません！" & vbCrLf & "コード[B999999]", "データを削除します、よろしいですか？", "変更データを登録します、よろしいですか？", "保存しました"}, Messages.ToArray())
         Assert.Equal({b1 & "|0|移動品|足場|A-002", b2 & "|削除|移動品|発電機|G-001"},
                      Rows("SELECT BIHIN_CODE, DIVISION_FLG, BIHIN_TYPE, BIHIN_NAME, BIHIN_NO FROM J_BIHIN ORDER BY BIHIN_CODE"))
         Assert.Equal(1, UI(Function() f.BindingSource_Bihin.Count))
