@@ -56,6 +56,9 @@ Public Module TestHost
                                   ready.Set()
                                   Application.Run()
                               End Sub)
+        ' Once the runner has written its report and returns, the process ends at once: Mono's shutdown finalizes the
+        ' forms' controls off their thread and may crash or hang there.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub(s, e) Process.GetCurrentProcess().Kill()
         uiThread.SetApartmentState(ApartmentState.STA)
         uiThread.IsBackground = True
         uiThread.Start()
