@@ -116,22 +116,23 @@ Partial Public Class Form_SYAIN
             wPuru_SEL_R = TabControl_Sel.TabPages(TabControl_Sel.SelectedIndex + 1).Text
         End If
 
-        BindingSource_SYA.Filter = "History_Flg='0'"
+        Dim wFilter As String = "History_Flg='0'"
         If wPuru_SEL = "全て" Then
-            BindingSource_SYA.Filter &= ""
+            wFilter &= ""
         ElseIf wPuru_SEL = "ワ" Then
             ' ワ is the last kana tab, so it has no upper bound.
-            BindingSource_SYA.Filter &= " And SYAIN_FURI >= 'ワ'"
+            wFilter &= " And SYAIN_FURI >= 'ワ'"
         ElseIf wPuru_SEL = "AB" Then
-            BindingSource_SYA.Filter &= " And SYAIN_FURI >= 'a' And SYAIN_FURI < 'あ'"
+            wFilter &= " And SYAIN_FURI >= 'a' And SYAIN_FURI < 'あ'"
 
         ElseIf wPuru_SEL <> "" Then
             ' The range is half-open. For example, tab カ followed by サ matches furigana from カ up
             ' to, but not including, サ.
-            BindingSource_SYA.Filter &= " And SYAIN_FURI >= '" & wPuru_SEL & "' And SYAIN_FURI < '" & wPuru_SEL_R & "'"
+            wFilter &= " And SYAIN_FURI >= '" & wPuru_SEL & "' And SYAIN_FURI < '" & wPuru_SEL_R & "'"
         End If
         ' Unless "list all" is checked, only rows with Division_Flg '0' are shown.
-        If CheckBox_List_All.Checked = False Then BindingSource_SYA.Filter &= " And Division_Flg='0'"
+        If CheckBox_List_All.Checked = False Then wFilter &= " And Division_Flg='0'"
+        BindingSource_SYA.Filter = wFilter
 
 
         Dim Txt_Name As String
