@@ -66,7 +66,8 @@ Namespace Global.System.Windows.Forms
             If Count > 0 OrElse CurrencyManager Is Nothing Then Exit Sub
             For Each item As Object In CurrencyManager.Bindings
                 Dim b = TryCast(item, Global.System.Windows.Forms.Binding)
-                Dim shown = If(b Is Nothing OrElse Not b.IsBinding, Nothing, Global.System.ComponentModel.TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True))
+                ' Made: its handle exists (Mono's IsBinding is False for every binding of an empty list: it counts as suspended).
+                Dim shown = If(b Is Nothing OrElse Not CType(b.BindableComponent, Global.System.Windows.Forms.Control).IsHandleCreated, Nothing, Global.System.ComponentModel.TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True))
                 If shown IsNot Nothing Then shown.SetValue(b.BindableComponent, Nothing)
             Next
         End Sub
