@@ -14,6 +14,8 @@
 ' grid, which has made its rows anew and, as in .NET, shows the row at the position as the current one.
 ' Once the list is empty, the bound controls show no value, as .NET's bindings then do (Mono's keep the values of the
 ' last row shown, so a form would go on showing a row that its list no longer holds).
+' And the bound controls show the new row when PositionChanged is raised, as .NET's do (Mono's are filled after the
+' handlers of this event, which then read the previous row's values).
 Namespace Global.System.Windows.Forms
     Public Class BindingSource
         Inherits Global.MonoWinForms.FrameworkBindingSource
@@ -50,6 +52,9 @@ Namespace Global.System.Windows.Forms
         Protected Overrides Sub OnPositionChanged(ByVal e As Global.System.EventArgs)
             If Position = lastPosition Then Exit Sub
             lastPosition = Position
+            ' .NET's CurrencyManager fills the bound controls with the new row before it raises PositionChanged; Mono's
+            ' bindings fill them in their own PositionChanged handlers, after this one (a handler read the old row).
+            GetType(Global.System.Windows.Forms.BindingManagerBase).GetMethod("PushData", Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance).Invoke(CurrencyManager, Nothing)
             MyBase.OnPositionChanged(e)
         End Sub
 
