@@ -70,8 +70,9 @@ Public Module TestHost
                 Dim dialog = TryCast(f.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), FileDialog)
                 If dialog IsNot Nothing AndAlso FileAnswers.Count > 0 Then
                     dialog.FileName = FileAnswers.Dequeue()
-                    ' As its Open/Save button does: else Mono's dialog turns the closing into Cancel.
-                    GetType(FileDialog).GetField("disable_form_closed_event", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(dialog, True)
+                    ' As its Open/Save button does (CleanupOnClose): else Mono's dialog turns the closing into Cancel, and
+                    ' its thumbnail thread, still reading the folder's pictures, invokes on the closed view and ends the run.
+                    GetType(FileDialog).GetMethod("CleanupOnClose", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dialog, Nothing)
                     f.DialogResult = DialogResult.OK
                 ElseIf dialog IsNot Nothing Then
                     f.DialogResult = DialogResult.Cancel
