@@ -6,11 +6,15 @@
 ' (an unticked CheckBox), where Mono's leaves the control showing the previous row.
 ' And a control still showing what it was filled with is not parsed back (the row keeps its value), as .NET's binding
 ' takes a value back only from a control changed since: Mono's parses every bound control when a form closes (it
-' validates them all), and an untouched empty box of a number column then stops the form from closing.
+' validates them all), and an untouched empty box of a number column then stops the form from closing. And like
+' .NET's it stores the DataSourceNullValue (DBNull) for an empty text bound to a field that is no string: Mono's tries
+' to convert the empty text, fails, and its validation keeps the focus and cancels the closing of the window.
 ' And when the list of a made control's binding changes while the binding has no list yet, every control of its form
 ' is told anew of the form's binding context (once per form): Mono's controls take their parent's context without
 ' being told (no BindingContextChanged), so on a form shown after its MdiParent was set most bindings and grids never
 ' get their lists and stay empty; .NET tells a control whenever the context it inherits changes.
+' And like .NET's it puts the row into its edit before it writes a value to it, so that CancelEdit (a form's キャンセル)
+' gives the row back what it held; Mono's writes the value straight into the row, which CancelEdit then leaves as it is.
 Namespace Global.System.Windows.Forms
     Public Class Binding
         Inherits Global.MonoWinForms.FrameworkBinding
@@ -49,10 +53,20 @@ Namespace Global.System.Windows.Forms
         End Sub
 
         Protected Overrides Sub OnParse(ByVal cevent As Global.System.Windows.Forms.ConvertEventArgs)
+            If BindingManagerBase IsNot Nothing AndAlso BindingManagerBase.Position >= 0 AndAlso TypeOf BindingManagerBase.Current Is Global.System.ComponentModel.IEditableObject Then
+                CType(BindingManagerBase.Current, Global.System.ComponentModel.IEditableObject).BeginEdit()
+            End If
             MyBase.OnParse(cevent)
-            If filled Is Nothing OrElse Not Equals(cevent.Value, filled) OrElse BindingManagerBase Is Nothing OrElse BindingManagerBase.Position < 0 Then Exit Sub
-            Dim column = BindingManagerBase.GetItemProperties().Find(BindingMemberInfo.BindingField, True)
-            If column IsNot Nothing Then cevent.Value = column.GetValue(BindingManagerBase.Current)
+            If filled IsNot Nothing AndAlso Equals(cevent.Value, filled) AndAlso BindingManagerBase IsNot Nothing AndAlso BindingManagerBase.Position >= 0 Then
+                Dim column = BindingManagerBase.GetItemProperties().Find(BindingMemberInfo.BindingField, True)
+                If column IsNot Nothing Then
+                    cevent.Value = column.GetValue(BindingManagerBase.Current)
+                    Exit Sub
+                End If
+            End If
+            If FormattingEnabled AndAlso Equals(cevent.Value, "") AndAlso cevent.DesiredType IsNot Nothing AndAlso cevent.DesiredType IsNot GetType(String) Then
+                cevent.Value = DataSourceNullValue
+            End If
         End Sub
 
         Private Sub List_Changed(ByVal sender As Object, ByVal e As Global.System.ComponentModel.ListChangedEventArgs)

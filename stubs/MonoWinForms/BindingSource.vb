@@ -50,6 +50,7 @@ Namespace Global.System.Windows.Forms
         End Property
 
         Protected Overrides Sub OnPositionChanged(ByVal e As Global.System.EventArgs)
+            WatchCurrent()
             If Position = lastPosition Then Exit Sub
             lastPosition = Position
             ' .NET's CurrencyManager fills the bound controls with the new row before it raises PositionChanged; Mono's
@@ -59,6 +60,15 @@ Namespace Global.System.Windows.Forms
         End Sub
 
         Protected Overrides Sub OnListChanged(ByVal e As Global.System.ComponentModel.ListChangedEventArgs)
+            If e.ListChangedType = Global.System.ComponentModel.ListChangedType.ItemAdded AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < Count Then
+                Dim view = TryCast(Me(e.NewIndex), Global.System.Data.DataRowView)
+                If view IsNot Nothing AndAlso view.IsNew Then
+                    newRow = view.Row
+                ElseIf view IsNot Nothing AndAlso view.Row Is newRow Then
+                    newRow = Nothing
+                    Exit Sub
+                End If
+            End If
             Dim flags = Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance
             Dim reset As Boolean = e.ListChangedType = Global.System.ComponentModel.ListChangedType.Reset AndAlso CurrencyManager IsNot Nothing
             If reset Then
@@ -68,6 +78,7 @@ Namespace Global.System.Windows.Forms
             End If
             MyBase.OnListChanged(e)
             If reset Then GetType(CurrencyManager).GetMethod("OnPositionChanged", flags).Invoke(CurrencyManager, New Object() {Global.System.EventArgs.Empty})
+            WatchCurrent()
             If Count > 0 OrElse CurrencyManager Is Nothing Then Exit Sub
             For Each item As Object In CurrencyManager.Bindings
                 Dim b = TryCast(item, Global.System.Windows.Forms.Binding)
@@ -76,6 +87,45 @@ Namespace Global.System.Windows.Forms
                 If shown IsNot Nothing Then shown.SetValue(b.BindableComponent, Nothing)
             Next
         End Sub
+
+        ' And a control bound to a field of the current item shows a value written to that field elsewhere (in a grid
+        ' cell, say) at once, as .NET's bindings do through the item's ValueChanged; Mono's bindings do not listen.
+        Private watched As Object
+        Private watchers As New Global.System.Collections.Generic.List(Of Global.System.Collections.Generic.KeyValuePair(Of Global.System.ComponentModel.PropertyDescriptor, Global.System.EventHandler))
+
+        Protected Overrides Sub OnCurrentChanged(ByVal e As Global.System.EventArgs)
+            WatchCurrent()
+            MyBase.OnCurrentChanged(e)
+        End Sub
+
+        Private Sub WatchCurrent()
+            If watchers Is Nothing Then Exit Sub
+            Dim item As Object = Nothing
+            If Position >= 0 AndAlso Position < Count Then item = Me(Position)
+            If item Is watched Then Exit Sub
+            For Each w In watchers
+                w.Key.RemoveValueChanged(watched, w.Value)
+            Next
+            watchers.Clear()
+            watched = item
+            If item Is Nothing Then Exit Sub
+            For Each pd As Global.System.ComponentModel.PropertyDescriptor In GetItemProperties(Nothing)
+                Dim field As String = pd.Name
+                Dim handler As Global.System.EventHandler = Sub(sender, args) ReadBindings(field)
+                pd.AddValueChanged(item, handler)
+                watchers.Add(New Global.System.Collections.Generic.KeyValuePair(Of Global.System.ComponentModel.PropertyDescriptor, Global.System.EventHandler)(pd, handler))
+            Next
+        End Sub
+
+        Private Sub ReadBindings(ByVal field As String)
+            For Each b As Global.System.Windows.Forms.Binding In CurrencyManager.Bindings
+                If String.Equals(b.BindingMemberInfo.BindingField, field, Global.System.StringComparison.OrdinalIgnoreCase) Then b.ReadValue()
+            Next
+        End Sub
+
+        ' The row that AddNew put into a DataView: Mono's DataView reports it again (ItemAdded) when it is committed, and a
+        ' grid then shows it twice; .NET's reports the commit as no change (or as a move), so that report is dropped.
+        Private newRow As Global.System.Data.DataRow
 
         Public Shadows Sub EndEdit()
             WriteChangedValues()
