@@ -14,6 +14,8 @@
 ' grid, which has made its rows anew and, as in .NET, shows the row at the position as the current one.
 ' Once the list is empty, the bound controls show no value, as .NET's bindings then do (Mono's keep the values of the
 ' last row shown, so a form would go on showing a row that its list no longer holds).
+' And the bound controls show the new row when PositionChanged is raised, as .NET's do (Mono's are filled after the
+' handlers of this event, which then read the previous row's values).
 Namespace Global.System.Windows.Forms
     Public Class BindingSource
         Inherits Global.MonoWinForms.FrameworkBindingSource
@@ -51,6 +53,9 @@ Namespace Global.System.Windows.Forms
             WatchCurrent()
             If Position = lastPosition Then Exit Sub
             lastPosition = Position
+            ' .NET's CurrencyManager fills the bound controls with the new row before it raises PositionChanged; Mono's
+            ' bindings fill them in their own PositionChanged handlers, after this one (a handler read the old row).
+            GetType(Global.System.Windows.Forms.BindingManagerBase).GetMethod("PushData", Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance).Invoke(CurrencyManager, Nothing)
             MyBase.OnPositionChanged(e)
         End Sub
 
@@ -77,7 +82,8 @@ Namespace Global.System.Windows.Forms
             If Count > 0 OrElse CurrencyManager Is Nothing Then Exit Sub
             For Each item As Object In CurrencyManager.Bindings
                 Dim b = TryCast(item, Global.System.Windows.Forms.Binding)
-                Dim shown = If(b Is Nothing OrElse Not b.IsBinding, Nothing, Global.System.ComponentModel.TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True))
+                ' Made: its handle exists (Mono's IsBinding is False for every binding of an empty list: it counts as suspended).
+                Dim shown = If(b Is Nothing OrElse Not CType(b.BindableComponent, Global.System.Windows.Forms.Control).IsHandleCreated, Nothing, Global.System.ComponentModel.TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True))
                 If shown IsNot Nothing Then shown.SetValue(b.BindableComponent, Nothing)
             Next
         End Sub
