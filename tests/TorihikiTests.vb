@@ -518,20 +518,22 @@ Public Class TorihikiTests
         End Using
     End Sub
 
-    ' New T codes run on past the 999th customer of the year: the 1001st after a thousand read from a CSV file.
+    ' New T codes run on past the 999th customer of the year: the 1001st after one entered and 999 read from a CSV
+    ' file (CSV読込 sits on the panel that an empty customer list leaves disabled).
     <Fact>
     Public Sub CustomerCodesRunPastTheThousandthOfTheYear()
         Dim main = StartMain()
         Dim c = OpenCustomers(main)
+        Dim yy = Now.ToString("yy")
+        Assert.Equal("T" & yy & "0001", AddCustomer(c, "青木工業", "アオキコウギョウ", "03-1111-0001"))
         Dim file = IO.Path.Combine(Folder, "C:/Program Files/ZALREVAN/DATA/CSV", "many.csv")
         IO.File.WriteAllLines(file, {"コード,会社名,会社名フリガナ,郵便番号,住所1,住所2,TEL1,TEL2,FAX,敬称"}.Concat(
-                              Enumerable.Range(1, 1000).Select(Function(i) ",会社" & i & ",カイシャ,,,,03-0000-" & i.ToString("0000") & ",,,様")))
+                              Enumerable.Range(1, 999).Select(Function(i) ",会社" & i & ",カイシャ,,,,03-0000-" & i.ToString("0000") & ",,,様")))
         FileAnswers.Enqueue(file)
         UI(Sub() c.Button_CSV_Read.PerformClick())
-        Assert.Equal("1000件追加しました", Messages.Last())
-        Dim yy = Now.ToString("yy")
+        Assert.Equal("999件追加しました", Messages.Last())
         Assert.Equal("T" & yy & "1000", CStr(Query("SELECT MAX(TORIHIKI_CODE) FROM T_KAISYA").Rows(0)(0)))
-        Assert.Equal("T" & yy & "1001", AddCustomer(c, "青木工業", "アオキコウギョウ", "03-1111-0001"))
+        Assert.Equal("T" & yy & "1001", AddCustomer(c, "井上商事", "イノウエショウジ", "03-1111-0002"))
         Assert.Equal(1001, Query("SELECT DISTINCT TORIHIKI_CODE FROM T_KAISYA").Rows.Count)
     End Sub
 
