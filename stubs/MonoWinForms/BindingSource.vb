@@ -3,16 +3,25 @@
 ' It also raises PositionChanged only when the position has changed, as .NET does: Mono raises it on every reset of
 ' the list (a new Filter, say), and a handler that sets the Filter again would never return. And it finds the columns
 ' that a Sort names without regard to case, as .NET does (Mono's is case-sensitive: "Set_Day Asc" for SET_DAY).
+' And AddNew makes the new row the current one (the grid's current row too), as .NET does: Mono's stays on the row it
+' was on, and on an empty list its CurrencyManager raises PositionChanged for the first item before it passes ItemAdded
+' on, so a DataGridView has no row to make current yet.
+' And EndEdit (and AddNew, which ends the current edit first) writes to the current row the values that code or user
+' has put into its bound controls since they were last filled, as .NET's EndCurrentEdit does: Mono's writes a control's
+' value only when the control is validated, so a value set by code (a box ticked, a text filled in) never reached it.
 Namespace Global.System.Windows.Forms
     Public Class BindingSource
         Inherits Global.MonoWinForms.FrameworkBindingSource
 
         Private pendingSort As String
+        Private ReadOnly watched As New Global.System.Collections.Generic.HashSet(Of Global.System.Windows.Forms.Binding)
+        Private ReadOnly changed As New Global.System.Collections.Generic.HashSet(Of Global.System.Windows.Forms.Binding)
         Private lastPosition As Integer = -1
 
         Public Sub New()
             MyBase.New()
             AddHandler CType(Me, Global.System.ComponentModel.ISupportInitializeNotification).Initialized, AddressOf ApplySort
+            AddHandler CurrencyManager.Bindings.CollectionChanged, AddressOf WatchBindings
         End Sub
 
         Public Sub New(ByVal container As Global.System.ComponentModel.IContainer)
@@ -39,6 +48,54 @@ Namespace Global.System.Windows.Forms
             lastPosition = Position
             MyBase.OnPositionChanged(e)
         End Sub
+
+        Public Shadows Sub EndEdit()
+            WriteChangedValues()
+            MyBase.EndEdit()
+        End Sub
+
+        ' A bound control whose value changes to one that differs from the current row's (not a change that fills it
+        ' from the row) is marked; EndEdit writes the marked values that still differ.
+        Private Sub WatchBindings(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+            For Each b As Global.System.Windows.Forms.Binding In CurrencyManager.Bindings
+                If Not watched.Add(b) Then Continue For
+                Dim bound = b
+                Dim changedEvent = b.BindableComponent.GetType().GetEvent(b.PropertyName & "Changed")
+                If changedEvent IsNot Nothing Then changedEvent.AddEventHandler(b.BindableComponent, New Global.System.EventHandler(Sub(s, a) If Differs(bound) Then changed.Add(bound) Else changed.Remove(bound)))
+            Next
+        End Sub
+
+        Private Function Differs(ByVal b As Global.System.Windows.Forms.Binding) As Boolean
+            If Position < 0 OrElse Position >= Count Then Return False
+            Dim column = CurrencyManager.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
+            Dim control = Global.System.ComponentModel.TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True)
+            If column Is Nothing OrElse control Is Nothing Then Return False
+            Dim shown As Object = control.GetValue(b.BindableComponent)
+            Dim held As Object = column.GetValue(Current)
+            If Global.System.Convert.IsDBNull(held) OrElse held Is Nothing Then
+                Return Not (shown Is Nothing OrElse Equals(shown, "") OrElse Equals(shown, False))
+            End If
+            Return shown Is Nothing OrElse held.ToString() <> shown.ToString()
+        End Function
+
+        Private Sub WriteChangedValues()
+            For Each b In changed.ToArray()
+                If Differs(b) Then b.WriteValue()
+            Next
+            changed.Clear()
+        End Sub
+
+        Public Overrides Function AddNew() As Object
+            WriteChangedValues()
+            Dim item As Object = MyBase.AddNew()
+            Dim index As Integer = IndexOf(item)
+            If index >= 0 AndAlso Position <> index Then
+                Position = index
+            ElseIf index >= 0 Then
+                GetType(Global.System.Windows.Forms.CurrencyManager).GetMethod("OnPositionChanged", Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance).Invoke(CurrencyManager, New Object() {Global.System.EventArgs.Empty})
+            End If
+            Return item
+        End Function
 
         Private Sub ApplySort(ByVal sender As Object, ByVal e As Global.System.EventArgs)
             If pendingSort Is Nothing Then Exit Sub
