@@ -14,8 +14,7 @@ Namespace Global.System.Windows.Forms
         Inherits Global.MonoWinForms.FrameworkBindingSource
 
         Private pendingSort As String
-        Private ReadOnly watched As New Global.System.Collections.Generic.HashSet(Of Global.System.Windows.Forms.Binding)
-        Private ReadOnly changed As New Global.System.Collections.Generic.HashSet(Of Global.System.Windows.Forms.Binding)
+        Private ReadOnly filled As New Global.System.Collections.Generic.Dictionary(Of Global.System.Windows.Forms.Binding, Object)
         Private lastPosition As Integer = -1
 
         Public Sub New()
@@ -54,23 +53,34 @@ Namespace Global.System.Windows.Forms
             MyBase.EndEdit()
         End Sub
 
-        ' A bound control whose value changes to one that differs from the current row's (not a change that fills it
-        ' from the row) is marked; EndEdit writes the marked values that still differ.
+        ' What each bound control showed when it was last filled from the row: a control that shows something else now has
+        ' been changed by code or user since (Mono's ComboBox does not always raise TextChanged, so its events would miss it).
         Private Sub WatchBindings(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
-            For Each b As Global.System.Windows.Forms.Binding In CurrencyManager.Bindings
-                If Not watched.Add(b) Then Continue For
-                Dim bound = b
-                Dim changedEvent = b.BindableComponent.GetType().GetEvent(b.PropertyName & "Changed")
-                If changedEvent IsNot Nothing Then changedEvent.AddEventHandler(b.BindableComponent, New Global.System.EventHandler(Sub(s, a) If Differs(bound) Then changed.Add(bound) Else changed.Remove(bound)))
+            For Each item As Object In CurrencyManager.Bindings
+                Dim b = TryCast(item, Global.System.Windows.Forms.Binding)
+                If b Is Nothing OrElse filled.ContainsKey(b) Then Continue For
+                filled(b) = ControlValue(b)
+                AddHandler b.BindingComplete, AddressOf Filled_Control
             Next
         End Sub
 
-        Private Function Differs(ByVal b As Global.System.Windows.Forms.Binding) As Boolean
-            If Position < 0 OrElse Position >= Count Then Return False
-            Dim column = CurrencyManager.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
+        Private Sub Filled_Control(ByVal sender As Object, ByVal e As Global.System.Windows.Forms.BindingCompleteEventArgs)
+            If e.BindingCompleteContext = Global.System.Windows.Forms.BindingCompleteContext.ControlUpdate Then filled(e.Binding) = ControlValue(e.Binding)
+        End Sub
+
+        Private Shared Function ControlValue(ByVal b As Global.System.Windows.Forms.Binding) As Object
             Dim control = Global.System.ComponentModel.TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True)
-            If column Is Nothing OrElse control Is Nothing Then Return False
-            Dim shown As Object = control.GetValue(b.BindableComponent)
+            If control Is Nothing Then Return Nothing
+            Return control.GetValue(b.BindableComponent)
+        End Function
+
+        ' Changed since it was filled, and not what the current row holds.
+        Private Function Changed(ByVal b As Global.System.Windows.Forms.Binding) As Boolean
+            If Position < 0 OrElse Position >= Count Then Return False
+            Dim shown As Object = ControlValue(b)
+            If Equals(shown, filled(b)) Then Return False
+            Dim column = CurrencyManager.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
+            If column Is Nothing Then Return False
             Dim held As Object = column.GetValue(Current)
             If Global.System.Convert.IsDBNull(held) OrElse held Is Nothing Then
                 Return Not (shown Is Nothing OrElse Equals(shown, "") OrElse Equals(shown, False))
@@ -78,11 +88,26 @@ Namespace Global.System.Windows.Forms
             Return shown Is Nothing OrElse held.ToString() <> shown.ToString()
         End Function
 
+        ' While the values are written, no bound control is filled from the row again (Mono refills them all on each
+        ' write, which would lose the values not yet written).
         Private Sub WriteChangedValues()
-            For Each b In changed.ToArray()
-                If Differs(b) Then b.WriteValue()
-            Next
-            changed.Clear()
+            Dim bindings = filled.Keys.Where(Function(b) b.BindingManagerBase Is CurrencyManager).ToArray()
+            Dim pending = bindings.Where(AddressOf Changed).ToArray()
+            If pending.Length = 0 Then Exit Sub
+            Dim modes = bindings.Select(Function(b) b.ControlUpdateMode).ToArray()
+            Try
+                For Each b In bindings
+                    b.ControlUpdateMode = Global.System.Windows.Forms.ControlUpdateMode.Never
+                Next
+                For Each b In pending
+                    b.WriteValue()
+                    filled(b) = ControlValue(b)
+                Next
+            Finally
+                For i As Integer = 0 To bindings.Length - 1
+                    bindings(i).ControlUpdateMode = modes(i)
+                Next
+            End Try
         End Sub
 
         Public Overrides Function AddNew() As Object
@@ -92,7 +117,12 @@ Namespace Global.System.Windows.Forms
             If index >= 0 AndAlso Position <> index Then
                 Position = index
             ElseIf index >= 0 Then
-                GetType(Global.System.Windows.Forms.CurrencyManager).GetMethod("OnPositionChanged", Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance).Invoke(CurrencyManager, New Object() {Global.System.EventArgs.Empty})
+                Dim handlers = CType(GetType(Global.System.Windows.Forms.BindingManagerBase).GetField("onPositionChangedHandler", Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance).GetValue(CurrencyManager), Global.System.EventHandler)
+                If handlers IsNot Nothing Then
+                    For Each handler In handlers.GetInvocationList()
+                        If TypeOf handler.Target Is Global.System.Windows.Forms.DataGridView Then handler.DynamicInvoke(CurrencyManager, Global.System.EventArgs.Empty)
+                    Next
+                End If
             End If
             Return item
         End Function

@@ -16,3 +16,19 @@ Namespace MonoWinForms
         End Sub
     End Class
 End Namespace
+
+' Mono's Binding under a second name, for the same reason: the program's stubs/MonoWinForms/Binding.vb puts a Binding of
+' the same name in front of it that keeps the formattingEnabled argument (Mono's constructors drop it).
+Namespace MonoWinForms
+    Public Class FrameworkBinding
+        Inherits System.Windows.Forms.Binding
+
+        Public Sub New(ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String, ByVal formattingEnabled As Boolean)
+            MyBase.New(propertyName, dataSource, dataMember, formattingEnabled)
+        End Sub
+
+        Public Sub New(ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String, ByVal formattingEnabled As Boolean, ByVal dataSourceUpdateMode As System.Windows.Forms.DataSourceUpdateMode, ByVal nullValue As Object, ByVal formatString As String)
+            MyBase.New(propertyName, dataSource, dataMember, formattingEnabled, dataSourceUpdateMode, nullValue, formatString)
+        End Sub
+    End Class
+End Namespace

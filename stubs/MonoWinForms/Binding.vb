@@ -1,0 +1,29 @@
+' Stand-in support for Mono's System.Windows.Forms (not part of the program): Mono's Binding constructors drop their
+' formattingEnabled argument, so every binding of the forms' designer code runs unformatted: a number is not shown in
+' its FormatString ("N0"), and a new row's DBNull pushed into a CheckBox's Checked throws, which stops the list's
+' ItemAdded from reaching the grid. This Binding of the same name (the program's own type wins over the framework's)
+' keeps the argument, as .NET does, and like .NET's formats a DBNull for a property of a value type as its default
+' (an unticked CheckBox), where Mono's leaves the control showing the previous row.
+Namespace Global.System.Windows.Forms
+    Public Class Binding
+        Inherits Global.MonoWinForms.FrameworkBinding
+
+        Public Sub New(ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String, ByVal formattingEnabled As Boolean)
+            MyBase.New(propertyName, dataSource, dataMember, formattingEnabled)
+            Me.FormattingEnabled = formattingEnabled
+        End Sub
+
+        Public Sub New(ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String, ByVal formattingEnabled As Boolean, ByVal dataSourceUpdateMode As Global.System.Windows.Forms.DataSourceUpdateMode, ByVal nullValue As Object, ByVal formatString As String)
+            MyBase.New(propertyName, dataSource, dataMember, formattingEnabled, dataSourceUpdateMode, nullValue, formatString)
+            Me.FormattingEnabled = formattingEnabled
+        End Sub
+
+        Protected Overrides Sub OnFormat(ByVal cevent As Global.System.Windows.Forms.ConvertEventArgs)
+            MyBase.OnFormat(cevent)
+            If FormattingEnabled AndAlso NullValue Is Nothing AndAlso (cevent.Value Is Nothing OrElse Global.System.Convert.IsDBNull(cevent.Value)) _
+               AndAlso cevent.DesiredType IsNot Nothing AndAlso cevent.DesiredType.IsValueType Then
+                cevent.Value = Global.System.Activator.CreateInstance(cevent.DesiredType)
+            End If
+        End Sub
+    End Class
+End Namespace
