@@ -3,7 +3,8 @@
 ' its FormatString ("N0"), and a new row's DBNull pushed into a CheckBox's Checked throws, which stops the list's
 ' ItemAdded from reaching the grid. This Binding of the same name (the program's own type wins over the framework's)
 ' keeps the argument, as .NET does, and like .NET's formats a DBNull for a property of a value type as its default
-' (an unticked CheckBox), where Mono's leaves the control showing the previous row.
+' (an unticked CheckBox), where Mono's leaves the control showing the previous row. It also makes itself known to the
+' BindingSource it is bound to, which binds it when Mono has not (see stubs/MonoWinForms/BindingSource.vb).
 Namespace Global.System.Windows.Forms
     Public Class Binding
         Inherits Global.MonoWinForms.FrameworkBinding
@@ -11,11 +12,13 @@ Namespace Global.System.Windows.Forms
         Public Sub New(ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String, ByVal formattingEnabled As Boolean)
             MyBase.New(propertyName, dataSource, dataMember, formattingEnabled)
             Me.FormattingEnabled = formattingEnabled
+            If TypeOf dataSource Is Global.System.Windows.Forms.BindingSource Then CType(dataSource, Global.System.Windows.Forms.BindingSource).Register(Me)
         End Sub
 
         Public Sub New(ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String, ByVal formattingEnabled As Boolean, ByVal dataSourceUpdateMode As Global.System.Windows.Forms.DataSourceUpdateMode, ByVal nullValue As Object, ByVal formatString As String)
             MyBase.New(propertyName, dataSource, dataMember, formattingEnabled, dataSourceUpdateMode, nullValue, formatString)
             Me.FormattingEnabled = formattingEnabled
+            If TypeOf dataSource Is Global.System.Windows.Forms.BindingSource Then CType(dataSource, Global.System.Windows.Forms.BindingSource).Register(Me)
         End Sub
 
         Protected Overrides Sub OnFormat(ByVal cevent As Global.System.Windows.Forms.ConvertEventArgs)

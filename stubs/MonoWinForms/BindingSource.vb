@@ -9,6 +9,10 @@
 ' And EndEdit (and AddNew, which ends the current edit first) writes to the current row the values that code or user
 ' has put into its bound controls since they were last filled, as .NET's EndCurrentEdit does: Mono's writes a control's
 ' value only when the control is validated, so a value set by code (a box ticked, a text filled in) never reached it.
+' And it binds the controls bound to it (stubs/MonoWinForms/Binding.vb tells it which) when its list or position first
+' changes, if nothing has bound them before: Mono binds a control only when told its BindingContext has changed, and a
+' form opened as an MDI child of a main window that already has a BindingContext takes that context over without
+' telling its controls, so their values were never shown or written (.NET's forms have them bound by their Load).
 Namespace Global.System.Windows.Forms
     Public Class BindingSource
         Inherits Global.MonoWinForms.FrameworkBindingSource
@@ -16,6 +20,7 @@ Namespace Global.System.Windows.Forms
         Private pendingSort As String
         Private ReadOnly filled As New Global.System.Collections.Generic.Dictionary(Of Global.System.Windows.Forms.Binding, Object)
         Private lastPosition As Integer = -1
+        Private ReadOnly boundHere As New Global.System.Collections.Generic.List(Of Global.System.Windows.Forms.Binding)
 
         Public Sub New()
             MyBase.New()
@@ -42,7 +47,27 @@ Namespace Global.System.Windows.Forms
             End Set
         End Property
 
+        Friend Sub Register(ByVal b As Global.System.Windows.Forms.Binding)
+            boundHere.Add(b)
+        End Sub
+
+        Private Sub BindControls()
+            If boundHere Is Nothing Then Exit Sub ' called from the base constructor, before the fields are made
+            For Each b In boundHere
+                If b.BindingManagerBase Is Nothing AndAlso b.Control IsNot Nothing AndAlso b.Control.BindingContext IsNot Nothing Then
+                    b.Control.DataBindings.Remove(b)
+                    b.Control.DataBindings.Add(b)
+                End If
+            Next
+        End Sub
+
+        Protected Overrides Sub OnListChanged(ByVal e As Global.System.ComponentModel.ListChangedEventArgs)
+            BindControls()
+            MyBase.OnListChanged(e)
+        End Sub
+
         Protected Overrides Sub OnPositionChanged(ByVal e As Global.System.EventArgs)
+            BindControls()
             If Position = lastPosition Then Exit Sub
             lastPosition = Position
             MyBase.OnPositionChanged(e)

@@ -32,3 +32,10 @@ Namespace MonoWinForms
         End Sub
     End Class
 End Namespace
+
+' Mono's DataGridView under a second name, for the program's stubs/MonoWinForms/DataGridView.vb.
+Namespace MonoWinForms
+    Public Class FrameworkDataGridView
+        Inherits System.Windows.Forms.DataGridView
+    End Class
+End Namespace
