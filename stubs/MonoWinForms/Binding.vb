@@ -4,7 +4,10 @@
 ' ItemAdded from reaching the grid. This Binding of the same name (the program's own type wins over the framework's)
 ' keeps the argument, as .NET does, and like .NET's formats a DBNull for a property of a value type as its default
 ' (an unticked CheckBox), where Mono's leaves the control showing the previous row. It also makes itself known to the
-' BindingSource it is bound to, which binds it when Mono has not (see stubs/MonoWinForms/BindingSource.vb).
+' BindingSource it is bound to, which binds it when Mono has not (see stubs/MonoWinForms/BindingSource.vb). And a
+' control not changed since it was filled writes back the row's own value: Mono's Binding writes every control it
+' validates (all of a form's controls when it closes), and an unchanged empty text of a number column failed to parse
+' and stopped the form from closing; .NET's writes only a changed control.
 Namespace Global.System.Windows.Forms
     Public Class Binding
         Inherits Global.MonoWinForms.FrameworkBinding
@@ -19,6 +22,12 @@ Namespace Global.System.Windows.Forms
             MyBase.New(propertyName, dataSource, dataMember, formattingEnabled, dataSourceUpdateMode, nullValue, formatString)
             Me.FormattingEnabled = formattingEnabled
             If TypeOf dataSource Is Global.System.Windows.Forms.BindingSource Then CType(dataSource, Global.System.Windows.Forms.BindingSource).Register(Me)
+        End Sub
+
+        Protected Overrides Sub OnParse(ByVal cevent As Global.System.Windows.Forms.ConvertEventArgs)
+            MyBase.OnParse(cevent)
+            Dim held As Object = Nothing
+            If TypeOf DataSource Is Global.System.Windows.Forms.BindingSource AndAlso CType(DataSource, Global.System.Windows.Forms.BindingSource).Unchanged(Me, held) Then cevent.Value = held
         End Sub
 
         Protected Overrides Sub OnFormat(ByVal cevent As Global.System.Windows.Forms.ConvertEventArgs)

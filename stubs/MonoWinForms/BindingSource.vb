@@ -99,6 +99,16 @@ Namespace Global.System.Windows.Forms
             Return control.GetValue(b.BindableComponent)
         End Function
 
+        ' The control shows what it was last filled with, so it has nothing to write (Mono's Binding writes every
+        ' control it validates; .NET's only a changed one): the row's own value is written back.
+        Friend Function Unchanged(ByVal b As Global.System.Windows.Forms.Binding, ByRef held As Object) As Boolean
+            If Position < 0 OrElse Position >= Count OrElse Not filled.ContainsKey(b) OrElse Not Equals(ControlValue(b), filled(b)) Then Return False
+            Dim column = CurrencyManager.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
+            If column Is Nothing Then Return False
+            held = column.GetValue(Current)
+            Return True
+        End Function
+
         ' Changed since it was filled, and not what the current row holds.
         Private Function Changed(ByVal b As Global.System.Windows.Forms.Binding) As Boolean
             If Position < 0 OrElse Position >= Count Then Return False
