@@ -58,6 +58,7 @@ Partial Public Class Form_NITEI_Sub
 
         SEI_nCode = TextBox_N_NITEI_CODE.Text
         SEI_tCode = TextBox_N_Torihiki_Code.Text
+        SEI_gCode = TextBox_N_Genba_Code.Text
         ' The current time is appended as text, so each run yields a new key. For example, job
         ' "N1" with client "T9" gives "N1]T9]" followed by the date and time.
         SEI_mKey = SEI_nCode & "]" & SEI_tCode & "]" & Now
