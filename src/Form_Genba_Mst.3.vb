@@ -176,11 +176,13 @@ Partial Public Class Form_Genba_Mst
 
 
         'タブの選択を変更した時の処理
+        BindingSource_Tanka.Filter = ""
+        BindingSource_SHO.Filter = "HISTORY_FLG='0'"
         If TabControl_Mny_Sel.SelectedIndex > 0 Then
-            ' The tab condition is appended to the filters already on both binding sources; the
-            ' first tab and the one titled 全て add nothing.
+            ' The tab condition is added to the base filters set just above; the first tab and the
+            ' one titled 全て add nothing.
             If TabControl_Mny_Sel.SelectedTab.Text <> "全て" Then
-                BindingSource_Tanka.Filter += " And OYA='" + TabControl_Mny_Sel.SelectedTab.Text + "'"
+                BindingSource_Tanka.Filter = "OYA='" + TabControl_Mny_Sel.SelectedTab.Text + "'"
                 BindingSource_SHO.Filter += " And OYA='" + TabControl_Mny_Sel.SelectedTab.Text + "'"
             End If
         End If
@@ -606,11 +608,11 @@ Partial Public Class Form_Genba_Mst
         DataGridView_GENBA.CurrentRow.Cells("G_History_FLG").Value = "0"
         DataGridView_GENBA.CurrentRow.Cells("G_DIVISION_FLG").Value = "0"
 
-        ' The prefix is G plus the two characters of Now at positions 3-4. Characters 5 to 8 of
-        ' the highest existing code are read as the running number, e.g. 0012 gives 12 and the new
-        ' code is made from 13.
+        ' The prefix is G plus the two characters of Now at positions 3-4. Characters 4 to 7 of
+        ' the highest existing code (after G and the year) are read as the running number, e.g.
+        ' 0012 gives 12 and the new code is made from 13.
         wstg1 = Last_Num_Get("T_GENBA", "GENBA_CODE", "G" + Mid(Now, 3, 2))
-        wint1 = CInt(Mid(wstg1, 5, 4))
+        wint1 = CInt(Mid(wstg1, 4, 4))
 
         ' Setting the code fires TextChanged, which runs Filter_Cng and enables the detail panels
         ' for the new code before the rest of the screen is locked.

@@ -16,7 +16,7 @@ Public Class NiteiCloseTests
     ' 32000 without day class (its copies of the staff work set to 0); two staff and a vehicle; and a schedule on the
     ' day in the day class at that site: the vehicle on 2tトラック, the first staff member on 搬出, the second on 清掃.
     Private Shared Function Scenario(Optional ByVal day As String = "2026/05/11", Optional ByVal dayClass As String = "平日", Optional ByVal useOther As Boolean = False) As Records
-        Start()
+        StartMain()
         If useOther Then UseOtherAndOutput()
         Dim r As New Records
         AddDayClass("平日", "08:00", "17:00")
@@ -259,14 +259,6 @@ Public Class NiteiCloseTests
         Return Main().MDIChild_N_Sub
     End Function
 
-    ' Starts the program; the photo NOTHING.jpg that the master screens open is given under that name beside the
-    ' NOTHING.JPG the program copies into its data folder (libgdiplus opens files by their exact name).
-    Private Shared Sub Start()
-        StartMain()
-        Dim data = IO.Path.Combine(Folder, "C:/Program Files/ZALREVAN/DATA")
-        Diagnostics.Process.Start("cp", $"""{data}/NOTHING.JPG"" ""{data}/NOTHING.jpg""").WaitForExit()
-    End Sub
-
     ' A click as the user makes it: on the button's tab pages, shown.
     Private Shared Sub Click(ByVal b As Button)
         Reveal(b)
@@ -285,7 +277,8 @@ Public Class NiteiCloseTests
     Private Shared Sub Reveal(ByVal c As Control)
         Dim p = c.Parent
         While p IsNot Nothing
-            If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
+            Dim tabs As Object = p.Parent ' a TabControl (typed by the program's stand-in)
+            If TypeOf p Is TabPage Then tabs.SelectedTab = p
             p = p.Parent
         End While
     End Sub
@@ -394,32 +387,31 @@ Public Class NiteiCloseTests
                   End Function)
     End Function
 
-    ' A staff member with the code the staff screen gives, saved through the TableAdapter of J_SYAIN (the screen's
-    ' 新規追加 stops at its photo: Mono's Bitmap cannot open the program's C:\ path).
+    ' A staff member (稼動中) entered through 台帳›社員; returns the code.
     Private Shared Function AddStaff(ByVal name As String, ByVal furi As String) As String
         Return UI(Function()
-                      Dim data As New PRIVIVEXDataSet
-                      Dim code = PRIVIVEX.Module_PRIVIVEX.Serial_Make("S", CInt(Mid(PRIVIVEX.Module_PRIVIVEX.Last_Num_Get("J_SYAIN", "SYAIN_CODE", "S" & Mid(Now, 3, 2)), 4, 4)) + 1)
-                      Dim row = data.J_SYAIN.NewJ_SYAINRow()
-                      row("SYAIN_CODE") = code : row("SYAIN_NAME") = name : row("SYAIN_FURI") = furi : row("SYAIN_STATUS") = "稼動中"
-                      row("HISTORY_FLG") = "0" : row("DIVISION_FLG") = "0" : row("ENTRY_DAY") = Now
-                      data.J_SYAIN.Rows.Add(row)
-                      Call New PRIVIVEXDataSetTableAdapters.J_SYAINTableAdapter().Update(data.J_SYAIN)
+                      Main().社員ToolStripMenuItem.PerformClick()
+                      Dim f = Main().MDIChildSyain
+                      f.Button_Add.PerformClick()
+                      f.ComboBox_Kadou_St.Text = "稼動中"
+                      f.TextBox_Name.Text = name
+                      f.TextBox_Name_Furi.Text = furi
+                      Dim code = f.TextBox_SYain_Code.Text
+                      f.Button_Save.PerformClick()
                       Return code
                   End Function)
     End Function
 
-    ' A vehicle with the code the vehicle screen gives, saved through the TableAdapter of J_CAR (the screen stops at its
-    ' photo on loading, as the staff screen does).
+    ' A vehicle entered through 台帳›車両; returns the code.
     Private Shared Function AddCar(ByVal type As String, ByVal number As String) As String
         Return UI(Function()
-                      Dim data As New PRIVIVEXDataSet
-                      Dim code = PRIVIVEX.Module_PRIVIVEX.Serial_Make("C", CInt(Mid(PRIVIVEX.Module_PRIVIVEX.Last_Num_Get("J_CAR", "CAR_CODE", "C" & Mid(Now, 3, 2)), 5, 4)) + 1)
-                      Dim row = data.J_CAR.NewJ_CARRow()
-                      row("CAR_CODE") = code : row("CAR_TYPE") = type : row("CAR_NO") = number
-                      row("HISTORY_FLG") = "0" : row("DIVISION_FLG") = "0" : row("ENTRY_DAY") = Now
-                      data.J_CAR.Rows.Add(row)
-                      Call New PRIVIVEXDataSetTableAdapters.J_CARTableAdapter().Update(data.J_CAR)
+                      Main().ToolStripMenuItem_Car_Mst.PerformClick()
+                      Dim f = Main().MDIChild_Car
+                      f.Button_Add.PerformClick()
+                      f.ComboBox_Car_Type.Text = type
+                      f.TextBox_Car_No.Text = number
+                      Dim code = f.TextBox_Car_Code.Text
+                      f.Button_Save.PerformClick()
                       Return code
                   End Function)
     End Function

@@ -9,10 +9,11 @@
 ' And EndEdit (and AddNew, which ends the current edit first) writes to the current row the values that code or user
 ' has put into its bound controls since they were last filled, as .NET's EndCurrentEdit does: Mono's writes a control's
 ' value only when the control is validated, so a value set by code (a box ticked, a text filled in) never reached it.
-' And it binds the controls bound to it (stubs/MonoWinForms/Binding.vb tells it which) when its list or position first
-' changes, if nothing has bound them before: Mono binds a control only when told its BindingContext has changed, and a
-' form opened as an MDI child of a main window that already has a BindingContext takes that context over without
-' telling its controls, so their values were never shown or written (.NET's forms have them bound by their Load).
+' When the list is reset (a new Filter) to fewer rows than the position, Mono's keeps the position beyond the end and
+' its bindings throw; the position is brought within the list first, as .NET's CurrencyManager does, and told to the
+' grid, which has made its rows anew and, as in .NET, shows the row at the position as the current one.
+' Once the list is empty, the bound controls show no value, as .NET's bindings then do (Mono's keep the values of the
+' last row shown, so a form would go on showing a row that its list no longer holds).
 Namespace Global.System.Windows.Forms
     Public Class BindingSource
         Inherits Global.MonoWinForms.FrameworkBindingSource
@@ -20,11 +21,10 @@ Namespace Global.System.Windows.Forms
         Private pendingSort As String
         Private ReadOnly filled As New Global.System.Collections.Generic.Dictionary(Of Global.System.Windows.Forms.Binding, Object)
         Private lastPosition As Integer = -1
-        Private ReadOnly boundHere As New Global.System.Collections.Generic.List(Of Global.System.Windows.Forms.Binding)
 
         Public Sub New()
             MyBase.New()
-            AddHandler CType(Me, Global.System.ComponentModel.ISupportInitializeNotification).Initialized, AddressOf ApplySort
+            AddHandler CType(Me, Global.System.ComponentModel.ISupportInitializeNotification).Initialized, AddressOf SortOnceInitialized
             AddHandler CurrencyManager.Bindings.CollectionChanged, AddressOf WatchBindings
         End Sub
 
@@ -47,31 +47,79 @@ Namespace Global.System.Windows.Forms
             End Set
         End Property
 
-        Friend Sub Register(ByVal b As Global.System.Windows.Forms.Binding)
-            boundHere.Add(b)
-        End Sub
-
-        Private Sub BindControls()
-            If boundHere Is Nothing Then Exit Sub ' called from the base constructor, before the fields are made
-            For Each b In boundHere
-                If b.BindingManagerBase Is Nothing AndAlso b.Control IsNot Nothing AndAlso b.Control.BindingContext IsNot Nothing Then
-                    b.Control.DataBindings.Remove(b)
-                    b.Control.DataBindings.Add(b)
-                End If
-            Next
-        End Sub
-
-        Protected Overrides Sub OnListChanged(ByVal e As Global.System.ComponentModel.ListChangedEventArgs)
-            BindControls()
-            MyBase.OnListChanged(e)
-        End Sub
-
         Protected Overrides Sub OnPositionChanged(ByVal e As Global.System.EventArgs)
-            BindControls()
+            WatchCurrent()
             If Position = lastPosition Then Exit Sub
             lastPosition = Position
             MyBase.OnPositionChanged(e)
         End Sub
+
+        Protected Overrides Sub OnListChanged(ByVal e As Global.System.ComponentModel.ListChangedEventArgs)
+            If e.ListChangedType = Global.System.ComponentModel.ListChangedType.ItemAdded AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < Count Then
+                Dim view = TryCast(Me(e.NewIndex), Global.System.Data.DataRowView)
+                If view IsNot Nothing AndAlso view.IsNew Then
+                    newRow = view.Row
+                ElseIf view IsNot Nothing AndAlso view.Row Is newRow Then
+                    newRow = Nothing
+                    Exit Sub
+                End If
+            End If
+            Dim flags = Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance
+            Dim reset As Boolean = e.ListChangedType = Global.System.ComponentModel.ListChangedType.Reset AndAlso CurrencyManager IsNot Nothing
+            If reset Then
+                Dim field = GetType(CurrencyManager).GetField("listposition", flags)
+                Dim was = CInt(field.GetValue(CurrencyManager))
+                field.SetValue(CurrencyManager, If(Count = 0, -1, Math.Min(Math.Max(was, 0), Count - 1)))
+            End If
+            MyBase.OnListChanged(e)
+            If reset Then GetType(CurrencyManager).GetMethod("OnPositionChanged", flags).Invoke(CurrencyManager, New Object() {Global.System.EventArgs.Empty})
+            WatchCurrent()
+            If Count > 0 OrElse CurrencyManager Is Nothing Then Exit Sub
+            For Each item As Object In CurrencyManager.Bindings
+                Dim b = TryCast(item, Global.System.Windows.Forms.Binding)
+                Dim shown = If(b Is Nothing OrElse Not b.IsBinding, Nothing, Global.System.ComponentModel.TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True))
+                If shown IsNot Nothing Then shown.SetValue(b.BindableComponent, Nothing)
+            Next
+        End Sub
+
+        ' And a control bound to a field of the current item shows a value written to that field elsewhere (in a grid
+        ' cell, say) at once, as .NET's bindings do through the item's ValueChanged; Mono's bindings do not listen.
+        Private watched As Object
+        Private watchers As New Global.System.Collections.Generic.List(Of Global.System.Collections.Generic.KeyValuePair(Of Global.System.ComponentModel.PropertyDescriptor, Global.System.EventHandler))
+
+        Protected Overrides Sub OnCurrentChanged(ByVal e As Global.System.EventArgs)
+            WatchCurrent()
+            MyBase.OnCurrentChanged(e)
+        End Sub
+
+        Private Sub WatchCurrent()
+            If watchers Is Nothing Then Exit Sub
+            Dim item As Object = Nothing
+            If Position >= 0 AndAlso Position < Count Then item = Me(Position)
+            If item Is watched Then Exit Sub
+            For Each w In watchers
+                w.Key.RemoveValueChanged(watched, w.Value)
+            Next
+            watchers.Clear()
+            watched = item
+            If item Is Nothing Then Exit Sub
+            For Each pd As Global.System.ComponentModel.PropertyDescriptor In GetItemProperties(Nothing)
+                Dim field As String = pd.Name
+                Dim handler As Global.System.EventHandler = Sub(sender, args) ReadBindings(field)
+                pd.AddValueChanged(item, handler)
+                watchers.Add(New Global.System.Collections.Generic.KeyValuePair(Of Global.System.ComponentModel.PropertyDescriptor, Global.System.EventHandler)(pd, handler))
+            Next
+        End Sub
+
+        Private Sub ReadBindings(ByVal field As String)
+            For Each b As Global.System.Windows.Forms.Binding In CurrencyManager.Bindings
+                If String.Equals(b.BindingMemberInfo.BindingField, field, Global.System.StringComparison.OrdinalIgnoreCase) Then b.ReadValue()
+            Next
+        End Sub
+
+        ' The row that AddNew put into a DataView: Mono's DataView reports it again (ItemAdded) when it is committed, and a
+        ' grid then shows it twice; .NET's reports the commit as no change (or as a move), so that report is dropped.
+        Private newRow As Global.System.Data.DataRow
 
         Public Shadows Sub EndEdit()
             WriteChangedValues()
@@ -97,16 +145,6 @@ Namespace Global.System.Windows.Forms
             Dim control = Global.System.ComponentModel.TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True)
             If control Is Nothing Then Return Nothing
             Return control.GetValue(b.BindableComponent)
-        End Function
-
-        ' The control shows what it was last filled with, so it has nothing to write (Mono's Binding writes every
-        ' control it validates; .NET's only a changed one): the row's own value is written back.
-        Friend Function Unchanged(ByVal b As Global.System.Windows.Forms.Binding, ByRef held As Object) As Boolean
-            If Position < 0 OrElse Position >= Count OrElse Not filled.ContainsKey(b) OrElse Not Equals(ControlValue(b), filled(b)) Then Return False
-            Dim column = CurrencyManager.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
-            If column Is Nothing Then Return False
-            held = column.GetValue(Current)
-            Return True
         End Function
 
         ' Changed since it was filled, and not what the current row holds.
@@ -162,7 +200,7 @@ Namespace Global.System.Windows.Forms
             Return item
         End Function
 
-        Private Sub ApplySort(ByVal sender As Object, ByVal e As Global.System.EventArgs)
+        Private Sub SortOnceInitialized(ByVal sender As Object, ByVal e As Global.System.EventArgs)
             If pendingSort Is Nothing Then Exit Sub
             Dim value As String = pendingSort
             pendingSort = Nothing
