@@ -104,10 +104,15 @@ Public Module TestHost
         UI(Sub()
                If PRIVIVEX.My.MyProject.Forms.m_Form_Main IsNot Nothing Then PRIVIVEX.My.MyProject.Forms.Form_Main.Close()
                PRIVIVEX.My.MyProject.Forms.Form_Main = Nothing
-               ' The previous test's forms are finalized now, while this thread waits: Mono's GDI+ frees fonts unsafely
-               ' when the finalizer thread does it while this thread draws.
+               ' The previous test's forms are finalized now, while this thread waits, and the finalizer thread is held
+               ' again for this test: Mono's GDI+ frees fonts unsafely (the heap is corrupted) when the finalizer thread
+               ' does it while this thread draws.
+               If gate IsNot Nothing Then gate.Set()
                GC.Collect()
                GC.WaitForPendingFinalizers()
+               gate = New ManualResetEvent(False)
+               HoldFinalizers(gate)
+               GC.Collect()
            End Sub)
         Messages.Clear()
         Answers.Clear()
@@ -124,6 +129,24 @@ Public Module TestHost
         Next
         AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
         Directory.SetCurrentDirectory(Folder)
+    End Sub
+
+    Private gate As ManualResetEvent
+
+    ' An object whose finalizer waits for the gate: the finalizer thread, once at it, finalizes nothing else until then.
+    Private NotInheritable Class FinalizerHold
+        Private ReadOnly gate As ManualResetEvent
+        Public Sub New(ByVal gate As ManualResetEvent)
+            Me.gate = gate
+        End Sub
+        Protected Overrides Sub Finalize()
+            gate.WaitOne()
+        End Sub
+    End Class
+
+    <Runtime.CompilerServices.MethodImpl(Runtime.CompilerServices.MethodImplOptions.NoInlining)>
+    Private Sub HoldFinalizers(ByVal gate As ManualResetEvent)
+        Dim hold As New FinalizerHold(gate)
     End Sub
 
     ''' <summary>Starts the main window as My.Application does, on a fresh copy of the database.</summary>
