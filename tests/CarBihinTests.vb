@@ -473,6 +473,10 @@ Public Class CarBihinTests
         Dim ym = month.ToString("yyyy/MM")
         Dim c = Cars(main)
         Dim b = Equipment(main)
+        ' The period controls are enabled once a vehicle and an item are chosen.
+        AddCar(c, "2t", "品川 1")
+        AddEquipment(b, "工具", "発電機", "E-1")
+        Messages.Clear()
         Dim period = UI(Function()
                             c.RadioButton_SEL_Tuki.Checked = True
                             c.ComboBox_Y_Month.Text = ym

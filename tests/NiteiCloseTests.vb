@@ -347,6 +347,9 @@ Public Class NiteiCloseTests
                       f.CheckBox_Moto_Uke.Checked = True
                       Dim code = f.TextBox_Torihiki_Code.Text
                       f.Button_Save.PerformClick()
+                      ' The list opens on the ア tab: the customer is shown under its own kana.
+                      f.TabControl_Sel.SelectedTab = f.TabControl_Sel.TabPages.Cast(Of TabPage)().First(Function(t) t.Text = furi.Substring(0, 1))
+                      GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TabControl_Sel, New Object() {EventArgs.Empty})
                       Return code
                   End Function)
     End Function
@@ -383,6 +386,9 @@ Public Class NiteiCloseTests
                       f.TextBox_Jyusho1.Text = address
                       Dim code = f.TextBox_Genba_Code.Text
                       f.Button_Save.PerformClick()
+                      ' The list opens on the ア tab: the site, without furigana, is shown under 全て.
+                      f.TabControl_Sel.SelectedTab = f.TabControl_Sel.TabPages.Cast(Of TabPage)().First(Function(t) t.Text = "全て")
+                      GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TabControl_Sel, New Object() {EventArgs.Empty})
                       Return code
                   End Function)
     End Function

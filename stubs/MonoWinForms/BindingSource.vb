@@ -84,7 +84,9 @@ Namespace Global.System.Windows.Forms
                 Dim b = TryCast(item, Global.System.Windows.Forms.Binding)
                 ' Made: its handle exists (Mono's IsBinding is False for every binding of an empty list: it counts as suspended).
                 Dim shown = If(b Is Nothing OrElse Not CType(b.BindableComponent, Global.System.Windows.Forms.Control).IsHandleCreated, Nothing, Global.System.ComponentModel.TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True))
-                If shown IsNot Nothing Then shown.SetValue(b.BindableComponent, Nothing)
+                If shown Is Nothing Then Continue For
+                shown.SetValue(b.BindableComponent, Nothing)
+                If filled.ContainsKey(b) Then filled(b) = ControlValue(b)
             Next
         End Sub
 
