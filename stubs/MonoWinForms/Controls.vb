@@ -3,6 +3,12 @@
 ' - TabControl: when the page on show is removed (環境設定 removes its first page 「画面」 as it loads), the page that
 '   takes its place is shown, as .NET does; Mono keeps the selected index but leaves that page hidden, so the window
 '   shows an empty page until a tab is clicked. (TabPage.Visible does nothing in Mono; Control's shows the page.)
+' - TabControl and Panel: the controls inside learn of the BindingContext that the container takes from its parent, as
+'   in .NET, where each control asks its parent for it. Mono's Control keeps its parent's context once asked for it and
+'   raises no BindingContextChanged; a form shown inside the main window takes the main window's context that way (a
+'   grid asks as its window is made), and then its other controls never hear of it: a grid on a page not on show is
+'   never bound and a TextBox's Binding never joins its list (the schedule detail, opened after any other window, had
+'   no current row for its new schedule in the hidden 日程MST grid and kept the designer's text in its code box).
 ' - MaskedTextBox: the text is laid out by TextAlign, as .NET does; Mono's keeps the value but draws the text from the
 '   left (the calculator's right-aligned display then hides the number under its コピー button). The value goes where
 '   Mono's TextBox puts its own TextAlign.
@@ -10,9 +16,52 @@ Namespace Global.System.Windows.Forms
     Public Class TabControl
         Inherits Global.MonoWinForms.FrameworkTabControl
 
+        Public Overrides Property BindingContext() As Global.System.Windows.Forms.BindingContext
+            Get
+                Return InheritedBindingContext.Take(Me, Function() MyBase.BindingContext)
+            End Get
+            Set(ByVal value As Global.System.Windows.Forms.BindingContext)
+                MyBase.BindingContext = value
+            End Set
+        End Property
+
         Protected Overrides Sub OnControlRemoved(ByVal e As Global.System.Windows.Forms.ControlEventArgs)
             MyBase.OnControlRemoved(e)
             If e.Control.Visible AndAlso SelectedIndex >= 0 AndAlso SelectedIndex < TabCount Then CType(TabPages(SelectedIndex), Global.System.Windows.Forms.Control).Visible = True
+        End Sub
+    End Class
+
+    Public Class Panel
+        Inherits Global.MonoWinForms.FrameworkPanel
+
+        Public Overrides Property BindingContext() As Global.System.Windows.Forms.BindingContext
+            Get
+                Return InheritedBindingContext.Take(Me, Function() MyBase.BindingContext)
+            End Get
+            Set(ByVal value As Global.System.Windows.Forms.BindingContext)
+                MyBase.BindingContext = value
+            End Set
+        End Property
+    End Class
+
+    Friend NotInheritable Class InheritedBindingContext
+        Private Shared ReadOnly Flags As Global.System.Reflection.BindingFlags = Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance
+        Private Shared ReadOnly Held As Global.System.Reflection.FieldInfo = GetType(Global.System.Windows.Forms.Control).GetField("binding_context", Flags)
+        Private Shared ReadOnly ParentChanged As Global.System.Reflection.MethodInfo = GetType(Global.System.Windows.Forms.Control).GetMethod("OnParentBindingContextChanged", Flags)
+
+        ' The container's context as Mono's Control gives it; when it has just been taken from the parent, every control
+        ' inside that holds none yet is told, as the parent's change would have told it.
+        Friend Shared Function Take(ByVal container As Global.System.Windows.Forms.Control, ByVal ask As Global.System.Func(Of Global.System.Windows.Forms.BindingContext)) As Global.System.Windows.Forms.BindingContext
+            Dim had As Object = Held.GetValue(container)
+            Take = ask()
+            If had Is Nothing AndAlso Take IsNot Nothing Then Tell(container)
+        End Function
+
+        Private Shared Sub Tell(ByVal parent As Global.System.Windows.Forms.Control)
+            For Each child As Global.System.Windows.Forms.Control In parent.Controls
+                If Held.GetValue(child) Is Nothing Then ParentChanged.Invoke(child, New Object() {Global.System.EventArgs.Empty})
+                Tell(child)
+            Next
         End Sub
     End Class
 
