@@ -12,6 +12,10 @@
 ' When the list is reset (a new Filter) to fewer rows than the position, Mono's keeps the position beyond the end and
 ' its bindings throw; the position is brought within the list first, as .NET's CurrencyManager does, and told to the
 ' grid, which has made its rows anew and, as in .NET, shows the row at the position as the current one.
+' A new row is told as added twice, at AddNew and again when its edit ends (Mono's DataView does so); the second time
+' it is told as changed (or, moved by the sort, as a reset), since Mono's grid takes every ItemAdded for one more row
+' and would show an empty row under it, where .NET's grid takes no second row for it; the bound controls are filled
+' from the row, as .NET's CurrencyManager does on a change of the current row (Mono's only while an edit is open).
 Namespace Global.System.Windows.Forms
     Public Class BindingSource
         Inherits Global.MonoWinForms.FrameworkBindingSource
@@ -19,6 +23,8 @@ Namespace Global.System.Windows.Forms
         Private pendingSort As String
         Private ReadOnly filled As New Global.System.Collections.Generic.Dictionary(Of Global.System.Windows.Forms.Binding, Object)
         Private lastPosition As Integer = -1
+        Private addedCount As Integer = -1
+        Private addedIndex As Integer = -1
 
         Public Sub New()
             MyBase.New()
@@ -59,7 +65,20 @@ Namespace Global.System.Windows.Forms
                 Dim was = CInt(field.GetValue(CurrencyManager))
                 field.SetValue(CurrencyManager, If(Count = 0, -1, Math.Min(Math.Max(was, 0), Count - 1)))
             End If
+            Dim again As Boolean = False
+            If e.ListChangedType = Global.System.ComponentModel.ListChangedType.ItemAdded Then
+                If Count = addedCount Then
+                    again = e.NewIndex = addedIndex
+                    e = New Global.System.ComponentModel.ListChangedEventArgs(If(again, Global.System.ComponentModel.ListChangedType.ItemChanged, Global.System.ComponentModel.ListChangedType.Reset), e.NewIndex)
+                Else
+                    addedCount = Count
+                    addedIndex = e.NewIndex
+                End If
+            ElseIf e.ListChangedType <> Global.System.ComponentModel.ListChangedType.ItemChanged Then
+                addedCount = -1
+            End If
             MyBase.OnListChanged(e)
+            If again AndAlso e.NewIndex = Position Then GetType(Global.System.Windows.Forms.BindingManagerBase).GetMethod("PushData", flags).Invoke(CurrencyManager, Nothing)
             If reset Then GetType(CurrencyManager).GetMethod("OnPositionChanged", flags).Invoke(CurrencyManager, New Object() {Global.System.EventArgs.Empty})
         End Sub
 
