@@ -419,7 +419,7 @@ Partial Public Class Form_NITEI_Sub
                 End If
 
                 If MsgBox(Yotei_oya & "(" & Yotei_Syohin & ")を作業予定から外します。", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                    BindingSource_N_SYOHIN.RemoveCurrent()
+                    BindingSource_N_SYOHIN.RemoveAt(I)
                 End If
             End If
         End If
