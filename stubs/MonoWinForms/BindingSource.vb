@@ -12,10 +12,8 @@
 ' When the list is reset (a new Filter) to fewer rows than the position, Mono's keeps the position beyond the end and
 ' its bindings throw; the position is brought within the list first, as .NET's CurrencyManager does, and told to the
 ' grid, which has made its rows anew and, as in .NET, shows the row at the position as the current one.
-' A new row is told as added twice, at AddNew and again when its edit ends (Mono's DataView does so); the second time
-' it is told as changed (or, moved by the sort, as a reset), since Mono's grid takes every ItemAdded for one more row
-' and would show an empty row under it, where .NET's grid takes no second row for it; the bound controls are filled
-' from the row, as .NET's CurrencyManager does on a change of the current row (Mono's only while an edit is open).
+' Once the list is empty, the bound controls show no value, as .NET's bindings then do (Mono's keep the values of the
+' last row shown, so a form would go on showing a row that its list no longer holds).
 Namespace Global.System.Windows.Forms
     Public Class BindingSource
         Inherits Global.MonoWinForms.FrameworkBindingSource
@@ -23,8 +21,6 @@ Namespace Global.System.Windows.Forms
         Private pendingSort As String
         Private ReadOnly filled As New Global.System.Collections.Generic.Dictionary(Of Global.System.Windows.Forms.Binding, Object)
         Private lastPosition As Integer = -1
-        Private addedCount As Integer = -1
-        Private addedIndex As Integer = -1
 
         Public Sub New()
             MyBase.New()
@@ -52,12 +48,22 @@ Namespace Global.System.Windows.Forms
         End Property
 
         Protected Overrides Sub OnPositionChanged(ByVal e As Global.System.EventArgs)
+            WatchCurrent()
             If Position = lastPosition Then Exit Sub
             lastPosition = Position
             MyBase.OnPositionChanged(e)
         End Sub
 
         Protected Overrides Sub OnListChanged(ByVal e As Global.System.ComponentModel.ListChangedEventArgs)
+            If e.ListChangedType = Global.System.ComponentModel.ListChangedType.ItemAdded AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < Count Then
+                Dim view = TryCast(Me(e.NewIndex), Global.System.Data.DataRowView)
+                If view IsNot Nothing AndAlso view.IsNew Then
+                    newRow = view.Row
+                ElseIf view IsNot Nothing AndAlso view.Row Is newRow Then
+                    newRow = Nothing
+                    Exit Sub
+                End If
+            End If
             Dim flags = Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance
             Dim reset As Boolean = e.ListChangedType = Global.System.ComponentModel.ListChangedType.Reset AndAlso CurrencyManager IsNot Nothing
             If reset Then
@@ -65,22 +71,55 @@ Namespace Global.System.Windows.Forms
                 Dim was = CInt(field.GetValue(CurrencyManager))
                 field.SetValue(CurrencyManager, If(Count = 0, -1, Math.Min(Math.Max(was, 0), Count - 1)))
             End If
-            Dim again As Boolean = False
-            If e.ListChangedType = Global.System.ComponentModel.ListChangedType.ItemAdded Then
-                If Count = addedCount Then
-                    again = e.NewIndex = addedIndex
-                    e = New Global.System.ComponentModel.ListChangedEventArgs(If(again, Global.System.ComponentModel.ListChangedType.ItemChanged, Global.System.ComponentModel.ListChangedType.Reset), e.NewIndex)
-                Else
-                    addedCount = Count
-                    addedIndex = e.NewIndex
-                End If
-            ElseIf e.ListChangedType <> Global.System.ComponentModel.ListChangedType.ItemChanged Then
-                addedCount = -1
-            End If
             MyBase.OnListChanged(e)
-            If again AndAlso e.NewIndex = Position Then GetType(Global.System.Windows.Forms.BindingManagerBase).GetMethod("PushData", flags).Invoke(CurrencyManager, Nothing)
             If reset Then GetType(CurrencyManager).GetMethod("OnPositionChanged", flags).Invoke(CurrencyManager, New Object() {Global.System.EventArgs.Empty})
+            WatchCurrent()
+            If Count > 0 OrElse CurrencyManager Is Nothing Then Exit Sub
+            For Each item As Object In CurrencyManager.Bindings
+                Dim b = TryCast(item, Global.System.Windows.Forms.Binding)
+                Dim shown = If(b Is Nothing OrElse Not b.IsBinding, Nothing, Global.System.ComponentModel.TypeDescriptor.GetProperties(b.BindableComponent).Find(b.PropertyName, True))
+                If shown IsNot Nothing Then shown.SetValue(b.BindableComponent, Nothing)
+            Next
         End Sub
+
+        ' And a control bound to a field of the current item shows a value written to that field elsewhere (in a grid
+        ' cell, say) at once, as .NET's bindings do through the item's ValueChanged; Mono's bindings do not listen.
+        Private watched As Object
+        Private watchers As New Global.System.Collections.Generic.List(Of Global.System.Collections.Generic.KeyValuePair(Of Global.System.ComponentModel.PropertyDescriptor, Global.System.EventHandler))
+
+        Protected Overrides Sub OnCurrentChanged(ByVal e As Global.System.EventArgs)
+            WatchCurrent()
+            MyBase.OnCurrentChanged(e)
+        End Sub
+
+        Private Sub WatchCurrent()
+            If watchers Is Nothing Then Exit Sub
+            Dim item As Object = Nothing
+            If Position >= 0 AndAlso Position < Count Then item = Me(Position)
+            If item Is watched Then Exit Sub
+            For Each w In watchers
+                w.Key.RemoveValueChanged(watched, w.Value)
+            Next
+            watchers.Clear()
+            watched = item
+            If item Is Nothing Then Exit Sub
+            For Each pd As Global.System.ComponentModel.PropertyDescriptor In GetItemProperties(Nothing)
+                Dim field As String = pd.Name
+                Dim handler As Global.System.EventHandler = Sub(sender, args) ReadBindings(field)
+                pd.AddValueChanged(item, handler)
+                watchers.Add(New Global.System.Collections.Generic.KeyValuePair(Of Global.System.ComponentModel.PropertyDescriptor, Global.System.EventHandler)(pd, handler))
+            Next
+        End Sub
+
+        Private Sub ReadBindings(ByVal field As String)
+            For Each b As Global.System.Windows.Forms.Binding In CurrencyManager.Bindings
+                If String.Equals(b.BindingMemberInfo.BindingField, field, Global.System.StringComparison.OrdinalIgnoreCase) Then b.ReadValue()
+            Next
+        End Sub
+
+        ' The row that AddNew put into a DataView: Mono's DataView reports it again (ItemAdded) when it is committed, and a
+        ' grid then shows it twice; .NET's reports the commit as no change (or as a move), so that report is dropped.
+        Private newRow As Global.System.Data.DataRow
 
         Public Shadows Sub EndEdit()
             WriteChangedValues()
