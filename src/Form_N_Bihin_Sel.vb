@@ -54,6 +54,12 @@ Public Class Form_N_Bihin_Sel
                 Me.ComboBox_BI_Type_Sel.Items.Add(fruits(n))
             End If
         Next n
+        Me.ComboBox_Day_Class.Items.Clear()
+        Me.ComboBox_Day_Class.Items.Add("")
+        fruits = Split(BW_DaySel_PuruS_ListGET(), vbCrLf)
+        For n = 0 To fruits.Length - 1
+            If fruits(n) <> "" Then Me.ComboBox_Day_Class.Items.Add(fruits(n))
+        Next n
 
         'データ表示
         Call Data_Load()
