@@ -33,6 +33,20 @@ Public Class NiteiSubTests
         Handler(form, name, grid, New DataGridViewCellMouseEventArgs(0, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)))
     End Sub
 
+    ' A right click on the control, as the window system tells it (WM_CONTEXTMENU): its context menu opens for it.
+    Private Shared Sub RightClick(ByVal c As Control)
+        Dim p = c.PointToScreen(New Drawing.Point(5, 30))
+        Dim args As Object() = {Message.Create(c.Handle, &H7B, c.Handle, New IntPtr((p.Y << 16) Or (p.X And &HFFFF)))}
+        c.GetType().GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, args)
+    End Sub
+
+    ' The back colour that the grid's CellFormatting gives the row's first cell when it is drawn.
+    Private Shared Function Painted(ByVal grid As DataGridView, ByVal row As Integer) As String
+        Dim e As New DataGridViewCellFormattingEventArgs(0, row, grid.Rows(row).Cells(0).Value, GetType(String), New DataGridViewCellStyle With {.BackColor = Drawing.Color.White})
+        grid.GetType().GetMethod("OnCellFormatting", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {e})
+        Return e.CellStyle.BackColor.Name
+    End Function
+
     Private Shared Function Cells(ByVal grid As DataGridView, ByVal column As String) As String()
         Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) If(IsDBNull(r.Cells(column).Value), "", CStr(r.Cells(column).Value))).ToArray()
     End Function
@@ -117,6 +131,29 @@ Public Class NiteiSubTests
                    cars.J_CAR.Rows.Add(r)
                Next
                Call New PRIVIVEXDataSetTableAdapters.J_CARTableAdapter().Update(cars.J_CAR)
+           End Sub)
+        Messages.Clear()
+    End Sub
+
+    ' 環境設定 with 備品 and 下請 in use; the equipment (移動品) goes in through the TableAdapter of J_BIHIN with the code the
+    ' equipment screen gives.
+    Private Shared Sub EquipmentAndSubcontractorsInUse()
+        UI(Sub()
+               Main().環境設定ToolStripMenuItem.PerformClick()
+               Dim js = Application.OpenForms.OfType(Of Form_J_SET)().Last()
+               js.F_SET_TabControl.SelectedTab = js.システム
+               js.CheckBox_USE_Bihin.Checked = True
+               js.CheckBox_USE_Sitauke.Checked = True
+               js.ValidateChildren()
+               js.Button4.PerformClick()
+               Dim data As New PRIVIVEXDataSet
+               For n = 1 To 2
+                   Dim r = data.J_BIHIN.NewRow()
+                   r("BIHIN_CODE") = Serial_Make("B", n) : r("BIHIN_TYPE") = "移動品" : r("BIHIN_NAME") = "足場" : r("BIHIN_NO") = "A-" & n
+                   r("HISTORY_FLG") = "0" : r("DIVISION_FLG") = "0" : r("ENTRY_DAY") = Now
+                   data.J_BIHIN.Rows.Add(r)
+               Next
+               Call New PRIVIVEXDataSetTableAdapters.J_BIHINTableAdapter().Update(data.J_BIHIN)
            End Sub)
         Messages.Clear()
     End Sub
@@ -398,6 +435,126 @@ Public Class NiteiSubTests
         Assert.Equal({s2 & "|佐藤花子|N" & Yy & "0001|2026/05/11|平日|社員|作業員|08:00|17:00"},
                      Column("SELECT SYAIN_CODE || '|' || SYAIN_NAME || '|' || NITEI_CODE || '|' || SET_DAY || '|' || SY_DAY_CLASS || '|' || OYA || '|' || SA_SYOHIN_NAME || '|' || N_TIME_START || '|' || N_TIME_END FROM J_SYAIN_YOTEI WHERE NITEI_CODE IS NOT NULL"))
         Assert.Equal({"|" & s2 & "|佐藤花子"}, Column("SELECT IFNULL(SYAIN_CODE_1, '') || '|' || SYAIN_CODE_2 || '|' || SYAIN_NAME_2 FROM N_SYOHIN"))
+    End Sub
+
+    ' J21: with 備品 in use, the 備品 tab's 追加 opens the equipment selection on the schedule's day and day class,
+    ' listing the movable equipment of that day; the one double-clicked joins the schedule's equipment, once only;
+    ' 予定から外す takes it off on confirmation; 保存 writes the equipment row of the schedule.
+    <Fact>
+    Public Sub EquipmentIsAssignedFromTheDaysList()
+        Setup()
+        EquipmentAndSubcontractorsInUse()
+        Dim f = NewSchedule()
+        Head(f, "山田建設", "本社ビル", "平日")
+        AddItem(f, "車両", "2tトラック")
+        Dim b1 = Serial_Make("B", 1), b2 = Serial_Make("B", 2)
+        UI(Sub()
+               f.TabControl_Sel_Mode.SelectedTab = f.備品
+               f.Button_Bihin_Add.PerformClick()
+           End Sub)
+        Dim bs = UI(Function() Main().MDIChild_Bihin_Sel)
+        Assert.Equal({"2026/05/11", "平日"}, UI(Function() {bs.DateTimePicker1.Value.ToString("yyyy/MM/dd"), bs.ComboBox_Day_Class.Text}))
+        Assert.Equal({b1, b2}, UI(Function() Cells(bs.DataGridView_B_Move, "BI_BIHIN_CODE")))
+        UI(Sub() Pick(bs, bs.DataGridView_B_Move, "DataGridView_B_Move_CellMouseDoubleClick", 0))
+        Assert.Equal({b1}, UI(Function() Cells(f.DataGridView_B_Move, "BI_BIHIN_CODE")))
+        UI(Sub()
+               f.Button_Bihin_Add.PerformClick()
+               Pick(bs, bs.DataGridView_B_Move, "DataGridView_B_Move_CellMouseDoubleClick", 0)
+           End Sub)
+        Assert.Equal({"この現場で使用されています！"}, Messages.ToArray())
+        Messages.Clear()
+        UI(Sub() Pick(bs, bs.DataGridView_B_Move, "DataGridView_B_Move_CellMouseDoubleClick", 1))
+        Assert.Equal({b1, b2}, UI(Function() Cells(f.DataGridView_B_Move, "BI_BIHIN_CODE")))
+        UI(Sub()
+               f.BindingSource_B_Move.Position = 1
+               RightClick(f.DataGridView_B_Move)
+               f.ToolStripMenuItem3.PerformClick()
+           End Sub)
+        Assert.Equal({"足場(A-2)を選択から外します。"}, Messages.ToArray())
+        Assert.Equal({b1}, UI(Function() Cells(f.DataGridView_B_Move, "BI_BIHIN_CODE")))
+        UI(Sub() f.Button_Data_Write.PerformClick())
+        Assert.Equal({b1 & "|足場|A-1|2026/05/11|平日|N" & Yy & "0001|N" & Yy & "0001|08:00|17:00"},
+                     Column("SELECT BIHIN_CODE || '|' || BIHIN_NAME || '|' || BIHIN_NO || '|' || SET_DAY || '|' || DAY_CLASS || '|' || USER_CODE || '|' || NITEI_CODE || '|' || N_TIME_START || '|' || N_TIME_END FROM J_BIHIN_MOVE WHERE NITEI_CODE IS NOT NULL"))
+    End Sub
+
+    ' J22: with 下請 in use, a work item's 下請 slot opens a customer selection of the subcontractors only; the one
+    ' double-clicked fills the slot and joins the 下請 list; the filled slot clicked again releases it; 保存 writes the
+    ' subcontractor's row of the schedule.
+    <Fact>
+    Public Sub SubcontractorsAreAssignedFromTheirSelection()
+        Setup()
+        EquipmentAndSubcontractorsInUse()
+        Dim f = NewSchedule()
+        Head(f, "山田建設", "本社ビル", "平日")
+        AddItem(f, "車両", "2tトラック")
+        Dim choose = Sub()
+                         UI(Sub() Handler(f, "Button_Yotei_Uke_Click", f.Button_Yotei_Uke, EventArgs.Empty))
+                         Dim us = UI(Function() Application.OpenForms.OfType(Of Form_N_Torihiki_Sel)().Last(Function(x) x.Visible))
+                         Assert.Equal({"佐藤工業"}, UI(Function() Cells(us.DataGridView_Torihiki, "DataGridViewTextBoxColumn2")))
+                         UI(Sub() Pick(us, us.DataGridView_Torihiki, "DataGridView_Torihiki_CellMouseDoubleClick", 0))
+                     End Sub
+        choose()
+        Assert.Equal({"T" & Yy & "0002", "佐藤工業"}, UI(Function() {f.TextBox_Yotei_Uke_Code.Text, f.TextBox_Yotei_Uke_Name.Text}))
+        Assert.Equal({"佐藤工業"}, UI(Function() Cells(f.DataGridView_Sitauke, "YU_UKE_NAME")))
+        UI(Sub() Handler(f, "Button_Yotei_Uke_Click", f.Button_Yotei_Uke, EventArgs.Empty))
+        Assert.Equal({"", "0"}, UI(Function() {f.TextBox_Yotei_Uke_Code.Text, CStr(f.DataGridView_Sitauke.RowCount)}))
+        choose()
+        UI(Sub() f.Button_Data_Write.PerformClick())
+        Assert.Equal({"N" & Yy & "0001|T" & Yy & "0001|T" & Yy & "0002|佐藤工業|2026/05/11|平日"},
+                     Column("SELECT NITEI_CODE || '|' || TORIHIKI_CODE || '|' || UKE_CODE || '|' || UKE_NAME || '|' || SET_DAY || '|' || DAY_CLASS FROM N_SITAUKE"))
+        Assert.Equal({"T" & Yy & "0002|佐藤工業"}, Column("SELECT UKE_CODE || '|' || UKE_NAME FROM N_SYOHIN"))
+    End Sub
+
+    ' J27: 保存 lists every required field left empty and writes nothing; filled in, it asks first (Cancel writes
+    ' nothing), then writes the schedule with its work items and staff, tells 「データ保存終了！」 and closes; the next
+    ' new schedule takes the next code.
+    <Fact>
+    Public Sub SaveChecksAsksWritesAndCloses()
+        Setup()
+        Dim f = NewSchedule()
+        UI(Sub() f.Button_Data_Write.PerformClick())
+        Assert.Equal({"情報に不備が有ります" & vbCrLf & vbCrLf & "取引先が未設定です" & vbCrLf & "現場が未設定です" & vbCrLf & "日付区分が未設定です" & vbCrLf &
+                      "開始時間が未設定です" & vbCrLf & "予定作業が未設定です" & vbCrLf & "作業人数が0です" & vbCrLf & vbCrLf & "黄色の必須情報を補充して下さい、保存を中止します！"}, Messages.ToArray())
+        Messages.Clear()
+        Head(f, "山田建設", "本社ビル", "平日")
+        AddItem(f, "社員", "作業員")
+        AssignStaff(f, 0, Serial_Make("S", 1))
+        Messages.Clear()
+        Answers.Enqueue(DialogResult.Cancel)
+        UI(Sub() f.Button_Data_Write.PerformClick())
+        Assert.Equal({"変更データを登録します、よろしいですか？"}, Messages.ToArray())
+        Assert.Equal(0, Query("SELECT * FROM NITEI_MST").Rows.Count)
+        Messages.Clear()
+        UI(Sub() f.Button_Data_Write.PerformClick())
+        Assert.Equal({"変更データを登録します、よろしいですか？", "データ保存終了！"}, Messages.ToArray())
+        Assert.True(UI(Function() f.IsDisposed))
+        Dim site = Column("SELECT GENBA_CODE FROM T_GENBA WHERE GENBA_NAME='本社ビル'").Single()
+        Assert.Equal({"N" & Yy & "0001|2026/05/11|平日|08:00|17:00|T" & Yy & "0001|山田建設|" & site & "|本社ビル|東京都千代田区1-1|田中|1|0|0|0"},
+                     Column("SELECT NITEI_CODE || '|' || N_SET_DAY || '|' || N_DAY_CLASS || '|' || N_TIME_START || '|' || N_TIME_END || '|' || N_TORIHIKI_CODE || '|' || TORIHIKI_NAME || '|' || N_GENBA_CODE || '|' || GENBA_NAME || '|' || N_GENBA_JYUSYO || '|' || NG_TANTOU_NAME1 || '|' || N_YOTEI_NINZU_Cnt || '|' || N_YOTEI_CAR_Cnt || '|' || HISTORY_FLG || '|' || DIVISION_FLG FROM NITEI_MST"))
+        Assert.Equal({"N" & Yy & "0001|作業員|" & Serial_Make("S", 1) & "|山田太郎"}, Column("SELECT NITEI_CODE || '|' || SYOHIN_NAME || '|' || SYAIN_CODE_1 || '|' || SYAIN_NAME_1 FROM N_SYOHIN"))
+        Assert.Equal({Serial_Make("S", 1) & "|N" & Yy & "0001"}, Column("SELECT SYAIN_CODE || '|' || NITEI_CODE FROM J_SYAIN_YOTEI WHERE NITEI_CODE IS NOT NULL"))
+        Assert.Equal("N" & Yy & "0002", UI(Function() NewSchedule().TextBox_N_NITEI_CODE.Text))
+    End Sub
+
+    ' The vehicle selection shows a vehicle already set on another schedule of the day in cyan, and asks before it is
+    ' set again: Cancel leaves it out and the selection open.
+    <Fact>
+    Public Sub AVehicleBookedElsewhereThatDayAsksFirst()
+        Setup()
+        SavedSchedule()
+        Dim f = NewSchedule()
+        Head(f, "山田建設", "青葉倉庫", "平日")
+        AddItem(f, "車両", "2tトラック")
+        UI(Sub() Handler(f, "Button_Yotei_C_Cls_Click", f.Button_Yotei_C_Cls, EventArgs.Empty))
+        Dim cs = UI(Function() Main().MDIChild_Car_Sel)
+        Dim c1 = Serial_Make("C", 1)
+        Dim booked = UI(Function() cs.DataGridView_CarSel.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("CAR_CODE").Value) = c1 AndAlso Not IsDBNull(r.Cells("TORIHIKI_NAME").Value)).Index)
+        Assert.Equal({"Cyan", "White"}, UI(Function() {Painted(cs.DataGridView_CarSel, booked), Painted(cs.DataGridView_CarSel, RowOf(cs.DataGridView_CarSel, "CAR_CODE", Serial_Make("C", 2)))}))
+        Answers.Enqueue(DialogResult.Cancel)
+        UI(Sub() Pick(cs, cs.DataGridView_CarSel, "DataGridView_CarSel_CellMouseDoubleClick", booked))
+        Assert.Equal({"[2tトラック - 品川100あ1111]は" & vbCrLf & "[山田建設]の08:00 ～ 17:00に設定済みです" & vbCrLf & vbCrLf & "作業予定に追加しますか？"}, Messages.ToArray())
+        Assert.Equal({"", "True"}, UI(Function() {f.TextBox_Yotei_cCode.Text, CStr(cs.Visible)}))
+        Assert.Equal(0, UI(Function() f.DataGridView_Car.RowCount))
     End Sub
 
 End Class
