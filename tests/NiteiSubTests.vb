@@ -56,9 +56,8 @@ Public Class NiteiSubTests
     End Function
 
     ' The records a schedule needs, entered through the program's screens: day classes (初期›管理ステータス), type-A
-    ' products marked for the schedule (初期›商品管理), customers (台帳›取引先), sites (台帳›現場), staff (台帳›社員).
-    ' Vehicles go in through the TableAdapter of J_CAR with the code the vehicle screen gives: that screen does not
-    ' save a new vehicle's fields under Mono yet.
+    ' products marked for the schedule (初期›商品管理), customers (台帳›取引先), sites (台帳›現場), staff (台帳›社員) and
+    ' vehicles (台帳›車両).
     Private Shared Sub Setup()
         StartMain()
         UI(Sub()
@@ -120,23 +119,20 @@ Public Class NiteiSubTests
                    sy.TextBox_Name_Furi.Text = p(1)
                    sy.Button_Save.PerformClick()
                Next
-               Dim cars As New PRIVIVEXDataSet
-               Dim n = 0
+               Main().ToolStripMenuItem_Car_Mst.PerformClick()
+               Dim car = Main().MDIChild_Car
                For Each d In {"2tトラック|品川100あ1111", "2tトラック|品川100あ2222", "4tトラック|品川100い3333"}
                    Dim p = d.Split("|"c)
-                   n += 1
-                   Dim r = cars.J_CAR.NewRow()
-                   r("CAR_CODE") = Serial_Make("C", n) : r("CAR_TYPE") = p(0) : r("CAR_NO") = p(1)
-                   r("HISTORY_FLG") = "0" : r("DIVISION_FLG") = "0" : r("ENTRY_DAY") = Now
-                   cars.J_CAR.Rows.Add(r)
+                   car.Button_Add.PerformClick()
+                   TypeInto(car.ComboBox_Car_Type, p(0))
+                   TypeInto(car.TextBox_Car_No, p(1))
+                   car.Button_Save.PerformClick()
                Next
-               Call New PRIVIVEXDataSetTableAdapters.J_CARTableAdapter().Update(cars.J_CAR)
            End Sub)
         Messages.Clear()
     End Sub
 
-    ' 環境設定 with 備品 and 下請 in use; the equipment (移動品) goes in through the TableAdapter of J_BIHIN with the code the
-    ' equipment screen gives.
+    ' 環境設定 with 備品 and 下請 in use, and two pieces of movable equipment (移動品) entered through 台帳›備品.
     Private Shared Sub EquipmentAndSubcontractorsInUse()
         UI(Sub()
                Main().環境設定ToolStripMenuItem.PerformClick()
@@ -146,14 +142,15 @@ Public Class NiteiSubTests
                js.CheckBox_USE_Sitauke.Checked = True
                js.ValidateChildren()
                js.Button4.PerformClick()
-               Dim data As New PRIVIVEXDataSet
+               Main().ToolStripMenuItem4.PerformClick()
+               Dim eq = Main().MDIChild_Bihin
                For n = 1 To 2
-                   Dim r = data.J_BIHIN.NewRow()
-                   r("BIHIN_CODE") = Serial_Make("B", n) : r("BIHIN_TYPE") = "移動品" : r("BIHIN_NAME") = "足場" : r("BIHIN_NO") = "A-" & n
-                   r("HISTORY_FLG") = "0" : r("DIVISION_FLG") = "0" : r("ENTRY_DAY") = Now
-                   data.J_BIHIN.Rows.Add(r)
+                   eq.Button_Add.PerformClick()
+                   TypeInto(eq.ComboBox_Bihin_Type, "移動品")
+                   TypeInto(eq.ComboBox_Bihin_Name, "足場")
+                   TypeInto(eq.TextBox_Bihin_No, "A-" & n)
+                   eq.Button_Save.PerformClick()
                Next
-               Call New PRIVIVEXDataSetTableAdapters.J_BIHINTableAdapter().Update(data.J_BIHIN)
            End Sub)
         Messages.Clear()
     End Sub
