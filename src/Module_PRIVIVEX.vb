@@ -1693,7 +1693,7 @@ Module Module_PRIVIVEX
                 Else
                 End If
                 '-----------------
-            Else
+            ElseIf fObj.Parent IsNot Nothing Then
                 If size_x > fObj.Parent.Width Then
                     loc_x = 0
                 ElseIf size_x + loc_x > fObj.Parent.Width Then

@@ -248,6 +248,54 @@ Public Class NiteiCloseTests
            End Sub)
     End Sub
 
+    ' J70/J71: 請求書発行 finds the closed job's billing lines of the chosen customer in the period, with subtotal, tax
+    ' (ZALREVAN_SYSTEM's 10 %) and total; 「印刷画面」 hands the lines, the company of 環境設定 and the totals to the
+    ' invoice report, a second time too. Without a customer chosen, or without dates, the print screen refuses.
+    <Fact>
+    Public Sub BillingLinesOfTheClosedJobReachTheInvoice()
+        Dim r = Scenario()
+        Dim f = Open(r.Schedule)
+        UI(Sub()
+               Click(f.Button_Genba_End)
+               Click(f.Button_Data_Write)
+               Main().環境設定ToolStripMenuItem.PerformClick()
+               Dim settings = Application.OpenForms.OfType(Of Form_J_SET)().Last()
+               settings.TextBox_Kaisya_Name.Text = "ザルレバン工業"
+               settings.TextBox_Furi1.Text = "みずほ銀行 本店 普通 1234567"
+               settings.ValidateChildren()
+               settings.Button4.PerformClick()
+           End Sub)
+        Messages.Clear()
+        Dim reports As New List(Of CrystalDecisions.CrystalReports.Engine.ReportClass)
+        UI(Sub()
+               Main().ToolStripButton_Seikyu.PerformClick()
+               Dim sel = Main().MDIChild_Seikyu
+               sel.DateTimePicker_K_ST.Value = #5/1/2026#
+               sel.DateTimePicker_K_ED.Value = #5/31/2026#
+               Click(sel.Button_Data_W)
+               Click(sel.Button_Print)
+               sel.ComboBox_Kaisya.SelectedItem = sel.ComboBox_Kaisya.Items.Cast(Of String)().Single(Function(i) i.StartsWith(r.Customer & "]"))
+               Assert.Equal({"15000", "19000", "32000"}, Column(sel.DataGridView_Seikyu, "SE_GOUKEI").OrderBy(Function(x) x))
+               Assert.Equal({"66000", "6600", "72600"}, {sel.TextBox_Kei.Text, sel.TextBox_Zei.Text, sel.TextBox_Goukei.Text})
+               For i = 1 To 2
+                   Click(sel.Button_Print)
+                   Dim print = Application.OpenForms.OfType(Of Form_Seikyu_Print)().Last()
+                   reports.Add(print.CrystalReportViewer1.ReportSource)
+                   print.Close()
+               Next
+               PRIVIVEX.Module_PRIVIVEX.sPri_DayS = ""
+               PRIVIVEX.Module_PRIVIVEX.sPri_DayE = ""
+               Call New Form_Seikyu_Print().Show()
+           End Sub)
+        Assert.Equal({"検索読込終了", "印刷明細が選択されていません。", "日付設定が不備です！"}, Messages)
+        For Each report In reports
+            Assert.Equal({"15000", "19000", "32000"}, report.DataSourceTable.Rows.Cast(Of DataRow)().Select(Function(x) CStr(x("GOUKEI"))).OrderBy(Function(x) x))
+            Assert.Equal("ザルレバン工業", report.ParameterValues("Para_Kaisya"))
+            Assert.Equal("みずほ銀行 本店 普通 1234567", report.ParameterValues("Para_FURIKOMI1"))
+            Assert.Equal({"66000", "6600", "72600"}, {report.ParameterValues("Para_Kei"), report.ParameterValues("Para_Syouhi"), report.ParameterValues("Para_Goukei")})
+        Next
+    End Sub
+
     '---------------------------------------------------------------------------------------------------------------
     ' Entering the records through the program's screens.
 

@@ -190,8 +190,8 @@ Namespace PRIVIVEXDataSetTableAdapters
             Me._commandCollection(0).CommandText = "SELECT ID, MAIN_KEY, RENBAN, NITEI_CODE, TORIHIKI_CODE, GENBA_CODE, MOTO_CODE, E" & _
                 "NTRY_DAY, SET_DAY, DAY_CLASS, TIME_START, TIME_END, HIN_NAME, SAGYO, TANKA, KOSU" & _
                 ", GOUKEI, TORIHIKI_NAME, GENBA_NAME, BUNRUI, SAGYO2, Sort1, Sort2 FROM N_SEIKYU " & _
-                "WHERE (SET_DAY >= ?) AND (SET_DAY <= ?) AND (TORIHIKI_CODE = ?) AND (GENBA_CODE " & _
-                "= ?)"
+                "WHERE (SET_DAY >= ?) AND (SET_DAY <= ?) AND (? IN ('', TORIHIKI_CODE)) AND (? IN ('', " & _
+                "GENBA_CODE))"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SET_DAY", Global.System.Data.OleDb.OleDbType.VarWChar, 10, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SET_DAY", Global.System.Data.DataRowVersion.Current, false, Nothing))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.OleDb.OleDbParameter("SET_DAY1", Global.System.Data.OleDb.OleDbType.VarWChar, 10, Global.System.Data.ParameterDirection.Input, CType(0,Byte), CType(0,Byte), "SET_DAY", Global.System.Data.DataRowVersion.Current, false, Nothing))
