@@ -876,11 +876,10 @@ Public Class Form_Main
     Private Sub Db_Bak_Copy()
         Dim aa As String
         Dim bb As String
-        aa = Now
-        ' The name takes characters 1-4, 6-7, 9-10, 12-13 and 15-16 of Now as a string. This
-        ' assumes a yyyy/MM/dd HH:mm:ss layout, which gives "PRIVIVEX-" plus twelve digits down to
-        ' the minute, for example PRIVIVEX-202401010930.mdb. A different date layout picks up
-        ' other characters.
+        aa = Format(Now, "yyyy/MM/dd HH:mm:ss")
+        ' The name takes characters 1-4, 6-7, 9-10, 12-13 and 15-16 of Now in the yyyy/MM/dd HH:mm:ss
+        ' layout, which gives "PRIVIVEX-" plus twelve digits down to the minute at any hour, for
+        ' example PRIVIVEX-202401010930.mdb.
         bb = "PRIVIVEX-" + Mid(aa, 1, 4) + Mid(aa, 6, 2) + Mid(aa, 9, 2) + Mid(aa, 12, 2) + Mid(aa, 15, 2) + ".mdb"
         ' Because the name stops at the minute, a second backup in the same minute deletes and
         ' replaces the first.

@@ -181,15 +181,26 @@ Public Class MainTests
     End Sub
 
     ' J4: バックアップ copies PRIVIVEX.mdb, held open by the program, to BACKUP\PRIVIVEX-yyyyMMddHHmm.mdb with every
-    ' committed row (those of the TableAdapters and of the module's connection); a second one in the same minute
-    ' replaces it.
+    ' committed row (those of the TableAdapters and of the module's connection), also before 10:00 (the clock is set
+    ' to 5 o'clock through the local time zone); a second one in the same minute replaces it.
     <Fact>
     Public Sub BackupCopiesTheOpenDatabase()
         Dim main = StartMain()
         Settings(main, "青葉商事")
-        UI(Sub() main.バックアップToolStripMenuItem.PerformClick())
+        Dim zone = Environment.GetEnvironmentVariable("TZ"), offset = (29 - Date.UtcNow.Hour) Mod 24
+        Environment.SetEnvironmentVariable("TZ", "Etc/GMT" & If(offset > 14, "+" & (24 - offset), "-" & offset))
+        TimeZoneInfo.ClearCachedData()
+        Dim hour As String
+        Try
+            UI(Sub() main.バックアップToolStripMenuItem.PerformClick())
+            hour = Now.ToString("yyyyMMddHH")
+        Finally
+            Environment.SetEnvironmentVariable("TZ", zone)
+            TimeZoneInfo.ClearCachedData()
+        End Try
         Dim name = Text.RegularExpressions.Regex.Match(Messages.Last(), "^旧データは(PRIVIVEX-\d{12}\.mdb)で保存しました。$").Groups(1).Value
-        Assert.Equal("PRIVIVEX-" & Now.ToString("yyyyMMddHH"), name.Substring(0, 19))
+        Assert.Equal("PRIVIVEX-" & hour, name.Substring(0, 19))
+        Assert.EndsWith("05", hour)
         Dim copy = Path.Combine(BackupFolder, name)
         Assert.Equal("青葉商事", QueryFile(copy, "SELECT JISYA_NAME FROM J_KAISYA").Rows(0)(0))
         Assert.Equal(1, QueryFile(copy, "SELECT * FROM WIN_SET WHERE WIN_NAME='Form_J_SET'").Rows.Count)
