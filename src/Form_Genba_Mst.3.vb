@@ -258,7 +258,7 @@ Partial Public Class Form_Genba_Mst
 
     End Sub
 
-    Private Sub TextBox_Genba_Code_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Genba_Code.TextChanged
+    Private Sub TextBox_Genba_Code_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Genba_Code.TextChanged, TextBox_Torihiki_Code.TextChanged
         Filter_Cng()
 
     End Sub

@@ -8,12 +8,14 @@ Public Class CarBihinTests
         GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {Message.Create(c.Handle, &H7B, c.Handle, New IntPtr(-1))})
     End Sub
 
-    ' Quits the program and starts it again on the same database.
+    ' Quits the program and starts it again on the same database (with no data folder until Form_Main's Load sets it,
+    ' as in a new process).
     Private Shared Function Restart() As PRIVIVEX.Form_Main
         UI(Sub()
                PRIVIVEX.My.MyProject.Forms.Form_Main.Close()
                PRIVIVEX.My.MyProject.Forms.Form_Main = Nothing
            End Sub)
+        PRIVIVEX.Module_PRIVIVEX.FilePath = Nothing
         Return UI(Function()
                       Dim main = PRIVIVEX.My.MyProject.Forms.Form_Main
                       main.Show()

@@ -69,7 +69,7 @@ Public Class GenbaTests
                       Dim g = main.MDIChildGenba
                       g.Button_Add.PerformClick()
                       Dim code = g.TextBox_Genba_Code.Text
-                      PickCustomer(g, customer)
+                      PickCustomer(g.Button_Kaisya, customer)
                       TypeInto(g.TextBox_Genba_Name, name)
                       TypeInto(g.TextBox14, furi)
                       TypeInto(g.TextBox_Jyusho1, address)
@@ -82,8 +82,8 @@ Public Class GenbaTests
     End Function
 
     ' 社名/事業所 opens the customer selection dialog; a double-click on the customer's row hands it back.
-    Private Shared Sub PickCustomer(ByVal g As PRIVIVEX.Form_Genba_Mst, ByVal customer As String)
-        g.Button_Kaisya.PerformClick()
+    Private Shared Sub PickCustomer(ByVal kaisya As Button, ByVal customer As String)
+        kaisya.PerformClick()
         Dim sel = Application.OpenForms.OfType(Of PRIVIVEX.Form_N_Torihiki_Sel)().Last(Function(f) f.Visible)
         Dim row = sel.DataGridView_Torihiki.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = customer)
         Raise(sel, "DataGridView_Torihiki_CellMouseDoubleClick", New DataGridViewCellMouseEventArgs(1, row.Index, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
@@ -201,12 +201,27 @@ Public Class GenbaTests
         Assert.Equal("赤坂支店,川崎工場", shown(5))
     End Sub
 
-    ' J42: 新規追加 gives the next G code; the customer comes from the selection dialog; 保存 writes the site. An edit
+    ' J42: 新規追加 gives the next G code; the customer comes from the selection dialog; 保存 writes the site. The
+    ' 主担当/担当2/担当3 lists of the site shown offer its own customer's contacts (registered in 担当者). An edit
     ' (address, 稼働区分 with its day class's default times) is saved; 削除 flags the site, which 保存 writes and the
     ' list then hides unless 削除データ表示 is ticked.
     <Fact>
     Public Sub SiteIsRegisteredEditedAndDeleted()
         Dim main = Start()
+        ' A contact of each customer through 台帳›担当者; then 台帳›現場 again.
+        UI(Sub()
+               main.ToolStripMenuItem2.PerformClick()
+               Dim t = main.MDIChildTantou
+               For Each d In {"山田建設|山田太郎|ヤマダタロウ", "加藤工業|加藤花子|カトウハナコ"}
+                   Dim p = d.Split("|"c)
+                   t.Button_Add.PerformClick()
+                   PickCustomer(t.Button_Kaisya, p(0))
+                   TypeInto(t.TextBox_Tantou_Name, p(1))
+                   TypeInto(t.TextBox_Tantou_Furi, p(2))
+                   t.Button_Save.PerformClick()
+               Next
+               main.ToolStripMenuItem3.PerformClick()
+           End Sub)
         Dim codes = {AddSite(main, "山田建設", "本社ビル", "ホンシャビル", "東京都千代田区1-1"),
                      AddSite(main, "加藤工業", "青葉倉庫", "アオバソウコ", "横浜市青葉区2-2")}
         Assert.Equal({"G" & Year & "0001", "G" & Year & "0002"}, codes)
@@ -214,6 +229,8 @@ Public Class GenbaTests
                       "G" & Year & "0002|T" & Year & "0002|加藤工業|青葉倉庫|アオバソウコ|横浜市青葉区2-2|田中|0|0"},
                      Rows("SELECT GENBA_CODE, TORIHIKI_CODE, TORIHIKI_NAME, GENBA_NAME, GENBA_FURI, GENBA_JYUSYO, TANTOU_NAME1, HISTORY_FLG, DIVISION_FLG FROM T_GENBA WHERE ENTRY_DAY IS NOT NULL ORDER BY GENBA_CODE"))
         Dim g = SelectSite(main, "本社ビル")
+        Dim contacts = Function() UI(Function() String.Join(",", {g.ComboBox_Tantou1, g.ComboBox_Tantou2, g.ComboBox_Tantou3}.Select(Function(c) String.Join("/", c.Items.Cast(Of String)()))))
+        Dim first = contacts()
         Dim times = UI(Function()
                            TypeInto(g.TextBox_Jyusho1, "東京都港区9-9")
                            g.ComboBox_Kadou_kubun.SelectedItem = "夜勤"
@@ -222,6 +239,7 @@ Public Class GenbaTests
                        End Function)
         Assert.Equal("20:00-05:00", times)
         SelectSite(main, "青葉倉庫")
+        Assert.Equal({"山田太郎,山田太郎,山田太郎", "加藤花子,加藤花子,加藤花子"}, {first, contacts()})
         Dim lists = UI(Function()
                            g.Button_Del.PerformClick()
                            g.Button_Save.PerformClick()
@@ -245,7 +263,7 @@ Public Class GenbaTests
                g.Button_Add.PerformClick()
                g.Button_Save.PerformClick()
                TypeInto(g.TextBox_Genba_Name, "本社ビル")
-               PickCustomer(g, "山田建設")
+               PickCustomer(g.Button_Kaisya, "山田建設")
                TypeInto(g.ComboBox_Tantou1, "田中")
                TypeInto(g.TextBox_Jyusho1, "東京都千代田区1-1")
                TypeInto(g.ComboBox_Start, "25:99")

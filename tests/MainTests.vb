@@ -13,6 +13,7 @@ Public Class MainTests
         PRIVIVEX.Module_PRIVIVEX.BAN_ID = Nothing : PRIVIVEX.Module_PRIVIVEX.BAN_Pass = Nothing
         PRIVIVEX.Module_PRIVIVEX.BAN_INS_DAY = Nothing : PRIVIVEX.Module_PRIVIVEX.LOGIN_Pass = Nothing
         PRIVIVEX.Module_PRIVIVEX.BAN_Share_FLG = Nothing : PRIVIVEX.Module_PRIVIVEX.BAN_Use_FLG = Nothing
+        PRIVIVEX.Module_PRIVIVEX.FilePath = Nothing
         Return UI(Function()
                       Dim main = PRIVIVEX.My.MyProject.Forms.Form_Main
                       main.Show()

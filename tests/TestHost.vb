@@ -101,6 +101,9 @@ Public Module TestHost
     ''' database files as the build makes them; the folder is the current directory and |DataDirectory|.
     ''' </summary>
     Public Sub Fresh()
+        ' No data folder until Form_Main's Load sets it, as in a new process: the forms that Form_Main makes (here too,
+        ' when the previous one is disposed) look for none.
+        PRIVIVEX.Module_PRIVIVEX.FilePath = Nothing
         UI(Sub()
                If PRIVIVEX.My.MyProject.Forms.m_Form_Main IsNot Nothing Then PRIVIVEX.My.MyProject.Forms.Form_Main.Close()
                PRIVIVEX.My.MyProject.Forms.Form_Main = Nothing
