@@ -14,6 +14,18 @@ Public Class TorihikiTests
         Return e.CellStyle.BackColor.Name
     End Function
 
+    ' Whether each row's first cell shows text when the grid draws itself: pixels inside the cell other than its
+    ' background. (System.Drawing's Bitmap is made by name: the program's Bitmap stand-in takes the name here.)
+    Private Shared Function TextDrawn(ByVal grid As DataGridView) As Boolean()
+        Dim picture As Object = Activator.CreateInstance(GetType(Drawing.Image).Assembly.GetType("System.Drawing.Bitmap"), grid.Width, grid.Height)
+        grid.DrawToBitmap(picture, New Drawing.Rectangle(0, 0, grid.Width, grid.Height))
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r)
+                                                              Dim cell = grid.GetCellDisplayRectangle(0, r.Index, False)
+                                                              Dim back As Integer = picture.GetPixel(cell.X + 2, cell.Y + 2).ToArgb()
+                                                              Return Enumerable.Range(cell.X + 2, cell.Width - 4).Any(Function(x) Enumerable.Range(cell.Y + 2, cell.Height - 4).Any(Function(y) picture.GetPixel(x, y).ToArgb() <> back))
+                                                          End Function).ToArray()
+    End Function
+
     ' The addresses that the code hands to the WebBrowser of each web view (Form_WEB_VIEW) opened from now on, in
     ' order, leaving out the home page that the view opens itself. Mono's WebBrowser has no engine here and drops them,
     ' so its host is wrapped, as the view joins the main window, in a proxy that notes each address handed on.
@@ -116,6 +128,8 @@ Public Class TorihikiTests
         UI(Sub() f.CheckBox_List_All.Checked = True)
         Assert.Equal({"加藤商事", "木村建設"}, GridNames(f))
         Assert.Equal({"Red", "White"}, UI(Function() {PaintedColour(f.DataGridView_Torihiki, 0), PaintedColour(f.DataGridView_Torihiki, 1)}))
+        ' The names can be read in the list as it is drawn.
+        Assert.Equal({True, True}, UI(Function() TextDrawn(f.DataGridView_Torihiki)))
     End Sub
 
     ' J32: a new customer gets the next T code of the year and is saved only with its name, furigana and TEL1; a second

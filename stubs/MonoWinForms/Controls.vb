@@ -19,6 +19,10 @@
 '   first on top), as .NET stacks them; Mono leaves a navigator docked at the top of a form above the controls added
 '   before it, so the buttons that the designer put on the navigator's strip (担当者's 新規追加, 保存, キャンセル, 削除)
 '   cannot be seen or clicked.
+' - DataGridViewTextBoxColumn: its cells draw their text with .NET's flags, on one line unless the style wraps. Mono's
+'   draws it as a text box does (TextFormatFlags.TextBoxControl), which GDI+ takes as LineLimit: no line is drawn that
+'   the cell's text area (3 pixels less than the cell) cannot hold whole. A 9 pt cell font (取引先's grids) is Noto Sans
+'   CJK here, whose line of 17.4 pixels outgrows the 17 of a 21-pixel row, so those grids showed no text at all.
 Namespace Global.System.Windows.Forms
     Public Class TabControl
         Inherits Global.MonoWinForms.FrameworkTabControl
@@ -91,6 +95,30 @@ Namespace Global.System.Windows.Forms
             If ContextMenuStrip IsNot Nothing Then ContextMenu = Nothing
             MyBase.OnContextMenuStripChanged(e)
         End Sub
+    End Class
+
+    Public Class DataGridViewTextBoxColumn
+        Inherits Global.MonoWinForms.FrameworkDataGridViewTextBoxColumn
+
+        Public Sub New()
+            CellTemplate = New TextBoxCell()
+        End Sub
+
+        Private Class TextBoxCell
+            Inherits Global.System.Windows.Forms.DataGridViewTextBoxCell
+
+            Private Shared ReadOnly AlignmentToFlags As Global.System.Reflection.MethodInfo = GetType(Global.System.Windows.Forms.DataGridViewCell).GetMethod("AlignmentToFlags", Global.System.Reflection.BindingFlags.NonPublic Or Global.System.Reflection.BindingFlags.Instance)
+
+            ' Mono's painting with the text left out, then the text in the box where Mono puts it.
+            Protected Overrides Sub Paint(ByVal graphics As Global.System.Drawing.Graphics, ByVal clipBounds As Global.System.Drawing.Rectangle, ByVal cellBounds As Global.System.Drawing.Rectangle, ByVal rowIndex As Integer, ByVal cellState As Global.System.Windows.Forms.DataGridViewElementStates, ByVal value As Object, ByVal formattedValue As Object, ByVal errorText As String, ByVal cellStyle As Global.System.Windows.Forms.DataGridViewCellStyle, ByVal advancedBorderStyle As Global.System.Windows.Forms.DataGridViewAdvancedBorderStyle, ByVal paintParts As Global.System.Windows.Forms.DataGridViewPaintParts)
+                MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, cellState, value, formattedValue, errorText, cellStyle, advancedBorderStyle, paintParts And Not Global.System.Windows.Forms.DataGridViewPaintParts.ContentForeground)
+                If IsInEditMode OrElse (paintParts And Global.System.Windows.Forms.DataGridViewPaintParts.ContentForeground) = 0 OrElse formattedValue Is Nothing Then Exit Sub
+                Dim borders = BorderWidths(advancedBorderStyle)
+                Dim box As New Global.System.Drawing.Rectangle(cellBounds.X + borders.X + cellStyle.Padding.Left, cellBounds.Y + borders.Y + cellStyle.Padding.Top + 1, cellBounds.Width - borders.Right - cellStyle.Padding.Horizontal - 2, cellBounds.Height - borders.Bottom - cellStyle.Padding.Vertical - 3)
+                Dim flags = Global.System.Windows.Forms.TextFormatFlags.EndEllipsis Or CType(AlignmentToFlags.Invoke(Me, New Object() {cellStyle.Alignment}), Global.System.Windows.Forms.TextFormatFlags) Or If(cellStyle.WrapMode = Global.System.Windows.Forms.DataGridViewTriState.True, Global.System.Windows.Forms.TextFormatFlags.WordBreak, Global.System.Windows.Forms.TextFormatFlags.SingleLine)
+                If box.Width > 0 AndAlso box.Height > 0 Then Global.System.Windows.Forms.TextRenderer.DrawText(graphics, formattedValue.ToString(), cellStyle.Font, box, If(Selected, cellStyle.SelectionForeColor, cellStyle.ForeColor), flags)
+            End Sub
+        End Class
     End Class
 
     Public Class BindingNavigator

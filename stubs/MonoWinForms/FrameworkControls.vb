@@ -18,6 +18,10 @@ Namespace MonoWinForms
         Inherits System.Windows.Forms.TextBox
     End Class
 
+    Public Class FrameworkDataGridViewTextBoxColumn
+        Inherits System.Windows.Forms.DataGridViewTextBoxColumn
+    End Class
+
     Public Class FrameworkBindingNavigator
         Inherits System.Windows.Forms.BindingNavigator
 
