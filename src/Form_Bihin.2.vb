@@ -22,6 +22,8 @@ Partial Public Class Form_Bihin
         Me.Visible = False
     End Sub
 
+    Private bSansyo As Boolean = False
+
     Public Sub Form_Init(ByVal fMode As String, ByVal sCode As String)
 
         ' Setting index 0 can raise SelectedIndexChanged, which rebuilds the filter. The branches
@@ -42,6 +44,7 @@ Partial Public Class Form_Bihin
             ' Only the History_Flg condition is kept here, so a type selected earlier does not
             ' stop Find from reaching the requested code. Find returns -1 when the code is not in
             ' the filtered list.
+            bSansyo = True
             BindingSource_Bihin.Filter = "History_Flg='0'"
             Dim iNo As Integer = BindingSource_Bihin.Find("BIHIN_CODE", sCode)
             If 0 <= iNo Then
@@ -49,6 +52,7 @@ Partial Public Class Form_Bihin
             Else
                 MsgBox("備品情報が有りません！" & vbCrLf & "コード[" & sCode & "]")
             End If
+            bSansyo = False
         End If
     End Sub
 
@@ -138,14 +142,16 @@ Partial Public Class Form_Bihin
  
         ' The filter is rebuilt from scratch on every call, so conditions never pile up. Quotes
         ' are doubled to keep the DataView expression valid.
-        BindingSource_Bihin.Filter = "History_Flg='0'"
-        If strBIHIN_TYPE <> "" Then
-            BindingSource_Bihin.Filter &= " And BIHIN_TYPE='" & strBIHIN_TYPE.Replace("'", "''") & "'"
-        End If
+        If Not bSansyo Then
+            BindingSource_Bihin.Filter = "History_Flg='0'"
+            If strBIHIN_TYPE <> "" Then
+                BindingSource_Bihin.Filter &= " And BIHIN_TYPE='" & strBIHIN_TYPE.Replace("'", "''") & "'"
+            End If
 
-        '区分内容 0=自社 1=協力会社
-        If CheckBox_List_All.Checked = False Then
-            BindingSource_Bihin.Filter &= " And Division_Flg='0'"
+            '区分内容 0=自社 1=協力会社
+            If CheckBox_List_All.Checked = False Then
+                BindingSource_Bihin.Filter &= " And Division_Flg='0'"
+            End If
         End If
 
         '写真データ
@@ -156,8 +162,11 @@ Partial Public Class Form_Bihin
                 strFileNameS = FilePath + strFileName
             End If
         End If
-        Dim oImage As New Bitmap(strFileNameS)
-        PictureBox_Bihin.Image = oImage
+        Dim oOld As Image = PictureBox_Bihin.Image
+        Using oImage As New Bitmap(strFileNameS)
+            PictureBox_Bihin.Image = New Bitmap(oImage)
+        End Using
+        If oOld IsNot Nothing Then oOld.Dispose()
 
     End Sub
 
@@ -359,6 +368,7 @@ Partial Public Class Form_Bihin
     Private Sub Button_T_UP_Click(sender As Object, e As EventArgs) Handles Button_T_UP.Click
         ' Only J_SYOHIN_USE is written here. Filter_Cng then refetches both grids from the
         ' database.
+        BindingSource_Tanka.EndEdit()
         Me.TableAdapter_J_SYOHIN_USE.Update(Me.PriviVexDataSet1.J_SYOHIN_USE)
 
         Filter_Cng()
