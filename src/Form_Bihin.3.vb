@@ -286,7 +286,7 @@ Partial Public Class Form_Bihin
         keepPosition = BindingSource_Bihin.Find("BIHIN_CODE", wkStr)
         ' Find returns -1 when the code is not found. In that case the position stays where Fill
         ' left it.
-        If keepPosition > 0 Then
+        If keepPosition >= 0 Then
             BindingSource_Bihin.Position = keepPosition
         End If
         Bottun_Ok()
