@@ -94,8 +94,15 @@ Partial Public Class Form_Car
                 Syori_URL = FilePath & File_Name
             End If
         End If
-        Dim bmp As New Bitmap(Syori_URL)
+        Dim oldImage As Image = PictureBox_Car.Image
+        Dim bmp As Bitmap
+        Using srcBmp As New Bitmap(Syori_URL)
+            bmp = New Bitmap(srcBmp)
+        End Using
         PictureBox_Car.Image = bmp
+        If oldImage IsNot Nothing Then
+            oldImage.Dispose()
+        End If
     End Sub
 
     Private Sub BindingSource_Car_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingSource_Car.PositionChanged
