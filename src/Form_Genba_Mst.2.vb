@@ -272,7 +272,9 @@ Partial Public Class Form_Genba_Mst
         Call Sagyo_Puru_Set()               'A165 元請事業所 2014.09.23
 
 
-        Call Mst_Filter_Cng()
+        If w_tCode & w_gCode = "" Then
+            Call Mst_Filter_Cng()
+        End If
 
     End Sub
     Private Sub Mst_Filter_Cng()
