@@ -128,7 +128,7 @@ Partial Public Class Form_NITEI
     ''' </summary>
     Private Sub Button_Map_View2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Map_View2.Click
         If TextBox_Jyusyo.Text <> "" Then
-            Dim uriString As String = "http://map.goo.ne.jp/search.php?MT=" & TextBox_Jyusyo.Text & "&sw=0&from=web"
+            Dim uriString As String = "http://map.goo.ne.jp/search.php?MT=" & Uri.EscapeDataString(TextBox_Jyusyo.Text) & "&sw=0&from=web"
 
             ' Each click creates a new window and replaces Form_Main.MDIChildWeb. Earlier windows
             ' stay open but are no longer referenced there.
@@ -186,7 +186,7 @@ Partial Public Class Form_NITEI
                 End If
 
                 For i = 0 To M - 1
-                    SumData = SumData + Convert.ToInt16(arr(pos + i))
+                    SumData = SumData & Convert.ToInt16(arr(pos + i))
                 Next
 
                 pos += 16
@@ -338,7 +338,7 @@ Partial Public Class Form_NITEI
         Dim Tantou As String = ""
 
         If V.Name = "DataGridView_Car" Then
-            If DataGridView_Car.CurrentRow.Index >= 0 Then
+            If DataGridView_Car.CurrentRow IsNot Nothing AndAlso DataGridView_Car.CurrentRow.Index >= 0 Then
 
                 '車両コードの取得
                 CAR_CODE = DataGridView_Car.CurrentRow.Cells("YC_CAR_CODE").Value
@@ -347,7 +347,7 @@ Partial Public Class Form_NITEI
 
             End If
         ElseIf V.Name = "DataGridView_Syain" Then
-            If DataGridView_Syain.CurrentRow.Index >= 0 Then
+            If DataGridView_Syain.CurrentRow IsNot Nothing AndAlso DataGridView_Syain.CurrentRow.Index >= 0 Then
                 '社員コードの取得
                 SYAIN_CODE = DataGridView_Syain.CurrentRow.Cells("YS_SYAIN_CODE").Value
 
@@ -355,19 +355,19 @@ Partial Public Class Form_NITEI
 
             End If
         ElseIf V.Name = "DataGridView_B_Move" Then
-            If DataGridView_B_Move.CurrentRow.Index >= 0 Then
+            If DataGridView_B_Move.CurrentRow IsNot Nothing AndAlso DataGridView_B_Move.CurrentRow.Index >= 0 Then
                 '備品コードの取得
                 Dim BIHIN_CODE As String = DataGridView_B_Move.CurrentRow.Cells("BIHIN_CODE").Value
                 Form_Main.Bihin_Open("参照", BIHIN_CODE)
             End If
         ElseIf V.Name = "DataGridView_Sitauke" Then
-            If DataGridView_Sitauke.CurrentRow.Index >= 0 Then
+            If DataGridView_Sitauke.CurrentRow IsNot Nothing AndAlso DataGridView_Sitauke.CurrentRow.Index >= 0 Then
                 '時受け取引先を開く
                 TORIHIKI_CODE = DataGridView_Sitauke.CurrentRow.Cells("YS_TORIHIKI_CODE").Value
                 Form_Main.Kaisya_Open("参照", TORIHIKI_CODE)
             End If
         ElseIf V.Name = "DataGridView_NITEI_VIEW" Then '予定表示の場合の処理
-            If DataGridView_NITEI_VIEW.CurrentRow.Index >= 0 Then
+            If DataGridView_NITEI_VIEW.CurrentRow IsNot Nothing AndAlso DataGridView_NITEI_VIEW.CurrentRow.Index >= 0 Then
                 NITEI_CODE = DataGridView_NITEI_VIEW.CurrentRow.Cells("NV_NITEI_CODE").Value
 
                 Form_Main.N_Yotei_SEL_Open("日程", "参照", NITEI_CODE, "")
