@@ -231,9 +231,9 @@ Partial Public Class Form_NITEI_Sub
                 E_time = CDate(Mid(sy_time, 1, 10) & " " & ComboBox_Uke_Jitu_Time_End.Text)
             Else
                 ' When the actual end sorts before the start, the shift ran past midnight, so the
-                ' end is put on the next day; e.g. 22:00 to 06:00 gives 8 hours. The first 11
-                ' characters of the shifted date are taken as the date plus its separating space.
-                E_time = CDate(Mid(CStr(DateAdd("d", 1, sy_time)), 1, 11) & ComboBox_Uke_Jitu_Time_End.Text)
+                ' end is put on the next day; e.g. 22:00 to 06:00 gives 8 hours. The end time is
+                ' read on the set day and then moved one day forward.
+                E_time = CDate(Mid(sy_time, 1, 10) & " " & ComboBox_Uke_Jitu_Time_End.Text).AddDays(1)
             End If
 
             Dim S_yTime As String
