@@ -88,8 +88,8 @@ Partial Public Class Form_NITEI_Sub
 
         '********* 車両を設定 *********
         If Syain_Name = "車両" Or Syain_Name = "車両SEL" Then
-            ' A vehicle must match the work item's product name. This is the only refusal that
-            ' returns "ERR". Every other refusal shows a message and returns "".
+            ' A vehicle must match the work item's product name. This refusal and a full
+            ' subcontractor slot return "ERR". Every other refusal shows a message and returns "".
             If Sagyo <> Syain_Uke_Name Then
                 MsgBox("車両の種類が違います！(" & Sagyo & "|" & Syain_Uke_Name & ")")
                 Yotei_Drop_Set = "ERR"
@@ -111,6 +111,7 @@ Partial Public Class Form_NITEI_Sub
 
             If TextBox_Yotei_Uke_Code.Text <> "" Then
                 MsgBox("下請を設定する空きが有りません！")
+                Yotei_Drop_Set = "ERR"
                 Exit Function
             End If
             If Uke_Data_Set() <> "" Then Exit Function
