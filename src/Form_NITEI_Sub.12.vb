@@ -14,7 +14,7 @@ Partial Public Class Form_NITEI_Sub
             MsgBox("日付が違います！[" & TextBox_N_Set_Day.Text & ":" & cDay & "]")
             Car_Data_Make = "ERR" : Exit Function
         End If
-        If Me.DataGridView_S_Yotei.CurrentRow.Index < 0 Then
+        If Me.DataGridView_S_Yotei.CurrentRow Is Nothing OrElse Me.DataGridView_S_Yotei.CurrentRow.Index < 0 Then
             MsgBox("作業予定が未設定です！")
             Car_Data_Make = "ERR" : Exit Function
         End If
@@ -125,7 +125,7 @@ Partial Public Class Form_NITEI_Sub
             Syain_Data_Make = "ERR" : Exit Function
         End If
 
-        If Me.DataGridView_S_Yotei.CurrentRow.Index < 0 Then
+        If Me.DataGridView_S_Yotei.CurrentRow Is Nothing OrElse Me.DataGridView_S_Yotei.CurrentRow.Index < 0 Then
             MsgBox("作業予定が未設定です！")
             Syain_Data_Make = "ERR" : Exit Function
         End If
@@ -257,7 +257,7 @@ Partial Public Class Form_NITEI_Sub
             Bihin_Data_Make = "ERR" : Exit Function
         End If
 
-        If Me.DataGridView_S_Yotei.CurrentRow.Index < 0 Then
+        If Me.DataGridView_S_Yotei.CurrentRow Is Nothing OrElse Me.DataGridView_S_Yotei.CurrentRow.Index < 0 Then
             MsgBox("作業予定が未設定です！")
             Bihin_Data_Make = "ERR" : Exit Function
         End If
@@ -418,9 +418,10 @@ Partial Public Class Form_NITEI_Sub
 
         For i = 0 To NbuaiRows.Length - 1
 
-            ' Only lines whose serial is exactly 7 characters are renumbered. Every other serial
-            ' is written as it stands.
-            If Len(NbuaiRows(i).Item("NOTHER_SERIAL")) = 7 Then
+            ' Only lines of this plan whose serial is the plan code plus four characters, as the
+            ' add button makes them, are renumbered. Every other serial, including the lines of
+            ' other plans of the day, is written as it stands.
+            If Len(NbuaiRows(i).Item("NOTHER_SERIAL")) = Len(sNITEI_CODE) + 4 AndAlso Mid(NbuaiRows(i).Item("NOTHER_SERIAL"), 1, Len(sNITEI_CODE)) = sNITEI_CODE Then
                 If IsDBNull(NbuaiRows(i).Item("NOTHER_GOUKEI")) = False Then
                     ' A zero total only warns. The line is still numbered and saved.
                     If NbuaiRows(i).Item("NOTHER_GOUKEI") = "0" Then MsgBox("その他に合計金額が0円が有ります")
