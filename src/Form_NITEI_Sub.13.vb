@@ -127,6 +127,9 @@ Partial Public Class Form_NITEI_Sub
 
         ' A row without a subcontractor name is removed without asking. A named row needs a Yes
         ' first. Removal is only in the binding until the table is saved.
+        If DataGridView_Sitauke.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         If IsDBNull(DataGridView_Sitauke.CurrentRow.Cells("YU_UKE_NAME").Value) Then
             BindingSource_N_SITAUKE.RemoveCurrent()
         Else
@@ -380,10 +383,10 @@ Partial Public Class Form_NITEI_Sub
             Else
                 ' Priority: closed (Cyan), then finished (LightCyan), then this schedule (Yellow),
                 ' then another schedule (LightYellow). Rows with no schedule code stay white.
-                If DataGridView_Sya.Rows(e.RowIndex).Cells("SYAIN_SHIME_FLG").Value = True Then
+                If IsDBNull(DataGridView_Sya.Rows(e.RowIndex).Cells("SYAIN_SHIME_FLG").Value) = False AndAlso DataGridView_Sya.Rows(e.RowIndex).Cells("SYAIN_SHIME_FLG").Value = True Then
                     e.CellStyle.BackColor = Color.Cyan
                 Else
-                    If DataGridView_Sya.Rows(e.RowIndex).Cells("SYAIN_END_FLG").Value = True Then
+                    If IsDBNull(DataGridView_Sya.Rows(e.RowIndex).Cells("SYAIN_END_FLG").Value) = False AndAlso DataGridView_Sya.Rows(e.RowIndex).Cells("SYAIN_END_FLG").Value = True Then
                         e.CellStyle.BackColor = Color.LightCyan
                     Else
                         If DataGridView_Sya.Rows(e.RowIndex).Cells("NITEI_CODE").Value = TextBox_N_NITEI_CODE.Text Then
