@@ -10,22 +10,22 @@ Partial Public Class Form_NITEI_Sub
         Dim vSybTORIHIKI_CODE As String
 
         If pName = "DataGridView_Car" Then                                                  '車両予定
-            If DataGridView_Car.CurrentRow.Index >= 0 Then
+            If DataGridView_Car.CurrentRow IsNot Nothing AndAlso DataGridView_Car.CurrentRow.Index >= 0 Then
                 vSybTORIHIKI_CODE = DataGridView_Car.CurrentRow.Cells("YC_CAR_CODE").Value
                 Form_Main.C_Yotei_Open("参照", vSybTORIHIKI_CODE)
             End If
         ElseIf pName = "DataGridView_Sya" Then                                              '社員予定
-            If DataGridView_Sya.CurrentRow.Index >= 0 Then
+            If DataGridView_Sya.CurrentRow IsNot Nothing AndAlso DataGridView_Sya.CurrentRow.Index >= 0 Then
                 vSybTORIHIKI_CODE = DataGridView_Sya.CurrentRow.Cells("YS_SYAIN_CODE").Value
                 Form_Main.SYAIN_OPEN("参照", vSybTORIHIKI_CODE)
             End If
         ElseIf pName = "DataGridView_B_Move" Then
-            If DataGridView_B_Move.CurrentRow.Index >= 0 Then                                    '備品
+            If DataGridView_B_Move.CurrentRow IsNot Nothing AndAlso DataGridView_B_Move.CurrentRow.Index >= 0 Then                                    '備品
                 vSybTORIHIKI_CODE = DataGridView_B_Move.CurrentRow.Cells("BI_BIHIN_CODE").Value
                 Form_Main.Bihin_Open("参照", vSybTORIHIKI_CODE)
             End If
         ElseIf pName = "DataGridView_Sitauke" Then
-            If DataGridView_Sitauke.CurrentRow.Index >= 0 Then                                  '下請け他
+            If DataGridView_Sitauke.CurrentRow IsNot Nothing AndAlso DataGridView_Sitauke.CurrentRow.Index >= 0 Then                                  '下請け他
                 vSybTORIHIKI_CODE = DataGridView_Sitauke.CurrentRow.Cells("NU_TORIHIKI_CODE").Value
                 Form_Main.Kaisya_Open("参照", vSybTORIHIKI_CODE)
             End If
@@ -296,7 +296,7 @@ Partial Public Class Form_NITEI_Sub
     Private Sub Button_Map_View2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Map_View2.Click              '地図
         Dim vSybURL As String
         If TextBox_Jyusyo.Text <> "" Then
-            vSybURL = "http://map.goo.ne.jp/search.php?MT=" + TextBox_Jyusyo.Text + "&sw=0&from=web"
+            vSybURL = "http://map.goo.ne.jp/search.php?MT=" + Uri.EscapeDataString(TextBox_Jyusyo.Text) + "&sw=0&from=web"
             ' Each click creates a new Form_WEB_VIEW and replaces the reference in
             ' Form_Main.MDIChildWeb. A map window opened earlier stays open.
             Form_Main.MDIChildWeb = New Form_WEB_VIEW
@@ -309,7 +309,7 @@ Partial Public Class Form_NITEI_Sub
     Private Sub Button_Map_View3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Map_View3.Click              '地図
         Dim vSybURL As String
         If TextBox_Syugou.Text <> "" Then
-            vSybURL = "http://map.goo.ne.jp/search.php?MT=" + TextBox_Syugou.Text + "&sw=0&from=web"
+            vSybURL = "http://map.goo.ne.jp/search.php?MT=" + Uri.EscapeDataString(TextBox_Syugou.Text) + "&sw=0&from=web"
             Form_Main.MDIChildWeb = New Form_WEB_VIEW
             Form_Main.MDIChildWeb.MdiParent = Form_Main
             Form_Main.MDIChildWeb.Show()
