@@ -321,9 +321,11 @@ Partial Public Class Form_NITEI_Sub
             Button_Genba.Enabled = False
             ComboBox_Genba_Name.Enabled = False
 
-            If DataGridView_Car.RowCount >= 0 Then
+            ' The grids are filtered to this entry's day before their rows are counted.
+            Filter_Cng()
+            If DataGridView_Car.RowCount > 0 Then
                 TabControl_Sel_Mode.SelectTab("車両")
-            ElseIf DataGridView_Sya.RowCount >= 0 Then
+            ElseIf DataGridView_Sya.RowCount > 0 Then
                 TabControl_Sel_Mode.SelectTab("社員")
             End If
         End If
