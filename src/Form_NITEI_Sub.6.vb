@@ -494,6 +494,16 @@ Partial Public Class Form_NITEI_Sub
 
         ' This must be set again because the staff pass left SY_OYA's value in SEI_BUNRUI.
         SEI_BUNRUI = "その他"
+        SEI_timeS = ""
+        SEI_timeE = ""
+        SEI_SAGYO2 = ""
+        MEI_NAME = ""
+        MEI_Zan_Time = ""
+        MEI_Money_Zan = 0
+        MEI_Cikoku_Time = ""
+        MEI_Money_Cikoku = 0
+        MEI_Add_Name = ""
+        MEI_Money_Add = 0
         cc = DataGridView_Other.RowCount
         For i = 0 To cc - 1
 
