@@ -438,10 +438,9 @@ Partial Public Class Form_NITEI_Sub
             If ComboBox_C_Jitu_Time_Start.Text <= ComboBox_C_Jitu_Time_End.Text Then
                 eDate = CDate(Mid(Kcode, 1, 10) & " " & ComboBox_C_Jitu_Time_End.Text)
             Else
-                ' The end is earlier than the start, so it falls on the next day. This relies on
-                ' the date's string form being a 10-character date followed by a space. Example:
+                ' The end is earlier than the start, so it falls on the next day. Example:
                 ' 08:00 to 01:00 gives 1020 minutes, 17 hours.
-                eDate = CDate(Mid(DateAdd("d", 1, Kcode), 1, 11) & ComboBox_C_Jitu_Time_End.Text)
+                eDate = DateAdd("d", 1, CDate(Mid(Kcode, 1, 10) & " " & ComboBox_C_Jitu_Time_End.Text))
                 '　　↑開始が08：00で終了が01：00の場合、１日足して開始日の日付に合わせないとシステム上はマイナス値になってしまう。
             End If
             ' Hours, possibly fractional: 08:00 to 17:30 gives 570 / 60 = 9.5.
@@ -464,7 +463,7 @@ Partial Public Class Form_NITEI_Sub
                 ComboBox_C_Zangyo_Time.Text = "0"
             End If
             '遅刻時間
-            If ComboBox_C_Start_Time.Text < ComboBox_C_Jitu_Time_Start.Text Then      '開始実績時間が開始予定時間より小さければ、開始時間から開始実績を引く
+            If ComboBox_C_Start_Time.Text <> "" And ComboBox_C_Start_Time.Text < ComboBox_C_Jitu_Time_Start.Text Then      '開始実績時間が開始予定時間より小さければ、開始時間から開始実績を引く
                 ComboBox_C_Chikoku_Time.Text = DateDiff("n", CDate(Kcode), sDate) / 60
             Else
                 ComboBox_C_Chikoku_Time.Text = "0"
