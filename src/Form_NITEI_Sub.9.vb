@@ -473,14 +473,14 @@ Partial Public Class Form_NITEI_Sub
             '名称２
             Val3 = ComboBox_NB_NAME2.Text
 
-            ' This price goes to CInt below without an IsNumeric check, so a non-numeric result
-            ' throws InvalidCastException there, unlike the other-item version.
+            ' This price goes to CInt below only after an IsNumeric check, so a non-numeric result
+            ' leaves the quantity alone, as in the other-item version.
             TextBox_NB_TANKA.Text = BW_Uri_TankaGET("MONEY_URI", Val1, Val5, Val2, Val4, Val3, "")
 
             '수량이 null 혹은 0 이고
             If TextBox_NB_KOSU.Text = "" Or TextBox_NB_KOSU.Text = "0" Then
                 '단가100000만원 이상은 거의없기 때문에 아마도 10000이상이면 수량에 1을 넣는다.
-                If CInt(TextBox_NB_TANKA.Text) > 10000 Then
+                If IsNumeric(TextBox_NB_TANKA.Text) AndAlso CInt(TextBox_NB_TANKA.Text) > 10000 Then
                     TextBox_NB_KOSU.Text = "1"
                 End If
             End If
