@@ -143,7 +143,7 @@ Public Class Form_N_Car_Sel
 
             postDate = DateTimePicker1.Value
             postType = DataGridView_CarSel.Rows(e.RowIndex).Cells("CAR_TYPE").Value
-            postNumber = DataGridView_CarSel.Rows(e.RowIndex).Cells("CAR_NO").Value
+            postNumber = Convert.ToString(DataGridView_CarSel.Rows(e.RowIndex).Cells("CAR_NO").Value)
             postCode = DataGridView_CarSel.Rows(e.RowIndex).Cells("CAR_CODE").Value
 
             If Form_Main.MDIChild_N_Sub.Car_Data_Make(postDate, postType, postNumber, postCode) = "" Then
