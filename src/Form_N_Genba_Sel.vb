@@ -7,12 +7,14 @@ Public Class Form_N_Genba_Sel
             Form_Main.ToolStripButton_Genba_Sel.Visible = True
             Me.TableAdapter_T_KAISYA.Fill(Me.PriviVexDataSet1.T_KAISYA)
             Dim S_torihiki_Code As String = Form_Main.MDIChild_N_Sub.TextBox_N_Torihiki_Code.Text
+            ' Setting this text raises TextChanged, which re-filters the company name before
+            ' the sites are filled.
+            Me.TextBox_Torihiki_Code.Text = S_torihiki_Code
             If S_torihiki_Code <> "" Then
-                ' Setting this text raises TextChanged, which re-filters the company name before
-                ' the sites are filled.
-                Me.TextBox_Torihiki_Code.Text = S_torihiki_Code
-                ' With an empty code, the site list stays as it was last filled.
                 Me.TableAdapter_T_GENBA.FillBy_tCode(Me.PriviVexDataSet1.T_GENBA, S_torihiki_Code)
+            Else
+                ' With an empty code, the site list is cleared.
+                Me.PriviVexDataSet1.T_GENBA.Clear()
             End If
         Else
             Form_Main.ToolStripButton_Genba_Sel.Checked = False
