@@ -115,9 +115,14 @@ Public Class Form_N_Syain_Sel
       ' A person with no photo name falls back to NOTHING.jpg in the same folder.
       FILE_NAME = FilePath & "NOTHING.jpg"
     End If
-    Dim image1 As New Bitmap(FILE_NAME)
+    Dim image1 As Bitmap
+    Using wSrc As New Bitmap(FILE_NAME)
+      image1 = New Bitmap(wSrc)
+    End Using
 
+    Dim oldImage As Image = PictureBox_Sya.Image
     PictureBox_Sya.Image = image1
+    If oldImage IsNot Nothing Then oldImage.Dispose()
 
   End Sub
 
