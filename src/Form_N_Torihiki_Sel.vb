@@ -1,5 +1,6 @@
 Public Class Form_N_Torihiki_Sel
     Dim motForm As String
+    Dim selFilter As String
 
     Private Sub Form_N_Torihiki_Sel_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         WIN_SAVE(Me)      '位置とサイズを保存
@@ -37,10 +38,11 @@ Public Class Form_N_Torihiki_Sel
         End If
 
         If motForm = "日程サブ" Then
-            Me.BindingSource_TORI.Filter = "Moto_Uke_Flg=True"
+            Me.BindingSource_TORI.Filter &= " And Moto_Uke_Flg=True"
         ElseIf motForm = "日程サブ・下請会社" Then
-            Me.BindingSource_TORI.Filter = "Sita_Uke_Flg=True"
+            Me.BindingSource_TORI.Filter &= " And Sita_Uke_Flg=True"
         End If
+        selFilter = Me.BindingSource_TORI.Filter
     End Sub
 
     '***************************************************************
@@ -135,9 +137,9 @@ Public Class Form_N_Torihiki_Sel
                 filtStr = "HONTEN_FURI >= '" + index + "' And HONTEN_FURI < '" + next_one + "'"
             End If
         End If
-        ' This replaces the whole filter, including the one set in Load and the designer's
-        ' DIVISION_FLG condition.
-        Me.BindingSource_TORI.Filter = "History_Flg='0'"
+        ' The tab's range is added to the filter set in Load (the designer's DIVISION_FLG condition
+        ' and the caller's flag).
+        Me.BindingSource_TORI.Filter = selFilter
         If filtStr <> "" Then
             Me.BindingSource_TORI.Filter += " And " + filtStr
         End If
@@ -181,7 +183,7 @@ Public Class Form_N_Torihiki_Sel
     Private Sub BindingNavigatorMoveFirstItem_Paint(sender As Object, e As PaintEventArgs) Handles BindingNavigatorMoveFirstItem.Paint
         ' An empty code means the current row is a new, unsaved row; this check runs on every
         ' repaint.
-        If Me.TextBox_Torihiki_Code.Text = "" Then
+        If Me.BindingSource_TORI.Count > 0 AndAlso Me.TextBox_Torihiki_Code.Text = "" Then
             Call Data_Cng()
 
         End If
