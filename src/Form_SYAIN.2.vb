@@ -144,8 +144,13 @@ Partial Public Class Form_SYAIN
             If My.Computer.FileSystem.FileExists(FilePath & Txt_Name) = True Then Txt_Path = FilePath & Txt_Name
         End If
 
-        Dim Image1 As New System.Drawing.Bitmap(Txt_Path)
+        Dim Image1 As System.Drawing.Bitmap
+        Using wSrc As New System.Drawing.Bitmap(Txt_Path)
+            Image1 = New System.Drawing.Bitmap(wSrc)
+        End Using
+        Dim wOldImage As System.Drawing.Image = PictureBox_Sya.Image
         PictureBox_Sya.Image = CType(Image1, System.Drawing.Image)
+        If wOldImage IsNot Nothing Then wOldImage.Dispose()
 
 
     End Sub
@@ -181,7 +186,7 @@ Partial Public Class Form_SYAIN
 
     End Sub
     Public Sub Yotei_Grid_Reflesh()
-        Dim MEI_KEI As Integer
+        Dim MEI_KEI As Double
         Dim COde_F As String
         Dim DAY_F As String
         Dim DAy_T As String
