@@ -231,11 +231,10 @@ Partial Public Class Form_SYAIN
                     Me.TableAdapter_J_SYAIN.Update(Me.PriviVexDataSet1.J_SYAIN)
                     Me.TableAdapter_J_SYAIN.Fill(Me.PriviVexDataSet1.J_SYAIN)
 
-                    ' Find returns -1 when the code is absent; a match at index 0 is not set
-                    ' either, leaving the position Fill chose.
+                    ' Find returns -1 when the code is absent, leaving the position Fill chose.
                     Find_P = BindingSource_SYA.Find("SYAIN_CODE", Key_Name)
 
-                    If Find_P > 0 Then
+                    If Find_P >= 0 Then
                         BindingSource_SYA.Position = Find_P
                     End If
 
@@ -447,15 +446,15 @@ Partial Public Class Form_SYAIN
         ' This header is the first line; the import skips its first line for this reason.
         Msg = "コード,名前,フリガナ,敬称,郵便番号,住所1,住所2,携帯番号,TEL" + vbCrLf
         While tblReader.Read()
-            Msg += tblReader("SYAIN_CODE") & ","
-            Msg += tblReader("SYAIN_NAME") & ","
-            Msg += tblReader("SYAIN_FURI") & ","
-            Msg += tblReader("KEISYOU") & ","
-            Msg += tblReader("SYAIN_YUBIN") & ","
-            Msg += tblReader("SYAIN_JYUSYO1") & ","
-            Msg += tblReader("SYAIN_JYUSYO2") & ","
-            Msg += tblReader("SYAIN_KEITAI") & ","
-            Msg += tblReader("SYAIN_TEL") & vbCrLf
+            Msg += Csv_Field(tblReader("SYAIN_CODE")) & ","
+            Msg += Csv_Field(tblReader("SYAIN_NAME")) & ","
+            Msg += Csv_Field(tblReader("SYAIN_FURI")) & ","
+            Msg += Csv_Field(tblReader("KEISYOU")) & ","
+            Msg += Csv_Field(tblReader("SYAIN_YUBIN")) & ","
+            Msg += Csv_Field(tblReader("SYAIN_JYUSYO1")) & ","
+            Msg += Csv_Field(tblReader("SYAIN_JYUSYO2")) & ","
+            Msg += Csv_Field(tblReader("SYAIN_KEITAI")) & ","
+            Msg += Csv_Field(tblReader("SYAIN_TEL")) & vbCrLf
 
         End While
         tblReader.Close()
@@ -495,9 +494,8 @@ Partial Public Class Form_SYAIN
             SaveFileName = SaveFileDialog1.FileName
             If SaveFileName <> "" Then
 
-                ' The third argument appends, so picking an existing file adds to its end instead
-                ' of replacing it.
-                My.Computer.FileSystem.WriteAllText(SaveFileName, Msg, True)
+                ' The third argument is False, so picking an existing file replaces it.
+                My.Computer.FileSystem.WriteAllText(SaveFileName, Msg, False)
 
                 MsgBox(SaveFileName & "で保存しました。")
 
@@ -564,6 +562,7 @@ Partial Public Class Form_SYAIN
 
 
         tfp = New TextFieldParser(OpenFileName) '追加
+        Try
         tfp.TextFieldType = FieldType.Delimited
         tfp.SetDelimiters(",") '追加
 
@@ -577,9 +576,9 @@ Partial Public Class Form_SYAIN
 
                 fields = tfp.ReadFields() '追加
 
-                ' A row with fewer than five fields ends the whole loop, not just that row, so
+                ' A row with fewer than nine fields ends the whole loop, not just that row, so
                 ' nothing after it is read.
-                If fields.Length < 5 Then
+                If fields.Length < 9 Then
                     Exit Do
                 End If
 
@@ -656,6 +655,9 @@ Partial Public Class Form_SYAIN
                 MsgBox("Line " & ex.Message & "is not valid and will be skipped.") '追加
             End Try '追加
         Loop
+        Finally
+            tfp.Close()
+        End Try
 
 
         ' Refill so the grid shows the rows inserted directly into the table.
@@ -669,5 +671,13 @@ Partial Public Class Form_SYAIN
 
 
     End Sub
+
+    Private Function Csv_Field(ByVal Value As Object) As String
+        Dim s As String = "" & Value
+        If s.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+            s = """" & s.Replace("""", """""") & """"
+        End If
+        Return s
+    End Function
 
 End Class
