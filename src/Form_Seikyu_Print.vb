@@ -15,6 +15,12 @@ Public Class Form_Seikyu_Print
         End If
     End Sub
     Private Sub Form_Seikyu_Print_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Dim rpt As ReportDocument = TryCast(Me.CrystalReportViewer1.ReportSource, ReportDocument)
+        If rpt IsNot Nothing Then
+            Me.CrystalReportViewer1.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
     End Sub
 
     Private Sub Form_Seikyu_Print_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

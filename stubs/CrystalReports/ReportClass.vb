@@ -3,8 +3,16 @@
 ' values that the program hands it, for CrystalReportViewer (stubs/CrystalReports/CrystalReportViewer.vb) to show.
 Namespace Global.CrystalDecisions.CrystalReports.Engine
 
-    Public Class ReportClass
+    ' The report document: Close lets go of the report's data (this stand-in holds no engine job or file).
+    Public Class ReportDocument
         Inherits System.ComponentModel.Component
+
+        Public Sub Close()
+        End Sub
+    End Class
+
+    Public Class ReportClass
+        Inherits ReportDocument
 
         Private mDataSource As System.Data.DataTable
         Private mParameters As New System.Collections.Specialized.OrderedDictionary
