@@ -23,8 +23,6 @@ Public Class Form_Seikyu_Sel
     Private Sub Form_T_Seikyu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DateTimePicker_K_ST.Value = Mid(Now(), 1, 10)
         DateTimePicker_K_ED.Value = Mid(Now(), 1, 10)
-        DateTimePicker_K_ST.Value = "2008/05/01"
-        DateTimePicker_K_ED.Value = "2008/05/31"
     End Sub
 
     Private Sub Button_Data_W_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Data_W.Click
