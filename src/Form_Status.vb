@@ -144,7 +144,7 @@ Public Class Form_Status
             Dim ClassS As String = DataGridView_Main.CurrentRow.Cells("CLASS_S").Value
             Dim iVO As Integer
             '現状最大の表示順をサーチ。
-            For i As Integer = 0 To DataGridView_Main.DisplayedRowCount(False) - 1
+            For i As Integer = 0 To DataGridView_Main.RowCount - 1
                 If IsDBNull(DataGridView_Main.Rows(i).Cells("View_Order").Value) = False Then
                     If ClassS = DataGridView_Main.Rows(i).Cells("CLASS_S").Value _
                         And iVO < CInt(DataGridView_Main.Rows(i).Cells("View_Order").Value) Then
@@ -208,7 +208,7 @@ Public Class Form_Status
             ' Order 1 is the top of its CLASS_S group, so there is nothing to swap with.
             If VOr = 1 Then Exit Sub
 
-            For i As Integer = 0 To DataGridView_Main.DisplayedRowCount(False) - 1
+            For i As Integer = 0 To DataGridView_Main.RowCount - 1
                 If CLs = DataGridView_Main.Rows(i).Cells("CLASS_S").Value Then
 
                     ' This swaps the row with its upper neighbour. For VOr = 3, the row holding 2
@@ -237,9 +237,16 @@ Public Class Form_Status
             Dim CLs As String = DataGridView_Main.CurrentRow.Cells("CLASS_S").Value
             Dim VOr As Integer = DataGridView_Main.CurrentRow.Cells("View_Order").Value
 
-            If VOr = DataGridView_Main.DisplayedColumnCount(True) Then Exit Sub
+            Dim HasNext As Boolean = False
+            For j As Integer = 0 To DataGridView_Main.RowCount - 1
+                If CLs = DataGridView_Main.Rows(j).Cells("CLASS_S").Value _
+                    AndAlso CInt(DataGridView_Main.Rows(j).Cells("View_Order").Value) = VOr + 1 Then
+                    HasNext = True
+                End If
+            Next
+            If Not HasNext Then Exit Sub
 
-            For i As Integer = 0 To DataGridView_Main.DisplayedRowCount(False) - 1
+            For i As Integer = 0 To DataGridView_Main.RowCount - 1
                 If CLs = DataGridView_Main.Rows(i).Cells("CLASS_S").Value Then
 
                     ' This is the mirror of the Up swap. For VOr = 3, the row holding 4 takes 3
