@@ -1,5 +1,7 @@
 Public Class Form_Sya_Meisai_Print1
 
+    Private m_Report As CrystalReport_Sya_Meisai1
+
     Private Sub Form_Sya_Meisai_Print1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Any empty value stops the load before the query, and the viewer keeps the report set in
         ' the designer.
@@ -22,6 +24,7 @@ Public Class Form_Sya_Meisai_Print1
         '--------------------------------------------- -----------------
 
         Dim d_cray As New CrystalReport_Sya_Meisai1 'レポート名を設定してください
+        m_Report = d_cray
         d_cray.SetDataSource(dt)
 
         ' クリスタルレポートのパラメーター値として渡す
@@ -38,6 +41,15 @@ Public Class Form_Sya_Meisai_Print1
 
         Me.CrystalReportViewer1.ReportSource = d_cray
 
+    End Sub
+
+    Private Sub Form_Sya_Meisai_Print1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        If m_Report IsNot Nothing Then
+            Me.CrystalReportViewer1.ReportSource = Nothing
+            m_Report.Close()
+            m_Report.Dispose()
+            m_Report = Nothing
+        End If
     End Sub
 
 End Class
