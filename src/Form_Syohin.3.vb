@@ -88,7 +88,7 @@ Partial Public Class Form_Syohin
 
         ' A blank selection means no condition for that column.
         If ComboBox_SYOHIN_SEL.Text <> "" Then
-            BindingSource_SHO.Filter += " And SYOHIN_NAME='" & ComboBox_SYOHIN_SEL.Text & "'"
+            BindingSource_SHO.Filter += " And SYOHIN_NAME='" & Replace(ComboBox_SYOHIN_SEL.Text, "'", "''") & "'"
             ' The view settings are shown only while the list is narrowed to one item name.
             GroupBox_View_Set.Visible = True
         Else
@@ -96,11 +96,11 @@ Partial Public Class Form_Syohin
         End If
 
         If ComboBox_SAGYO1_SEL.Text <> "" Then
-            BindingSource_SHO.Filter += " And SAGYO_NAME='" & ComboBox_SAGYO1_SEL.Text & "'"
+            BindingSource_SHO.Filter += " And SAGYO_NAME='" & Replace(ComboBox_SAGYO1_SEL.Text, "'", "''") & "'"
         End If
 
         If ComboBox_SAGYO2_SEL.Text <> "" Then
-            BindingSource_SHO.Filter += " And SAGYO_NAME2='" & ComboBox_SAGYO2_SEL.Text & "'"
+            BindingSource_SHO.Filter += " And SAGYO_NAME2='" & Replace(ComboBox_SAGYO2_SEL.Text, "'", "''") & "'"
         End If
         DataGridView_Main.Refresh()
 
@@ -281,6 +281,7 @@ Partial Public Class Form_Syohin
         ComboBox_SAGYO1_SEL.Text = ""
         ComboBox_SAGYO2_SEL.Text = ""
         TAB_Cng()
+        Filter_Cng()
     End Sub
 
 
@@ -320,7 +321,7 @@ Partial Public Class Form_Syohin
         Button_Del.Enabled = True
         Button_Up.Enabled = True
         Button_Down.Enabled = True
-        Button_No_Set.Enabled = True
+        Button_No_Set.Enabled = Not CheckBox_yotei_Sel.Checked
         CheckBox_yotei_Sel.Enabled = True
         ComboBox_SYOHIN_SEL.Enabled = True
         ComboBox_SAGYO1_SEL.Enabled = True
@@ -468,7 +469,7 @@ Partial Public Class Form_Syohin
             With BindingSource_SHO
                 ' Renumbers every row with this name and type as 1..n in grid order, then restores
                 ' the user's filter.
-                .Filter += " And SYOHIN_NAME='" & yname & "' And TYPE_S='" & ttname & "'"
+                .Filter += " And SYOHIN_NAME='" & Replace(yname, "'", "''") & "' And TYPE_S='" & ttname & "'"
                 For tr = 0 To DataGridView_Main.RowCount - 1
                     DataGridView_Main.Rows(tr).Cells("View_Order").Value = tr + 1
                 Next
@@ -488,6 +489,7 @@ Partial Public Class Form_Syohin
         Dim tr As Integer
         Dim delitem As String
         Dim sagyo As String
+        If DataGridView_Main.CurrentRow Is Nothing Then Exit Sub
         tr = DataGridView_Main.CurrentRow.Index
         delitem = ""
         sagyo = ""
