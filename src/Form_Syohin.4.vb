@@ -221,6 +221,14 @@ Partial Public Class Form_Syohin
 #End Region
 
 #Region "CSV出力"
+    Private Function Csv_Text(ByVal Value As Object) As String
+        Dim S As String = Value & ""
+        If S.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+            Return """" & S.Replace("""", """""") & """"
+        End If
+        Return S
+    End Function
+
     Private Sub Button_CSV_Write_Click(sender As System.Object, e As System.EventArgs) Handles Button_CSV_Write.Click
 
         Dim RetVal As MsgBoxResult
@@ -258,10 +266,10 @@ Partial Public Class Form_Syohin
 
             W_File_Write += tblReader("VIEW_ORDER") & ","
 
-            W_File_Write += tblReader("SYOHIN_NAME") & ","
+            W_File_Write += Csv_Text(tblReader("SYOHIN_NAME")) & ","
 
-            W_File_Write += tblReader("SAGYO_NAME") & ","
-            W_File_Write += tblReader("SAGYO_NAME2") & ","
+            W_File_Write += Csv_Text(tblReader("SAGYO_NAME")) & ","
+            W_File_Write += Csv_Text(tblReader("SAGYO_NAME2")) & ","
 
             If RetVal = MsgBoxResult.Yes Then
 
@@ -343,9 +351,9 @@ Partial Public Class Form_Syohin
             W_Path_Name = SFD.FileName
 
             If W_Path_Name <> "" Then
-                ' The True argument appends, so choosing an existing file adds this export to the
-                ' end of it rather than replacing it.
-                My.Computer.FileSystem.WriteAllText(W_Path_Name, W_File_Write, True)
+                ' The False argument overwrites, so choosing an existing file replaces its
+                ' content with this export.
+                My.Computer.FileSystem.WriteAllText(W_Path_Name, W_File_Write, False)
                 MsgBox(W_Path_Name & "で保存しました。")
             End If
 
