@@ -85,14 +85,15 @@ Partial Public Class Form_Syohin
         Dim kari_money_kai_cyakucyusi As String
         Dim kari_money_uri_cyakucyusi As String
 
+        Try
         While Not myReader.EndOfData
             ' gyou counts every row read, including the header and malformed lines.
             gyou = gyou + 1
             Try
                 currentRow = myReader.ReadFields()
-                ' A row with fewer than 10 fields ends the whole import, not just that row. Rows
+                ' A row with fewer than 21 fields ends the whole import, not just that row. Rows
                 ' inserted before it stay, because each insert is committed on its own.
-                If currentRow.Length < 10 Then
+                If currentRow.Length < 21 Then
                     Exit While
                 End If
                 For idx As Integer = 0 To currentRow.Length - 1
@@ -249,6 +250,9 @@ Partial Public Class Form_Syohin
                 "is not valid and will be skipped.")
             End Try
         End While
+        Finally
+            myReader.Close()
+        End Try
         ' The grid is refilled so the new rows show.
         Me.TableAdapter_J_SYOHIN_MST.Fill(Me.PriviVexDataSet1.J_SYOHIN_MST) 'データの読み込み
         ' i counts only rows actually inserted.
