@@ -150,6 +150,7 @@ Public Class Form_Tantou
     End Sub
 
     Private Sub TextBox_Torihiki_Code_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_Torihiki_Code.TextChanged
+        Filter_Cng()
     End Sub
 
 
