@@ -613,6 +613,8 @@ Partial Public Class Form_TorihikiSaki
         Me.TableAdapter_J_SYOHIN_USE.FillByOyaCode(Me.PriviVexDataSet1.J_SYOHIN_USE, iW_Tori_CODE)
 
         '01/24 追加
+        BindingSource_Tanka.Filter = ""
+        BindingSource_SHO.Filter = ""
         If TabControl_Mny_Sel.SelectedIndex > 0 Then
             'タブ選択時
             If TabControl_Mny_Sel.SelectedTab.Text <> "全て" Then
