@@ -337,7 +337,7 @@ Partial Class Form_TorihikiSaki
         Me.ComboBox_Tanka_Type.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.BindingSource_TORI, "TYPE_S", True))
         Me.ComboBox_Tanka_Type.FormattingEnabled = True
         Me.ComboBox_Tanka_Type.ImeMode = System.Windows.Forms.ImeMode.[On]
-        Me.ComboBox_Tanka_Type.Items.AddRange(New Object() {"様", "殿", "御中", "さん", "くん", "ちゃん"})
+        Me.ComboBox_Tanka_Type.Items.AddRange(New Object() {"A", "B", "C", "D", "E"})
         Me.ComboBox_Tanka_Type.Location = New System.Drawing.Point(193, 2)
         Me.ComboBox_Tanka_Type.MaxLength = 20
         Me.ComboBox_Tanka_Type.Name = "ComboBox_Tanka_Type"
