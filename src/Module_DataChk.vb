@@ -82,9 +82,9 @@ Module Module_DataChk
 
         If str = "" Then
         Else
-            ' Prepends the first 10 characters of the current date-time text so IsDate judges str
+            ' Prepends the current short date text so IsDate judges str
             ' as a time of day on today's date.
-            sTime = Left(CStr(Now), 10) & " " & str
+            sTime = Now.ToShortDateString() & " " & str
 
             If Not IsDate(sTime) Then
                 rMsg = rMsg & vMsg & "は時間では有りません" & vbCrLf
