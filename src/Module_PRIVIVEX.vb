@@ -134,6 +134,7 @@ Module Module_PRIVIVEX
             myTransaction = myConnection.BeginTransaction()                 'Transaction set
         Catch ex As System.Exception
             Access_Log(ex.Message)
+            MsgBox(ex.Message)
         End Try
 
         Try
@@ -142,6 +143,7 @@ Module Module_PRIVIVEX
             subTransaction = subConnection.BeginTransaction()               'Transaction set
         Catch ex As System.Exception
             Access_Log("ERR：" & ex.Message)
+            MsgBox(ex.Message)
         End Try
 
         '------------------------------
@@ -168,7 +170,7 @@ Module Module_PRIVIVEX
             Access_Log("ERR：" & ex.Message)
             MsgBox(ex.Message & vbCrLf & vbCrLf & mySelect)
             myTransaction.Rollback()
-            subTransaction.Rollback()
+            myTransaction = myConnection.BeginTransaction()
         End Try
     End Function
     '--------------------------------------------
@@ -183,6 +185,8 @@ Module Module_PRIVIVEX
             myTransaction.Commit()                                          'Commit
         Catch ex As System.Exception
             Access_Log("ERR：" & ex.Message)
+            MsgBox(ex.Message)
+            If myTransaction.Connection IsNot Nothing Then myTransaction.Rollback()
         End Try
         myTransaction = myConnection.BeginTransaction()
     End Sub
@@ -207,10 +211,8 @@ Module Module_PRIVIVEX
         Catch ex As System.Exception
             Access_Log(ex.Message)
             Access_Log("ERR：" & ex.Message)
-            myTransaction.Rollback()
-            myConnection.Close()
             subTransaction.Rollback()
-            subConnection.Close()
+            subTransaction = subConnection.BeginTransaction()
         End Try
     End Function
     '--------------------------------------------
@@ -224,6 +226,8 @@ Module Module_PRIVIVEX
             subTransaction.Commit()                                          'Commit
         Catch ex As System.Exception
             Access_Log("ERR：" & ex.Message)
+            MsgBox(ex.Message)
+            If subTransaction.Connection IsNot Nothing Then subTransaction.Rollback()
         End Try
         subTransaction = subConnection.BeginTransaction()
 
@@ -936,9 +940,9 @@ Module Module_PRIVIVEX
                 tblStr &= "'" & wCode & "',"
                 tblStr &= "'" & subReader("DAY_CLASS") & "',"
                 tblStr &= "'" & fView & "',"
-                tblStr &= "'" & subReader("SYOHIN_NAME") & "',"
-                tblStr &= "'" & subReader("SAGYO_NAME") & "',"
-                tblStr &= "'" & subReader("SAGYO_NAME2") & "',"
+                tblStr &= "'" & Replace(subReader("SYOHIN_NAME") & "", "'", "''") & "',"
+                tblStr &= "'" & Replace(subReader("SAGYO_NAME") & "", "'", "''") & "',"
+                tblStr &= "'" & Replace(subReader("SAGYO_NAME2") & "", "'", "''") & "',"
                 tblStr &= subReader("BUAI_Flg") & ","
                 tblStr &= "'" & KAI & "',"
                 tblStr &= "'" & URI & "',"
@@ -1727,10 +1731,11 @@ Module Module_PRIVIVEX
         tblStr = "SELECT DISTINCT CAR_CODE, CAR_TYPE,CAR_NAME,CAR_NO FROM J_CAR WHERE History_Flg='0' And Division_Flg='0' Order By CAR_CODE ASC"
         tblStr = BW_SQL_TextGET2(tblStr)
         fCary = Split(tblStr, vbCrLf)
+        ReDim wCAR_CODE(fCary.Length - 1)
         '-----------------
         For ii As Integer = 0 To fCary.Length - 1
             wCAR_CODE(ii) = Mid(fCary(ii), 1, 7)
-            fCary(ii) = Replace(fCary(ii), "]", "','")
+            fCary(ii) = Replace(Replace(fCary(ii), "'", "''"), "]", "','")
         Next
         '-----------------
         Dim tMSG As String = ""
@@ -1801,6 +1806,7 @@ Module Module_PRIVIVEX
         tblStr = "SELECT DISTINCT SYAIN_CODE, SYAIN_NAME, SYAIN_FURI FROM J_SYAIN WHERE History_Flg='0' And Division_Flg='0' Order By SYAIN_CODE ASC"
         tblStr = BW_SQL_TextGET2(tblStr)
         fSyain = Split(tblStr, vbCrLf)
+        ReDim wSYAIN_CODE(fSyain.Length - 1)
         '-----------------
         For ii As Integer = 0 To fSyain.Length - 1
             wSYAIN_CODE(ii) = Mid(fSyain(ii), 1, 7)
