@@ -23,7 +23,8 @@ Public Class DataTests
 
     ' Issue 3: a row written by Access_Execute and Access_Commit, with the #date# literal and True that the code
     ' writes, is read by a TableAdapter; the other connection's open reader doesn't stop a write and commit; after an
-    ' SQL error (its message shown) the same connection goes on and commits.
+    ' SQL error (its message shown) the same connection goes on and commits, and the other connection's work stays;
+    ' after an SQL error on the other connection both go on.
     <Fact>
     Public Sub ModuleConnectionsWriteAndReadAlongsideTheTableAdapters()
         StartMain()
@@ -46,12 +47,18 @@ Public Class DataTests
         Assert.True(days(0).SY_YOTEI_FLG1)
 
         UI(Sub()
+               PRIVIVEX.Module_PRIVIVEX.Access_Execute_Sub("INSERT INTO J_CAR (CAR_CODE, HISTORY_FLG, DIVISION_FLG) VALUES ('C260002', '0', '0')")
                PRIVIVEX.Module_PRIVIVEX.Access_Execute("INSERT INTO NO_SUCH_TABLE VALUES (1)")
+               PRIVIVEX.Module_PRIVIVEX.Access_Commit_Sub()
                PRIVIVEX.Module_PRIVIVEX.Access_Execute("DELETE FROM J_CAR_YOTEI WHERE NITEI_CODE Is Null And SY_DAY_BIKOU Is Null And SY_YOTEI_FLG1=True")
+               PRIVIVEX.Module_PRIVIVEX.Access_Commit()
+               PRIVIVEX.Module_PRIVIVEX.Access_Execute_Sub("SELECT * FROM NO_SUCH_TABLE")
+               PRIVIVEX.Module_PRIVIVEX.Access_Execute("INSERT INTO J_CAR (CAR_CODE, HISTORY_FLG, DIVISION_FLG) VALUES ('C260003', '0', '0')")
                PRIVIVEX.Module_PRIVIVEX.Access_Commit()
            End Sub)
         Assert.Contains(Messages, Function(m) m.Contains("NO_SUCH_TABLE"))
         Assert.Equal(0, Query("SELECT * FROM J_CAR_YOTEI").Rows.Count)
+        Assert.Equal(3, Query("SELECT * FROM J_CAR").Rows.Count)
     End Sub
 
     ' Issue 4: every Fill and FillBy of every TableAdapter runs on the schema that the build makes, so do the tables
