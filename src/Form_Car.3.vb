@@ -516,7 +516,7 @@ Partial Public Class Form_Car
         Me.TableAdapter_J_CAR.Update(PriviVexDataSet1.J_CAR)
         Me.TableAdapter_J_CAR.Fill(PriviVexDataSet1.J_CAR)
         Find_Num = BindingSource_Car.Find("CAR_CODE", ID_Keep)
-        If Find_Num > 0 Then
+        If Find_Num >= 0 Then
             BindingSource_Car.Position = Find_Num
         End If
 
