@@ -11,7 +11,7 @@ Partial Public Class Form_SYAIN
 
             Dim Keisan_Adr As String
 
-            Keisan_Adr = "http://map.goo.ne.jp/search.php?MT=" & TextBox_Jyusho1.Text & "&sw=0&from=web"
+            Keisan_Adr = "http://map.goo.ne.jp/search.php?MT=" & Uri.EscapeDataString(TextBox_Jyusho1.Text) & "&sw=0&from=web"
             ' Each click opens a new web window and points the shared reference at it.
             Form_Main.MDIChildWeb = New Form_WEB_VIEW
 
