@@ -462,7 +462,7 @@ Public Class SyainTests
         UI(Sub() f.TextBox_Jyusho1.Text = "東京都千代田区")
         UI(Sub() f.Button_Map_View2.PerformClick())
         Assert.NotSame(web1, UI(Function() main.MDIChildWeb))
-        Assert.Equal("http://map.goo.ne.jp/search.php?MT=東京都千代田区&sw=0&from=web", seen.Last())
+        Assert.Equal("http://map.goo.ne.jp/search.php?MT=%E6%9D%B1%E4%BA%AC%E9%83%BD%E5%8D%83%E4%BB%A3%E7%94%B0%E5%8C%BA&sw=0&from=web", seen.Last())
         Assert.Contains("http://maps.example/?ll=35.68,139.76", seen)
         Assert.True(UI(Function() web1.Visible AndAlso main.MDIChildWeb.MdiParent Is main))
     End Sub
