@@ -395,6 +395,10 @@ Public Class SyainTests
         Dim lines = IO.File.ReadAllLines(csv)
         Assert.Equal({"コード,名前,フリガナ,敬称,郵便番号,住所1,住所2,携帯番号,TEL", c1 & ",山田太郎,ヤマダタロウ,,,,,,06-1111-2222", c2 & ",佐藤花子,サトウハナコ,,,,,,"}, lines.Take(3))
         Assert.Contains("会社名：", lines)
+        ' Saving again under the same name (the default one within the same minute) replaces the file.
+        FileAnswers.Enqueue(csv)
+        UI(Sub() f.Button_CSV_Write.PerformClick())
+        Assert.Equal(lines, IO.File.ReadAllLines(csv))
 
         IO.File.WriteAllText(csv, lines(0) & vbCrLf & "X1,佐藤花子,サトウハナコ,様,100-0001,東京都,千代田,090,03" & vbCrLf &
                                   "X2,田中三郎,タナカサブロウ,様,530-0001,大阪府,北区,080-1,06-2" & vbCrLf & "X3,高橋四郎,タカハシシロウ,殿,,,,," & vbCrLf)

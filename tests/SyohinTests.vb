@@ -177,6 +177,9 @@ Public Class SyohinTests
                AddProduct(f, "2tトラック", "運搬", "15000", "11000")
                FileAnswers.Enqueue(withPrices)
                f.Button_CSV_Write.PerformClick()
+               ' Saving again under the same name replaces the file.
+               FileAnswers.Enqueue(withPrices)
+               f.Button_CSV_Write.PerformClick()
                f.DataGridView_Main.CurrentCell = f.DataGridView_Main.Rows(0).Cells("SYOHIN_NAME")
                f.Button_Del.PerformClick()
                FileAnswers.Enqueue(withPrices)
@@ -188,6 +191,7 @@ Public Class SyohinTests
                f.Button_CSV_Write.PerformClick()
            End Sub)
         Dim lines = IO.File.ReadAllLines(withPrices)
+        Assert.Single(lines, Function(l) l = lines(0))
         Assert.StartsWith("商品単価のタイプ,親データ,日付区分,表示順,商品名,作業名1,作業名2,買金額,売金額", lines(0))
         Assert.Equal("A,車両,,1,2tトラック,運搬,,11000,15000,,,,,,,,,False,False,,", lines(1))
         Assert.Equal("A,車両,,1,4tトラック,運搬,,15000,20000,,,,,,,,,False,False,,", lines(2))
