@@ -204,7 +204,7 @@ Partial Public Class Form_NITEI
     ''' </summary>
     Private Sub Button_Map_View3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Map_View3.Click
         If TextBox_Syugou.Text <> "" Then
-            Dim uriString As String = "http://map.goo.ne.jp/search.php?MT=" & TextBox_Syugou.Text & "&sw=0&from=web"
+            Dim uriString As String = "http://map.goo.ne.jp/search.php?MT=" & Uri.EscapeDataString(TextBox_Syugou.Text) & "&sw=0&from=web"
 
             Form_Main.MDIChildWeb = New Form_WEB_VIEW
 
