@@ -406,10 +406,9 @@ Partial Public Class Form_NITEI_Sub
             If ComboBox_SA_Jitu_Time_Start.Text <= ComboBox_SA_Jitu_Time_End.Text Then
                 E_Time = Mid(S_Time_Tmp, 1, 10) & " " & ComboBox_SA_Jitu_Time_End.Text
             Else
-                ' The next day's date is cut from the first 11 characters of a Date turned into
-                ' text, so the result depends on the current culture's date format. For example,
+                ' The end time is read on the set day and then moved one day forward. For example,
                 ' start 22:00 and end 06:00 ends on the next day and gives 8 hours.
-                E_Time = Mid(DateAdd("d", 1, S_Time_Tmp), 1, 11) & ComboBox_SA_Jitu_Time_End.Text
+                E_Time = DateAdd("d", 1, CDate(Mid(S_Time_Tmp, 1, 10) & " " & ComboBox_SA_Jitu_Time_End.Text))
             End If
 
             Dim Jisu As String
