@@ -263,7 +263,7 @@ Partial Public Class Form_NITEI_Sub
 
             ' Lateness is counted only when the actual start is after the scheduled start, in
             ' hours from the scheduled start; e.g. scheduled 08:00 and actual 08:30 give 0.5.
-            If ComboBox_Yotei_sTime.Text < ComboBox_Uke_Jitu_Time_Start.Text Then
+            If ComboBox_Yotei_sTime.Text <> "" And ComboBox_Yotei_sTime.Text < ComboBox_Uke_Jitu_Time_Start.Text Then
                 ComboBox_Uke_Chikoku_Time.Text = CStr(DateDiff("n", CDate(sy_time), S_time) / 60)
             Else
                 ComboBox_Uke_Chikoku_Time.Text = "0"

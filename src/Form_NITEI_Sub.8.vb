@@ -434,7 +434,7 @@ Partial Public Class Form_NITEI_Sub
             End If
 
             '実遅刻時間 現場開始より前から遅刻開始
-            If ComboBox_S_Start_Time.Text < ComboBox_SA_Jitu_Time_Start.Text Then
+            If ComboBox_S_Start_Time.Text <> "" And ComboBox_S_Start_Time.Text < ComboBox_SA_Jitu_Time_Start.Text Then
                 ComboBox_SA_Chikoku_Time.Text = DateDiff("n", CDate(S_Time_Tmp), Ziss_Stime_Wk) / 60
             Else
                 ComboBox_SA_Chikoku_Time.Text = "0"
