@@ -44,9 +44,10 @@ Partial Public Class Form_NITEI_Sub
 
         Buai_Row = PriviVexDataSet1.Tables("N_BUAI").Select("BUAI_SERIAL Like '" & Replace(Nitei_Code, "'", "''") & "%'")
         For IX = 0 To Buai_Row.Length - 1
-            ' Only rows whose serial is still the bare 7-character code are renumbered. Rows that
-            ' already carry a "_NN" suffix keep their number.
-            If Len(Buai_Row(IX).Item("BUAI_SERIAL")) = 7 Then 'シリアルの文字数が正規数と同じ場合
+            ' Only rows whose serial is the schedule code plus four characters, as the add button
+            ' makes them ("_D01"), are renumbered. Rows that already carry a "_NN" suffix keep
+            ' their number.
+            If Len(Buai_Row(IX).Item("BUAI_SERIAL")) = Len(Nitei_Code) + 4 Then 'シリアルの文字数が正規数と同じ場合
                 If IsDBNull(Buai_Row(IX).Item("BUAI_GOUKEI")) = False Then
                     ' A zero total only shows a warning. The row is still numbered and saved.
                     If Buai_Row(IX).Item("BUAI_GOUKEI") = "0" Then
