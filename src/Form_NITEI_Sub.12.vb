@@ -324,6 +324,9 @@ Partial Public Class Form_NITEI_Sub
             Exit Sub
         End If
 
+        If DataGridView_B_Move.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         sNam = DataGridView_B_Move.CurrentRow.Cells("BI_BIHIN_NAME").Value
         sNo = DataGridView_B_Move.CurrentRow.Cells("BI_BIHIN_NO").Value
 
