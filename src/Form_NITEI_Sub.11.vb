@@ -88,8 +88,8 @@ Partial Public Class Form_NITEI_Sub
 
         '********* 車両を設定 *********
         If Syain_Name = "車両" Or Syain_Name = "車両SEL" Then
-            ' A vehicle must match the work item's product name. This refusal and a full
-            ' subcontractor slot return "ERR". Every other refusal shows a message and returns "".
+            ' A vehicle must match the work item's product name. This refusal and a full slot
+            ' return "ERR". Every other refusal shows a message and returns "".
             If Sagyo <> Syain_Uke_Name Then
                 MsgBox("車両の種類が違います！(" & Sagyo & "|" & Syain_Uke_Name & ")")
                 Yotei_Drop_Set = "ERR"
@@ -97,6 +97,7 @@ Partial Public Class Form_NITEI_Sub
             End If
             If TextBox_Yotei_cCode.Text <> "" Then
                 MsgBox("車両を設定する空きが有りません！")
+                Yotei_Drop_Set = "ERR"
                 Exit Function
             End If
             ' A non-empty result stops the drop before the vehicle slot is filled.
@@ -147,6 +148,7 @@ Partial Public Class Form_NITEI_Sub
                 TextBox_Yotei_sName6.Text = Syain_Uke_Code
             Else
                 MsgBox("管理に設定する空きが有りません！")
+                Yotei_Drop_Set = "ERR"
                 Exit Function
             End If
             ' Only a plain employee drop registers the employee. If that fails, the slot written
