@@ -165,7 +165,7 @@ Public Class NiteiCloseTests
     End Sub
 
     ' J23: an other-charge line (serial <code>_T01) priced from its 名称1 and ended, and an output line (_D01) with its
-    ' own price; 「単価」 without 名称1 is refused. Both are saved with the schedule.
+    ' own price; 「単価」 without 名称1 is refused. Both are saved with the schedule, numbered <code>_01.
     <Fact>
     Public Sub OtherChargesAndOutputLinesAreAddedAndEnded()
         Dim r = Scenario(useOther:=True)
@@ -193,8 +193,8 @@ Public Class NiteiCloseTests
                Assert.Equal({"4000", "終了"}, {f.TextBox_NB_GOUKEI.Text, f.TextBox_Deki_End_State.Text})
                Click(f.Button_Data_Write)
            End Sub)
-        Assert.Equal({r.Schedule & "_T01|駐車場代|1500|2|3000|終了"}, Query("SELECT NOTHER_SERIAL, NOTHER_NAME1, NOTHER_TANKA, NOTHER_KOSU, NOTHER_GOUKEI, END_STATE FROM N_OTHER").Rows.Cast(Of DataRow)().Select(Function(l) String.Join("|", l.ItemArray)))
-        Assert.Equal({r.Schedule & "_D01|はつり|800|5|4000|終了"}, Query("SELECT BUAI_SERIAL, BUAI_NAME1, BUAI_TANKA, BUAI_KOSU, BUAI_GOUKEI, END_STATE FROM N_BUAI").Rows.Cast(Of DataRow)().Select(Function(l) String.Join("|", l.ItemArray)))
+        Assert.Equal({r.Schedule & "_01|駐車場代|1500|2|3000|終了"}, Query("SELECT NOTHER_SERIAL, NOTHER_NAME1, NOTHER_TANKA, NOTHER_KOSU, NOTHER_GOUKEI, END_STATE FROM N_OTHER").Rows.Cast(Of DataRow)().Select(Function(l) String.Join("|", l.ItemArray)))
+        Assert.Equal({r.Schedule & "_01|はつり|800|5|4000|終了"}, Query("SELECT BUAI_SERIAL, BUAI_NAME1, BUAI_TANKA, BUAI_KOSU, BUAI_GOUKEI, END_STATE FROM N_BUAI").Rows.Cast(Of DataRow)().Select(Function(l) String.Join("|", l.ItemArray)))
     End Sub
 
     ' J28: 「削除」 asks first (Cancel leaves all as it is), then marks the schedule and its work items deleted, refreshes
