@@ -65,7 +65,7 @@ Partial Public Class Form_Genba_Mst
 
             '位置決め
             Dim idx As Integer = BindingSource_Genba.Find("GENBA_CODE", genba_code)
-            If idx > 0 Then
+            If idx >= 0 Then
                 BindingSource_Genba.Position = idx
             End If
 

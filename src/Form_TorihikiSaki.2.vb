@@ -344,8 +344,8 @@ Partial Public Class Form_TorihikiSaki
                 Me.TableAdapter_T_KAISYA.Update(Me.PriviVexDataSet1.T_KAISYA)
                 Me.TableAdapter_T_KAISYA.Fill(Me.PriviVexDataSet1.T_KAISYA)
                 W_Int = BindingSource_TORI.Find("TORIHIKI_CODE", W_Code)
-                ' Only a match above index 0 moves the position.
-                If W_Int > 0 Then
+                ' A match at any index, 0 too, moves the position.
+                If W_Int >= 0 Then
                     BindingSource_TORI.Position = W_Int
                 End If
                 Call Bottun_Ok()
