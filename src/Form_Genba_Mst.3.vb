@@ -375,7 +375,7 @@ Partial Public Class Form_Genba_Mst
     Private Sub Button_Map_View2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Map_View2.Click
 
         If TextBox_Jyusho1.Text <> "" Then
-            Dim spstring As String = "http://map.goo.ne.jp/search.php?MT=" + TextBox_Jyusho1.Text + "&sw=0&from=web"
+            Dim spstring As String = "http://map.goo.ne.jp/search.php?MT=" + Uri.EscapeDataString(TextBox_Jyusho1.Text) + "&sw=0&from=web"
             Form_Main.MDIChildWeb = New Form_WEB_VIEW
             Form_Main.MDIChildWeb.MdiParent = Form_Main
             Form_Main.MDIChildWeb.Show()

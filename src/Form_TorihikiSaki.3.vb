@@ -106,7 +106,7 @@ Partial Public Class Form_TorihikiSaki
             Dim byteArray As Byte() = Uni.GetBytes(s)
             ' Each byte of the UTF-16 form becomes its own character, so a 5-character address
             ' shows as 10 characters. This is only shown in the message; the URL below uses the
-            ' address as typed.
+            ' address escaped for the query string.
             For Each b As Byte In byteArray
                 kkk = kkk & ChrW(b)
             Next
@@ -115,7 +115,7 @@ Partial Public Class Form_TorihikiSaki
 
             Dim aaa As String
 
-            aaa = "http://map.goo.ne.jp/search.php?MT=" & s & "&sw=0&from=web"
+            aaa = "http://map.goo.ne.jp/search.php?MT=" & Uri.EscapeDataString(s) & "&sw=0&from=web"
 
             Form_Main.MDIChildWeb = New Form_WEB_VIEW()
             Form_Main.MDIChildWeb.MdiParent = Form_Main
