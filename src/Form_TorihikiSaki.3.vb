@@ -315,18 +315,18 @@ Partial Public Class Form_TorihikiSaki
         Write_Str = "コード,会社名,会社名フリガナ,郵便番号,住所1,住所2,TEL1,TEL2,FAX,敬称" & vbCrLf
         While tblReader.Read()
 
-            ' Values are written as they are, without quoting. The column order here must match
-            ' the ten fields the import reads by position.
-            Write_Str += tblReader("TORIHIKI_CODE") & ","
-            Write_Str += tblReader("TORIHIKI_NAME") & ","
-            Write_Str += tblReader("HONTEN_FURI") & ","
-            Write_Str += tblReader("KAISYA_YUBIN") & ","
-            Write_Str += tblReader("KAISYA_JYUSYO1") & ","
-            Write_Str += tblReader("KAISYA_JYUSYO2") & ","
-            Write_Str += tblReader("KAISYA_TEL1") & ","
-            Write_Str += tblReader("KAISYA_TEL2") & ","
-            Write_Str += tblReader("KAISYA_FAX") & ","
-            Write_Str += tblReader("KEISYOU") & vbCrLf
+            ' A value holding a comma, quote or line break is written in quotes. The column order
+            ' here must match the ten fields the import reads by position.
+            Write_Str += Csv_Field(tblReader("TORIHIKI_CODE")) & ","
+            Write_Str += Csv_Field(tblReader("TORIHIKI_NAME")) & ","
+            Write_Str += Csv_Field(tblReader("HONTEN_FURI")) & ","
+            Write_Str += Csv_Field(tblReader("KAISYA_YUBIN")) & ","
+            Write_Str += Csv_Field(tblReader("KAISYA_JYUSYO1")) & ","
+            Write_Str += Csv_Field(tblReader("KAISYA_JYUSYO2")) & ","
+            Write_Str += Csv_Field(tblReader("KAISYA_TEL1")) & ","
+            Write_Str += Csv_Field(tblReader("KAISYA_TEL2")) & ","
+            Write_Str += Csv_Field(tblReader("KAISYA_FAX")) & ","
+            Write_Str += Csv_Field(tblReader("KEISYOU")) & vbCrLf
         End While
         tblReader.Close()
 
@@ -358,9 +358,8 @@ Partial Public Class Form_TorihikiSaki
             Dim FileName As String
             FileName = sfdDialog.FileName
             If FileName <> "" Then
-                ' The append flag is True, so choosing an existing file adds to its end instead of
-                ' replacing it.
-                My.Computer.FileSystem.WriteAllText(FileName, Write_Str, True)
+                ' The append flag is False, so choosing an existing file replaces it.
+                My.Computer.FileSystem.WriteAllText(FileName, Write_Str, False)
                 MsgBox(FileName & "で保存しました。")
             End If
         End If
@@ -426,6 +425,7 @@ Partial Public Class Form_TorihikiSaki
         Dim Fax As String
         Dim Keisyou As String
 
+        Try
         ' 読込時の初期設定
         reader.TextFieldType = FileIO.FieldType.Delimited
         reader.SetDelimiters(",")
@@ -528,6 +528,9 @@ Partial Public Class Form_TorihikiSaki
                 MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
             End Try
         End While
+        Finally
+            reader.Close()
+        End Try
 
         ' Reloads T_KAISYA so the bound grid shows the inserted rows.
         Me.TableAdapter_T_KAISYA.Fill(Me.PriviVexDataSet1.T_KAISYA)
@@ -539,5 +542,13 @@ Partial Public Class Form_TorihikiSaki
         End If
 
     End Sub
+
+    Private Function Csv_Field(ByVal Value As Object) As String
+        Dim s As String = "" & Value
+        If s.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+            s = """" & s.Replace("""", """""") & """"
+        End If
+        Return s
+    End Function
 
 End Class
