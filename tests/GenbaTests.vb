@@ -468,7 +468,7 @@ Public Class GenbaTests
                g.Button_Map_View2.PerformClick()
                g.Button_Cancel.PerformClick()
            End Sub)
-        Assert.Equal({"http://maps.example.com/?ll=35.6812,139.7671", "http://map.goo.ne.jp/search.php?MT=東京都千代田区1-1&sw=0&from=web"}, urls)
+        Assert.Equal({"http://maps.example.com/?ll=35.6812,139.7671", "http://map.goo.ne.jp/search.php?MT=%E6%9D%B1%E4%BA%AC%E9%83%BD%E5%8D%83%E4%BB%A3%E7%94%B0%E5%8C%BA1-1&sw=0&from=web"}, urls)
         Assert.Equal({"座標データが登録されていません", "住所が登録されていません"}, Messages)
         Assert.True(UI(Function() main.MDIChildWeb.Visible AndAlso main.ToolStripButton_Web.Checked))
     End Sub

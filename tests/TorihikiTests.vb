@@ -324,7 +324,7 @@ Public Class TorihikiTests
                c.Button_Map_View2.PerformClick()
                c.Button_ADL_Serch.PerformClick()
            End Sub)
-        Assert.Equal({"http://maps.example.jp/?ll=35.6,139.7", "http://map.goo.ne.jp/search.php?MT=東京都港区&sw=0&from=web", "http://postcode.goo.ne.jp/search.php?MT=105-0011&kind=2&kana="}, urls.ToArray())
+        Assert.Equal({"http://maps.example.jp/?ll=35.6,139.7", "http://map.goo.ne.jp/search.php?MT=%E6%9D%B1%E4%BA%AC%E9%83%BD%E6%B8%AF%E5%8C%BA&sw=0&from=web", "http://postcode.goo.ne.jp/search.php?MT=105-0011&kind=2&kana="}, urls.ToArray())
         Assert.Equal(String.Concat(Text.Encoding.Unicode.GetBytes("東京都港区").Select(Function(b) ChrW(b))), Messages.Last())
         Assert.True(UI(Function() main.MDIChildWeb.Visible AndAlso main.MDIChildWeb.MdiParent Is main))
     End Sub
