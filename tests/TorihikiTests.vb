@@ -360,6 +360,22 @@ Public Class TorihikiTests
         Assert.StartsWith("会社名：", lines(7))
     End Sub
 
+    ' J36: CSV保存 into a file that is there already replaces it; a name holding a comma is written in quotes.
+    <Fact>
+    Public Sub CsvSaveReplacesTheChosenFileAndQuotesAComma()
+        Dim main = StartMain()
+        Dim c = OpenCustomers(main)
+        Dim aoki = AddCustomer(c, "青木工業,本社", "アオキコウギョウ", "03-1111-0001")
+        Dim file = IO.Path.Combine(Folder, "C:/Program Files/ZALREVAN/DATA/CSV", "torihiki.csv")
+        For i = 1 To 2
+            FileAnswers.Enqueue(file)
+            UI(Sub() c.Button_CSV_Write.PerformClick())
+        Next
+        Dim lines = IO.File.ReadAllLines(file)
+        Assert.Equal({"コード,会社名,会社名フリガナ,郵便番号,住所1,住所2,TEL1,TEL2,FAX,敬称", aoki & ",""青木工業,本社"",アオキコウギョウ,,,,03-1111-0001,,,"}, lines.Take(2).ToArray())
+        Assert.Equal(1, lines.Count(Function(l) l.StartsWith("コード,")))
+    End Sub
+
     ' J37: CSV読込 of a file that CSV保存 wrote adds, under new T codes, the customers whose name is not among the current
     ' ones (here the one deleted since), skipping the header and stopping at the own-company block.
     <Fact>
@@ -417,6 +433,37 @@ Public Class TorihikiTests
         Assert.Equal({"山本運輸", "青木工業"}, UI(Function() sel.DataGridView_Torihiki.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)).ToArray()))
         Pick(sel, "山本運輸")
         Assert.Equal({CStr(rows(1)(0)), "山本運輸"}, UI(Function() {t.TextBox_Torihiki_Code.Text, t.TextBox_Kaisya_Name.Text}))
+    End Sub
+
+    ' The selection dialog opened from 担当者's 社名 lists no deleted customer, also on a kana tab; a tab with no customer
+    ' leaves the tabs and the list usable.
+    <Fact>
+    Public Sub SelectionDialogTabsKeepDeletedCustomersOut()
+        Dim main = StartMain()
+        Dim c = OpenCustomers(main)
+        AddCustomer(c, "青木工業", "アオキコウギョウ", "03-1111-0001")
+        AddCustomer(c, "赤井商事", "アカイショウジ", "03-1111-0002")
+        UI(Sub()
+               c.BindingSource_TORI.Position = 0
+               c.Button_Del.PerformClick()
+               c.Button_Save.PerformClick()
+               main.ToolStripMenuItem2.PerformClick()
+               main.MDIChildTantou.Button_Add.PerformClick()
+               main.MDIChildTantou.Button_Kaisya.PerformClick()
+           End Sub)
+        Dim sel = Selector()
+        Dim tab = Function(t As String) As String()
+                      UI(Sub()
+                             sel.TabControl_T_KAISYA_NAME.SelectedTab = sel.TabControl_T_KAISYA_NAME.TabPages.Cast(Of TabPage)().First(Function(p) p.Text = t)
+                             Click(sel.TabControl_T_KAISYA_NAME)
+                             sel.BindingNavigator_Tori.Refresh()
+                         End Sub)
+                      Return UI(Function() sel.DataGridView_Torihiki.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)).ToArray())
+                  End Function
+        Assert.Equal({"赤井商事"}, tab("ア"))
+        Assert.Empty(tab("ワ"))
+        Assert.True(UI(Function() sel.TabControl_T_KAISYA_NAME.Enabled AndAlso sel.DataGridView_Torihiki.Enabled))
+        Assert.Equal({"赤井商事"}, tab("全て"))
     End Sub
 
     ' J33: 単価Aから商品作成 gives the customer its own price row for each type-A product (entered in 商品管理) it lacks;
