@@ -672,12 +672,4 @@ Partial Public Class Form_SYAIN
 
     End Sub
 
-    Private Function Csv_Field(ByVal Value As Object) As String
-        Dim s As String = "" & Value
-        If s.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
-            s = """" & s.Replace("""", """""") & """"
-        End If
-        Return s
-    End Function
-
 End Class

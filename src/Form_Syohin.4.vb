@@ -221,14 +221,6 @@ Partial Public Class Form_Syohin
 #End Region
 
 #Region "CSV出力"
-    Private Function Csv_Text(ByVal Value As Object) As String
-        Dim S As String = Value & ""
-        If S.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
-            Return """" & S.Replace("""", """""") & """"
-        End If
-        Return S
-    End Function
-
     Private Sub Button_CSV_Write_Click(sender As System.Object, e As System.EventArgs) Handles Button_CSV_Write.Click
 
         Dim RetVal As MsgBoxResult
@@ -266,10 +258,10 @@ Partial Public Class Form_Syohin
 
             W_File_Write += tblReader("VIEW_ORDER") & ","
 
-            W_File_Write += Csv_Text(tblReader("SYOHIN_NAME")) & ","
+            W_File_Write += Csv_Field(tblReader("SYOHIN_NAME")) & ","
 
-            W_File_Write += Csv_Text(tblReader("SAGYO_NAME")) & ","
-            W_File_Write += Csv_Text(tblReader("SAGYO_NAME2")) & ","
+            W_File_Write += Csv_Field(tblReader("SAGYO_NAME")) & ","
+            W_File_Write += Csv_Field(tblReader("SAGYO_NAME2")) & ","
 
             If RetVal = MsgBoxResult.Yes Then
 

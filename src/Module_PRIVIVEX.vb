@@ -1947,4 +1947,15 @@ Module Module_PRIVIVEX
     '---------------------------------------------------------------------------------------
 
 
+    '--------------------------------------------
+    Public Function Csv_Field(ByVal Value As Object) As String
+        '--------------------------------------------
+        ' A value holding a comma, a quote or a line break is written in quotes, its quotes doubled.
+        Dim s As String = "" & Value
+        If s.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+            s = """" & s.Replace("""", """""") & """"
+        End If
+        Return s
+    End Function
+
 End Module
