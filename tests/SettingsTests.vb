@@ -25,6 +25,30 @@ Public Class SettingsTests
         Assert.Equal({"保存しました", "保存しました"}, Messages.ToArray())
     End Sub
 
+    ' With more day classes than the grid shows, a new one is ordered after the last, and ↓ swaps a class with the next
+    ' one also when that one is not shown.
+    <Fact>
+    Public Sub DayClassOrdersGoOnBeyondTheShownRows()
+        Dim main = StartMain()
+        Dim shown = UI(Function()
+                           main.ToolStripMenuItem_Status.PerformClick()
+                           Dim status = main.MDIChild_St
+                           status.Height -= status.DataGridView_Main.Height - 70
+                           For Each day In {"平日", "休日", "祝日", "特別"}
+                               status.Button_Add.PerformClick()
+                               TypeInto(status.TextBox_Class_S, day)
+                               status.Button_Save.PerformClick()
+                           Next
+                           status.DataGridView_Main.CurrentCell = status.DataGridView_Main.Rows(1).Cells("VIEW_S")
+                           status.Button_Down.PerformClick()
+                           status.Button_Save.PerformClick()
+                           Return status.DataGridView_Main.DisplayedRowCount(False)
+                       End Function)
+        Assert.InRange(shown, 1, 3)
+        Dim rows = Query("SELECT VIEW_S, VIEW_ORDER FROM J_STATUS_MST ORDER BY ID")
+        Assert.Equal({"平日 1", "休日 3", "祝日 2", "特別 4"}, rows.Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1)).ToArray())
+    End Sub
+
     ' J75: 初期商品設定 opens the starter-data screen on ZALREVAN_MAKE.mdb's SYOKUSYU, with its notice; J76: the items
     ' still being made only tell so.
     <Fact>
