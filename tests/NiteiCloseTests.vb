@@ -164,6 +164,52 @@ Public Class NiteiCloseTests
         Assert.Equal({"終了", "19000", "12000"}, staff.ItemArray.Select(Function(x) x.ToString()))
     End Sub
 
+    ' A vehicle or staff row worked overnight (actual end before its start) on a planned start of midnight ends on the
+    ' next day: 20:00 to 07:00 is 11 hours, 1 of break and 2 of overtime.
+    <Fact>
+    Public Sub AnOvernightRowEndsOnTheNextDay()
+        Dim r = Scenario()
+        Dim f = Open(r.Schedule)
+        UI(Sub()
+               f.TabControl_Sel_Mode.SelectTab("車両")
+               f.ComboBox_C_Start_Time.Text = "00:00"
+               f.ComboBox_C_Jitu_Time_Start.Text = "20:00"
+               f.ComboBox_C_Jitu_Time_End.Text = "07:00"
+               Click(f.Button_Car_End)
+               Assert.Equal({"1", "2"}, {f.ComboBox_C_Jitu_Time_KYUKEI.Text, f.ComboBox_C_Zangyo_Time.Text})
+               f.TabControl_Sel_Mode.SelectTab("社員")
+               f.ComboBox_S_Start_Time.Text = "00:00"
+               f.ComboBox_SA_Jitu_Time_Start.Text = "20:00"
+               f.ComboBox_SA_Jitu_Time_End.Text = "07:00"
+               Click(f.Button_Sya_End)
+               Assert.Equal({"1", "2"}, {f.ComboBox_SA_JITU_TIME_KYUKEI.Text, f.ComboBox_SA_Zangyo_Time.Text})
+           End Sub)
+    End Sub
+
+    ' 「現場終了」 with the last staff row cancelled (it makes no pay line): the other charge's pay line names no staff
+    ' member and takes none of the staff row's times.
+    <Fact>
+    Public Sub AnOtherChargesPayLineTakesNothingFromACancelledStaffRow()
+        Dim r = Scenario(useOther:=True)
+        Dim f = Open(r.Schedule)
+        UI(Sub()
+               f.TabControl_Sel_Mode.SelectTab("社員")
+               f.BindingSource_S_YOTEI.Position = 1
+               Assert.Equal("高橋次郎", f.DataGridView_Sya.CurrentRow.Cells("SYAIN_NAME").Value)
+               Click(f.Button_Sya_Cyusi)
+               f.TabControl_Sel_Mode.SelectTab("その他")
+               Click(f.Button_Oth_Add)
+               f.ComboBox_NO_NAME1.Text = "駐車場代"
+               f.TextBox_NO_TANKA.Text = "1500"
+               f.TextBox_NO_TANKA_KAI.Text = "1000"
+               f.TextBox_NO_KOSU.Text = "2"
+               Click(f.Button_Genba_End)
+               Click(f.Button_Data_Write)
+           End Sub)
+        Dim pay = Query("SELECT IFNULL(SYAIN_NAME, ''), IFNULL(TIME_START, ''), GOUKEI FROM N_MEISAI WHERE NITEI_CODE='" & r.Schedule & "' ORDER BY MOTO_CODE").Rows
+        Assert.Equal({"||2000", "田中一郎|08:00|12000"}, pay.Cast(Of DataRow)().Select(Function(l) String.Join("|", l.ItemArray)))
+    End Sub
+
     ' J23: an other-charge line (serial <code>_T01) priced from its 名称1 and ended, and an output line (_D01) with its
     ' own price; 「単価」 without 名称1 is refused. Both are saved with the schedule, numbered <code>_01.
     <Fact>
