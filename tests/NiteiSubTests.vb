@@ -502,6 +502,28 @@ Public Class NiteiSubTests
         Assert.Equal({"T" & Yy & "0002|佐藤工業"}, Column("SELECT UKE_CODE || '|' || UKE_NAME FROM N_SYOHIN"))
     End Sub
 
+    ' A subcontractor of a work item whose planned start is left empty, worked overnight (20:00 to 07:00): its end counts
+    ' 11 hours on to the next day (1 of break, 2 of overtime) and no lateness.
+    <Fact>
+    Public Sub AnOvernightSubcontractorWithoutPlannedStartEndsOnTheNextDay()
+        Setup()
+        EquipmentAndSubcontractorsInUse()
+        Dim f = NewSchedule()
+        Head(f, "山田建設", "本社ビル", "平日")
+        AddItem(f, "車両", "2tトラック")
+        UI(Sub()
+               Handler(f, "Button_Yotei_Uke_Click", f.Button_Yotei_Uke, EventArgs.Empty)
+               Dim us = Application.OpenForms.OfType(Of Form_N_Torihiki_Sel)().Last(Function(x) x.Visible)
+               Pick(us, us.DataGridView_Torihiki, "DataGridView_Torihiki_CellMouseDoubleClick", 0)
+               f.ComboBox_Yotei_sTime.Text = ""
+               f.TabControl_Sel_Mode.SelectedTab = f.下請
+               f.ComboBox_Uke_Jitu_Time_Start.Text = "20:00"
+               f.ComboBox_Uke_Jitu_Time_End.Text = "07:00"
+               Handler(f, "Button_Uke_End_Click", f.Button_Uke_End, EventArgs.Empty)
+           End Sub)
+        Assert.Equal({"1", "2", "0"}, UI(Function() {f.ComboBox_Uke_JITU_TIME_KYUKEI.Text, f.ComboBox_Uke_Zangyo_Time.Text, f.ComboBox_Uke_Chikoku_Time.Text}))
+    End Sub
+
     ' J27: 保存 lists every required field left empty and writes nothing; filled in, it asks first (Cancel writes
     ' nothing), then writes the schedule with its work items and staff, tells 「データ保存終了！」 and closes; the next
     ' new schedule takes the next code.
