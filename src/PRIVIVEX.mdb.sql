@@ -1075,7 +1075,7 @@ CREATE VIEW VIEW_NITEI_NAME AS SELECT
     N.GENBA_NAME AS GENBA_NAME
   FROM NITEI_MST N LEFT JOIN T_KAISYA K ON K.TORIHIKI_CODE = N.N_TORIHIKI_CODE;
 -- Site with its three contacts (T_GENBA.TANTOU_NAME1..3 looked up in T_TANTOU of the same customer, as
--- Form_Genba_Mst.3.vb does by hand; no code fills it).
+-- Form_Genba_Mst.GridsAndYotei.vb does by hand; no code fills it).
 CREATE VIEW VIEW_GENBA_TANTOU AS SELECT
     G.TORIHIKI_CODE AS TORIHIKI_CODE,
     G.GENBA_CODE AS GENBA_CODE,
@@ -1186,7 +1186,7 @@ INSERT INTO BPS_PURU (HISTORY_FLG, DIVISION_FLG, ENTRYDAY, SYS_NAME, CLASS, VIEW
 INSERT INTO BPS_PURU (HISTORY_FLG, DIVISION_FLG, ENTRYDAY, SYS_NAME, CLASS, VIEW_ORDER, VIEW_B, VIEW_S) VALUES ('0', '0', datetime('now', 'localtime'), 'ZALREVAN', '閉日3', '021', '26', '26');
 INSERT INTO BPS_PURU (HISTORY_FLG, DIVISION_FLG, ENTRYDAY, SYS_NAME, CLASS, VIEW_ORDER, VIEW_B, VIEW_S) VALUES ('0', '0', datetime('now', 'localtime'), 'ZALREVAN', '閉日3', '022', '27', '27');
 INSERT INTO BPS_PURU (HISTORY_FLG, DIVISION_FLG, ENTRYDAY, SYS_NAME, CLASS, VIEW_ORDER, VIEW_B, VIEW_S) VALUES ('0', '0', datetime('now', 'localtime'), 'ZALREVAN', '閉日3', '023', '28', '28');
--- 現場ステータス: Form_Genba_Mst.4.vb colours 終了 and 休止
+-- 現場ステータス: Form_Genba_Mst.SaveAndSagyo.vb colours 終了 and 休止
 INSERT INTO BPS_PURU (HISTORY_FLG, DIVISION_FLG, ENTRYDAY, SYS_NAME, CLASS, VIEW_ORDER, VIEW_B, VIEW_S) VALUES ('0', '0', datetime('now', 'localtime'), 'ZALREVAN', '現場ステータス', '001', '稼動中', '稼動中');
 INSERT INTO BPS_PURU (HISTORY_FLG, DIVISION_FLG, ENTRYDAY, SYS_NAME, CLASS, VIEW_ORDER, VIEW_B, VIEW_S) VALUES ('0', '0', datetime('now', 'localtime'), 'ZALREVAN', '現場ステータス', '002', '休止', '休止');
 INSERT INTO BPS_PURU (HISTORY_FLG, DIVISION_FLG, ENTRYDAY, SYS_NAME, CLASS, VIEW_ORDER, VIEW_B, VIEW_S) VALUES ('0', '0', datetime('now', 'localtime'), 'ZALREVAN', '現場ステータス', '003', '終了', '終了');
