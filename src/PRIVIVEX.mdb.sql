@@ -1208,7 +1208,7 @@ INSERT INTO BPS_PURU (HISTORY_FLG, DIVISION_FLG, ENTRYDAY, SYS_NAME, CLASS, VIEW
 INSERT INTO BPS_PURU (HISTORY_FLG, DIVISION_FLG, ENTRYDAY, SYS_NAME, CLASS, VIEW_ORDER, VIEW_B, VIEW_S) VALUES ('0', '0', datetime('now', 'localtime'), 'ZALREVAN', '血液型_AB', '002', 'B', 'B');
 INSERT INTO BPS_PURU (HISTORY_FLG, DIVISION_FLG, ENTRYDAY, SYS_NAME, CLASS, VIEW_ORDER, VIEW_B, VIEW_S) VALUES ('0', '0', datetime('now', 'localtime'), 'ZALREVAN', '血液型_AB', '003', 'O', 'O');
 INSERT INTO BPS_PURU (HISTORY_FLG, DIVISION_FLG, ENTRYDAY, SYS_NAME, CLASS, VIEW_ORDER, VIEW_B, VIEW_S) VALUES ('0', '0', datetime('now', 'localtime'), 'ZALREVAN', '血液型_AB', '004', 'AB', 'AB');
--- 曜日: weekdays: VIEW_S is the first character of WeekdayName, which Form_NITEI_Sub.14.vb compares with GY_YOUBI
+-- 曜日: weekdays: VIEW_S is the first character of WeekdayName, which Form_NITEI_Sub.GenbaAndDialogs.vb compares with GY_YOUBI
 INSERT INTO BPS_PURU (HISTORY_FLG, DIVISION_FLG, ENTRYDAY, SYS_NAME, CLASS, VIEW_ORDER, VIEW_B, VIEW_S) VALUES ('0', '0', datetime('now', 'localtime'), 'ZALREVAN', '曜日', '001', '日曜日', '日');
 INSERT INTO BPS_PURU (HISTORY_FLG, DIVISION_FLG, ENTRYDAY, SYS_NAME, CLASS, VIEW_ORDER, VIEW_B, VIEW_S) VALUES ('0', '0', datetime('now', 'localtime'), 'ZALREVAN', '曜日', '002', '月曜日', '月');
 INSERT INTO BPS_PURU (HISTORY_FLG, DIVISION_FLG, ENTRYDAY, SYS_NAME, CLASS, VIEW_ORDER, VIEW_B, VIEW_S) VALUES ('0', '0', datetime('now', 'localtime'), 'ZALREVAN', '曜日', '003', '火曜日', '火');
