@@ -1,4 +1,0 @@
-Partial Class Form_SYAIN
-    Inherits System.Windows.Forms.Form
-
-End Class
