@@ -1128,7 +1128,7 @@ CREATE VIEW VIEW_SYAIN_YOTEI AS SELECT
     Y.SY_YOTEI_FLG2 AS SY_YOTEI_FLG2,
     Y.SY_DAY_BIKOU AS SY_DAY_BIKOU
   FROM J_SYAIN_YOTEI Y LEFT JOIN BPS_PURU P ON P.SYS_NAME = 'ZALREVAN' AND P.CLASS = '曜日' AND P.HISTORY_FLG = '0' AND P.VIEW_S = Y.SY_YOUBI;
--- Queries read only by hand-written SQL (Form_Syohin.3.vb, Form_N_Car_Sel.vb): the vehicle prices of
+-- Queries read only by hand-written SQL (Form_Syohin.FilterAndEdit.vb, Form_N_Car_Sel.vb): the vehicle prices of
 -- J_SYOHIN_MST, as the statements beside them read OYA='車両' directly.
 CREATE VIEW VIEW_CAR_SYOHIN AS SELECT * FROM J_SYOHIN_MST WHERE OYA = '車両';
 CREATE VIEW VIEW_CAR_SAGYO AS SELECT * FROM J_SYOHIN_MST WHERE OYA = '車両';
