@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-' Jobs of 台帳›車両 (J57–J60) and 台帳›備品 (J61–J64), on records entered through the program's own screens.
+' Jobs of 台帳›車両 and 台帳›備品, on records entered through the program's own screens.
 Public Class CarBihinTests
 
     ' A right-click on the control: Mono's WM_CONTEXTMENU opens its context menu with the control as SourceControl.
@@ -107,7 +107,7 @@ Public Class CarBihinTests
         Return Query(sql).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray.Select(Function(v) CStr(If(IsDBNull(v), "", v))))).ToArray()
     End Function
 
-    ' J57: the vehicle list shows the current vehicles; 車種絞込 offers the types registered (read when the screen is
+    ' The vehicle list shows the current vehicles; 車種絞込 offers the types registered (read when the screen is
     ' made, so after a new start) and narrows the list to one; a deleted vehicle shows only with 削除データ表示.
     <Fact>
     Public Sub VehiclesAreListedByTypeWithDeletedOnesOnRequest()
@@ -130,7 +130,7 @@ Public Class CarBihinTests
         Assert.NotNull(UI(Function() f.PictureBox_Car.Image))
     End Sub
 
-    ' J58: 新規追加 gives the next C code; 保存 checks 車種 and ナンバー, and for a new vehicle warns of a ナンバー already
+    ' 新規追加 gives the next C code; 保存 checks 車種 and ナンバー, and for a new vehicle warns of a ナンバー already
     ' registered (Cancel keeps it out); an edit is saved without that check; 削除 marks the vehicle deleted, which 保存
     ' writes, and the list no longer shows it. Opened to show a vehicle (参照, as 日程表 does), it goes to the vehicle,
     ' and says so for a code it does not have.
@@ -179,7 +179,7 @@ Public Class CarBihinTests
         Assert.Equal(1, UI(Function() f.BindingSource_Car.Count))
     End Sub
 
-    ' J59: 設定 puts a period in; 予定日作成 without a day class says so; with one it adds a planned day of that class for
+    ' 設定 puts a period in; 予定日作成 without a day class says so; with one it adds a planned day of that class for
     ' each day of the period, the last day too, and for those days only once; a right-click 削除 removes a day at once;
     ' 予定登録 writes a remark put into the grid.
     <Fact>
@@ -213,7 +213,7 @@ Public Class CarBihinTests
                      Rows("SELECT CAR_CODE, SET_DAY, SY_DAY_CLASS, CAR_TYPE, CAR_NO, SY_YOTEI_FLG1, SY_DAY_BIKOU FROM J_CAR_YOTEI ORDER BY SET_DAY"))
     End Sub
 
-    ' J60: 単価作成 copies the type-A vehicle products named as the vehicle's 車種 (one per day class) into its prices,
+    ' 単価作成 copies the type-A vehicle products named as the vehicle's 車種 (one per day class) into its prices,
     ' and again adds nothing; 単価登録 writes a price changed in the grid; a right-click 削除 removes a price at once.
     <Fact>
     Public Sub VehiclePricesAreMadeFromTheProducts()
@@ -242,7 +242,7 @@ Public Class CarBihinTests
         Assert.Equal({"車両|" & c2 & "|ワゴン|夜勤|38000|24000"}, Rows("SELECT OYA, OYA_CODE, SYOHIN_NAME, DAY_CLASS, MONEY_URI, MONEY_KAI FROM J_SYOHIN_USE"))
     End Sub
 
-    ' J61: the equipment list shows the current items; 管理属性 絞込 offers the types registered (read when the screen is
+    ' The equipment list shows the current items; 管理属性 絞込 offers the types registered (read when the screen is
     ' made, so after a new start) and narrows the list to one; a deleted item shows only with 削除データ表示.
     <Fact>
     Public Sub EquipmentIsListedByTypeWithDeletedItemsOnRequest()
@@ -265,7 +265,7 @@ Public Class CarBihinTests
         Assert.NotNull(UI(Function() f.PictureBox_Bihin.Image))
     End Sub
 
-    ' J62: 新規追加 gives the next B code; 保存 checks 管理属性, 名称 and 管理番号, and for a new item warns of a 管理番号
+    ' 新規追加 gives the next B code; 保存 checks 管理属性, 名称 and 管理番号, and for a new item warns of a 管理番号
     ' already registered (Cancel keeps it out); an edit is saved without that check; 削除 marks the item deleted, which
     ' 保存 writes, and the list no longer shows it. Opened to show an item (参照), it goes to the item or says so.
     <Fact>
@@ -310,7 +310,7 @@ Public Class CarBihinTests
         Assert.Equal(1, UI(Function() f.BindingSource_Bihin.Count))
     End Sub
 
-    ' J63: 単価追加 copies the equipment products of the item's 管理属性 and 名称 (one per day class) into its prices, and
+    ' 単価追加 copies the equipment products of the item's 管理属性 and 名称 (one per day class) into its prices, and
     ' again adds nothing; for an item with no such product it says to register the product first; 単価登録 writes a
     ' price changed in the grid; a right-click 削除 removes a price at once.
     <Fact>
@@ -380,7 +380,7 @@ Public Class CarBihinTests
         Handler(form, name, grid, New DataGridViewCellMouseEventArgs(0, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)))
     End Sub
 
-    ' J60 (結果) and J64: the vehicle's and the equipment's work of two ended schedules, shown for the period 設定 gives
+    ' The vehicle's and the equipment's work of two ended schedules, shown for the period 設定 gives
     ' (its first and last day in, the day after out), with the count and the totals of sales, cost and their balance
     ' as the schedules' end put them; a right-click 削除 (confirmed) removes a move from the equipment's history.
     ' (The second schedule is made after a new start: a second new schedule in one session fails to save, see the

@@ -21,7 +21,7 @@ Public Class DataTests
         Return fresh.Rows.Count
     End Function
 
-    ' Issue 3: a row written by Access_Execute and Access_Commit, with the #date# literal and True that the code
+    ' A row written by Access_Execute and Access_Commit, with the #date# literal and True that the code
     ' writes, is read by a TableAdapter; the other connection's open reader doesn't stop a write and commit; after an
     ' SQL error (its message shown) the same connection goes on and commits, and the other connection's work stays;
     ' after an SQL error on the other connection both go on.
@@ -61,7 +61,7 @@ Public Class DataTests
         Assert.Equal(3, Query("SELECT * FROM J_CAR").Rows.Count)
     End Sub
 
-    ' Issue 4: every Fill and FillBy of every TableAdapter runs on the schema that the build makes, so do the tables
+    ' Every Fill and FillBy of every TableAdapter runs on the schema that the build makes, so do the tables
     ' and queries that only the hand-written SQL reads, and Jisya_Data_Set reads the system row.
     <Fact>
     Public Sub EveryAdapterQueryAndHandWrittenViewRunsOnTheBuiltSchema()
@@ -86,7 +86,7 @@ Public Class DataTests
         Assert.True(PRIVIVEX.Module_PRIVIVEX.sData_UseF_CAR)
     End Sub
 
-    ' Issue 5: the five adapters that were in pieces read back what their Update(DataTable) wrote, by code and by
+    ' The five adapters that were in pieces read back what their Update(DataTable) wrote, by code and by
     ' day range, and not outside it; a changed row is written back through the update that checks the original values.
     <Fact>
     Public Sub CompletedAdaptersReadTheirRowsByCodeAndDayRange()
@@ -127,7 +127,7 @@ Public Class DataTests
         Assert.Equal(1, Found(person, "Fill", people))
     End Sub
 
-    ' Issue 6: each master table's adapter reads back a row added through its Update(DataTable) with its Fill or
+    ' Each master table's adapter reads back a row added through its Update(DataTable) with its Fill or
     ' FillBy, and a deleted row is gone.
     <Fact>
     Public Sub MasterAdaptersAddReadAndDelete()
@@ -156,7 +156,7 @@ Public Class DataTests
         Next
     End Sub
 
-    ' Issue 7: the schedule, assignment and billing adapters read the rows of their code and day range and no others;
+    ' The schedule, assignment and billing adapters read the rows of their code and day range and no others;
     ' the code-and-period queries take the day after the period's end, as their callers pass it.
     <Fact>
     Public Sub ScheduleAdaptersReadByCodeAndDayRange()

@@ -1,4 +1,4 @@
-' Issue 8: the forms whose designer code reads their resources can be made and shown.
+' The forms whose designer code reads their resources can be made and shown.
 Public Class FormsTests
 
     <Fact>
@@ -20,7 +20,7 @@ Public Class FormsTests
                        Assert.True(form.Visible, type.Name)
                    End Using
                Next
-               ' Form_Main makes the schedule detail when it starts; its loading is a job of its own (J16).
+               ' Form_Main makes the schedule detail when it starts; its loading is a job of its own.
                Assert.False(main.MDIChild_N_Sub.IsDisposed)
            End Sub)
     End Sub

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
-' Jobs of the site ledger 現場 (Form_Genba_Mst, 台帳›現場): J41 browse, J42 register/edit/delete, J43 recurring
-' schedule template, J44 standard work items, J45 site prices, J46 schedules and totals for a period, J47 maps.
+' Jobs of the site ledger 現場 (Form_Genba_Mst, 台帳›現場): browse, register/edit/delete, recurring
+' schedule template, standard work items, site prices, schedules and totals for a period, maps.
 Public Class GenbaTests
 
     Private Shared ReadOnly Year As String = Now.ToString("yy")
@@ -173,7 +173,7 @@ Public Class GenbaTests
         Return Query(sql).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray.Select(Function(x) CStr(If(IsDBNull(x), "", x))))).ToArray()
     End Function
 
-    ' J41: the kana tabs show the sites whose reading falls in their range; 会社別 shows only the sites of the current
+    ' The kana tabs show the sites whose reading falls in their range; 会社別 shows only the sites of the current
     ' site's customer.
     <Fact>
     Public Sub SitesAreListedByKanaTabAndByCustomer()
@@ -201,7 +201,7 @@ Public Class GenbaTests
         Assert.Equal("赤坂支店,川崎工場", shown(5))
     End Sub
 
-    ' J42: 新規追加 gives the next G code; the customer comes from the selection dialog; 保存 writes the site. The
+    ' 新規追加 gives the next G code; the customer comes from the selection dialog; 保存 writes the site. The
     ' 主担当/担当2/担当3 lists of the site shown offer its own customer's contacts (registered in 担当者). An edit
     ' (address, 稼働区分 with its day class's default times) is saved; 削除 flags the site, which 保存 writes and the
     ' list then hides unless 削除データ表示 is ticked.
@@ -253,7 +253,7 @@ Public Class GenbaTests
         Assert.Contains("データを削除します、よろしいですか？", Messages)
     End Sub
 
-    ' J42 checks: 保存 names every empty required field (yellow) and writes nothing; a start time that is no time is
+    ' 保存 names every empty required field (yellow) and writes nothing; a start time that is no time is
     ' refused too; once both are put right the site is saved.
     <Fact>
     Public Sub SaveNamesTheMissingFieldsAndABadTime()
@@ -280,7 +280,7 @@ Public Class GenbaTests
         Assert.Equal({"本社ビル|山田建設|08:30"}, Rows("SELECT GENBA_NAME, TORIHIKI_NAME, G_TIME_START FROM T_GENBA"))
     End Sub
 
-    ' J43: on the 予定日 tab a day class brings its default times; 予定日作成 by weekday makes one template row per
+    ' On the 予定日 tab a day class brings its default times; 予定日作成 by weekday makes one template row per
     ' weekday of the 曜日 list (again: none more), by date one row for that day of the month; an edit in the grid and a
     ' row removed with the right-click 削除 are written by 予定登録. Without a mode chosen it says 「指定エラー！」.
     <Fact>
@@ -322,7 +322,7 @@ Public Class GenbaTests
         Assert.Equal({"日|朝礼あり", "月|", "火|", "水|", "木|", "金|", "土|"}, Rows("SELECT GY_YOUBI, GY_DAY_BIKOU FROM T_GENBA_YOTEI_S ORDER BY ID"))
     End Sub
 
-    ' J43 checks: by date, 予定日作成 without a day class or without a date says so and makes nothing.
+    ' By date, 予定日作成 without a day class or without a date says so and makes nothing.
     <Fact>
     Public Sub TemplateByDateNeedsADayClassAndADate()
         Dim main = Start()
@@ -341,7 +341,7 @@ Public Class GenbaTests
         Assert.Empty(Query("SELECT * FROM T_GENBA_YOTEI_S").Rows)
     End Sub
 
-    ' J44: with the site's price type A, the 予定作業 tab lists the type's standard products of the chosen category; a
+    ' With the site's price type A, the 予定作業 tab lists the type's standard products of the chosen category; a
     ' double-click adds it to the site's work items with the category's default counts (車両: 1 car and 1 person,
     ' 社員: 1 person), each shown once; 作業登録 writes them; a row removed with the right-click 削除 goes at the next
     ' 作業登録.
@@ -376,7 +376,7 @@ Public Class GenbaTests
         Assert.Equal({"予定作業を保存します、よろしいですか？", "予定作業を保存します、よろしいですか？"}, Messages)
     End Sub
 
-    ' J45: 単価Aから商品作成 copies the type-A prices to the site (「2件追加しました」; again: 「追加単価は有りません」); a price
+    ' 単価Aから商品作成 copies the type-A prices to the site (「2件追加しました」; again: 「追加単価は有りません」); a price
     ' edited in the grid and a row removed with the right-click 削除 are written by 単価登録; a category tab shows only
     ' the prices of that category.
     <Fact>
@@ -408,7 +408,7 @@ Public Class GenbaTests
                      Rows("SELECT OYA_CODE, SYOHIN_CODE, TYPE_S, OYA, SYOHIN_NAME, MONEY_URI, MONEY_KAI, HISTORY_FLG, DIVISION_FLG FROM J_SYOHIN_USE"))
     End Sub
 
-    ' J46: 日程一覧 › 設定 loads the site's schedules of the period, its last day included (the fill is handed the day
+    ' 日程一覧 › 設定 loads the site's schedules of the period, its last day included (the fill is handed the day
     ' after it), and shows their count and the billed total; a month closing on the 20th runs from the 21st of the
     ' month before; the day-class filter keeps that class only. 月 without a month says 「年月が未設定です。」.
     <Fact>
@@ -451,7 +451,7 @@ Public Class GenbaTests
         Assert.Equal({"年月が未設定です。"}, Messages)
     End Sub
 
-    ' J47: 地図表示 opens a web view on the site's 座標 (a URL), 現場住所 on the goo map search for its address; without
+    ' 地図表示 opens a web view on the site's 座標 (a URL), 現場住所 on the goo map search for its address; without
     ' them each says so and opens nothing.
     <Fact>
     Public Sub MapsOpenTheCoordinatesAndTheAddress()

@@ -2,7 +2,7 @@ Imports System.IO
 
 Public Class MainTests
 
-    ' The next start of the program on the same data folder: the main window is closed (J3) and opened again with
+    ' The next start of the program on the same data folder: the main window is closed and opened again with
     ' the module values that a new process would hold.
     Private Function Restart(Optional ByVal meanwhile As Action = Nothing) As PRIVIVEX.Form_Main
         UI(Sub()
@@ -58,7 +58,7 @@ Public Class MainTests
            End Sub)
     End Sub
 
-    ' J7: 環境設定 saves the company data and the system settings to J_KAISYA and ZALREVAN_SYSTEM, once the login
+    ' 環境設定 saves the company data and the system settings to J_KAISYA and ZALREVAN_SYSTEM, once the login
     ' password and its confirmation agree; the next start reads them back. (A user's click on 設定 validates the field
     ' left, which writes it into its row: ValidateChildren here.)
     <Fact>
@@ -112,7 +112,7 @@ Public Class MainTests
         Assert.False(UI(Function() main.MenuStrip1.Visible))
     End Sub
 
-    ' J3: closing the main window saves its position, deletes the availability rows that nothing uses (no schedule,
+    ' Closing the main window saves its position, deletes the availability rows that nothing uses (no schedule,
     ' no remark), commits, and with 終了時に保存する copies PRIVIVEX.mdb to BACKUP\PRIVIVEX-BAK.mdb.
     <Fact>
     Public Sub ExitSavesPositionDropsUnusedAvailabilityAndBacksUp()
@@ -160,7 +160,7 @@ Public Class MainTests
         Assert.Equal("有給", copy.Rows.Cast(Of DataRow).Single()(0))
     End Sub
 
-    ' J2: with a login password set in 環境設定, the next start shows only the login box; a wrong password is refused
+    ' With a login password set in 環境設定, the next start shows only the login box; a wrong password is refused
     ' with its message, the right one opens the menus and the toolbar.
     <Fact>
     Public Sub LoginOpensTheMenusOnlyForThePassword()
@@ -181,7 +181,7 @@ Public Class MainTests
         Assert.Equal({True, True, False}, UI(Function() {main.MenuStrip1.Visible, main.ToolStrip1.Visible, main.GroupBox_Login.Visible}))
     End Sub
 
-    ' J4: バックアップ copies PRIVIVEX.mdb, held open by the program, to BACKUP\PRIVIVEX-yyyyMMddHHmm.mdb with every
+    ' バックアップ copies PRIVIVEX.mdb, held open by the program, to BACKUP\PRIVIVEX-yyyyMMddHHmm.mdb with every
     ' committed row (those of the TableAdapters and of the module's connection), also before 10:00 (the clock is set
     ' to 5 o'clock through the local time zone); a second one in the same minute replaces it.
     <Fact>
@@ -211,7 +211,7 @@ Public Class MainTests
         Assert.Equal("川井建設", QueryFile(Path.Combine(BackupFolder, name), "SELECT JISYA_NAME FROM J_KAISYA").Rows(0)(0))
     End Sub
 
-    ' J5: 復元 puts a chosen backup (here the copy made at the last exit) in place of PRIVIVEX.mdb after backing up the
+    ' 復元 puts a chosen backup (here the copy made at the last exit) in place of PRIVIVEX.mdb after backing up the
     ' current one, and the program goes on with its rows; a file whose name lacks PRIVIVEX does nothing.
     <Fact>
     Public Sub RestorePutsTheChosenBackupInPlace()
@@ -236,7 +236,7 @@ Public Class MainTests
         Assert.Equal("青葉商事", PRIVIVEX.Module_PRIVIVEX.jData_kaisya)
     End Sub
 
-    ' J6: 新規作成, once confirmed, backs up the data and puts the empty database made at the first start in place of
+    ' 新規作成, once confirmed, backs up the data and puts the empty database made at the first start in place of
     ' PRIVIVEX.mdb; answered No it changes nothing.
     <Fact>
     Public Sub NewDatabaseReplacesTheDataAfterConfirmation()
@@ -256,7 +256,7 @@ Public Class MainTests
         Assert.Equal("川井建設", Query("SELECT JISYA_NAME FROM J_KAISYA").Rows(0)(0))
     End Sub
 
-    ' J8: DBデバッグ shows the SQL log; SQLテスト runs a statement on the database and shows what a SELECT returns (an
+    ' DBデバッグ shows the SQL log; SQLテスト runs a statement on the database and shows what a SELECT returns (an
     ' empty statement changes nothing); バージョン情報 shows the program's version.
     <Fact>
     Public Sub DebugLogSqlTestAndVersion()

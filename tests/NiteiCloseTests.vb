@@ -1,6 +1,6 @@
 Imports PRIVIVEX
 
-' Jobs J23-J26 and J28-J30 of the schedule detail 日程詳細 (Form_NITEI_Sub): other charges and output lines, the result
+' Jobs of the schedule detail 日程詳細 (Form_NITEI_Sub): other charges and output lines, the result
 ' of each assigned row, closing the job with its billing and pay lines and undoing it, deleting, cancelling, maps and
 ' related records. Each test enters its records through the program's screens and opens the schedule from 日程表.
 Public Class NiteiCloseTests
@@ -45,7 +45,7 @@ Public Class NiteiCloseTests
         Return r
     End Function
 
-    ' J25: 「現場終了」 ends every assigned row with the prices looked up, and makes the billing lines (the vehicle and
+    ' 「現場終了」 ends every assigned row with the prices looked up, and makes the billing lines (the vehicle and
     ' the 社員 rows) and the pay lines (the staff), which 「保存」 writes with the closed schedule.
     <Fact>
     Public Sub ClosingTheJobMakesBillingAndPayLines()
@@ -88,7 +88,7 @@ Public Class NiteiCloseTests
         Assert.Equal("16000", billed(r.Staff2))
     End Sub
 
-    ' J25, 「中止」: the rows are cleared and marked 中止, nothing is billed or paid, the schedule is 中止.
+    ' 「中止」: the rows are cleared and marked 中止, nothing is billed or paid, the schedule is 中止.
     <Fact>
     Public Sub CancellingTheJobBillsNothing()
         Dim r = Scenario()
@@ -105,7 +105,7 @@ Public Class NiteiCloseTests
         Assert.Equal(0, Query("SELECT * FROM N_MEISAI").Rows.Count)
     End Sub
 
-    ' J26: 「クリア」 opens a closed schedule again and deletes its billing lines at once.
+    ' 「クリア」 opens a closed schedule again and deletes its billing lines at once.
     <Fact>
     Public Sub UndoingTheCloseDeletesTheBillingLines()
         Dim r = Scenario()
@@ -129,7 +129,7 @@ Public Class NiteiCloseTests
         Assert.Equal({"False", ""}, Query("SELECT GENBA_END_FLG, IFNULL(END_STATE, '') FROM NITEI_MST").Rows(0).ItemArray.Select(Function(x) x.ToString()))
     End Sub
 
-    ' J24: the buttons of the current vehicle row: 「終了」 fills the actual times and the site's price; 「中止」 clears
+    ' The buttons of the current vehicle row: 「終了」 fills the actual times and the site's price; 「中止」 clears
     ' the amounts, marks it 中止 and not billed; 「現着中」 marks it 現着中止 and billed; 「クリア」 opens it again. On a
     ' staff row 「終了」 also takes the pay price. The section totals follow.
     <Fact>
@@ -210,7 +210,7 @@ Public Class NiteiCloseTests
         Assert.Equal({"||2000", "田中一郎|08:00|12000"}, pay.Cast(Of DataRow)().Select(Function(l) String.Join("|", l.ItemArray)))
     End Sub
 
-    ' J23: an other-charge line (serial <code>_T01) priced from its 名称1 and ended, and an output line (_D01) with its
+    ' An other-charge line (serial <code>_T01) priced from its 名称1 and ended, and an output line (_D01) with its
     ' own price; 「単価」 without 名称1 is refused. Both are saved with the schedule, numbered <code>_01.
     <Fact>
     Public Sub OtherChargesAndOutputLinesAreAddedAndEnded()
@@ -243,7 +243,7 @@ Public Class NiteiCloseTests
         Assert.Equal({r.Schedule & "_01|はつり|800|5|4000|終了"}, Query("SELECT BUAI_SERIAL, BUAI_NAME1, BUAI_TANKA, BUAI_KOSU, BUAI_GOUKEI, END_STATE FROM N_BUAI").Rows.Cast(Of DataRow)().Select(Function(l) String.Join("|", l.ItemArray)))
     End Sub
 
-    ' J28: 「削除」 asks first (Cancel leaves all as it is), then marks the schedule and its work items deleted, refreshes
+    ' 「削除」 asks first (Cancel leaves all as it is), then marks the schedule and its work items deleted, refreshes
     ' 日程表 and closes.
     <Fact>
     Public Sub DeletingMarksTheScheduleAndItsWorkItems()
@@ -259,7 +259,7 @@ Public Class NiteiCloseTests
         Assert.Equal({"9", "9", "9"}, Query("SELECT DIVISION_FLG FROM N_SYOHIN").Rows.Cast(Of DataRow)().Select(Function(l) CStr(l(0))))
     End Sub
 
-    ' J29: 「キャンセル」 closes without writing what was changed.
+    ' 「キャンセル」 closes without writing what was changed.
     <Fact>
     Public Sub CancelClosesWithoutSaving()
         Dim r = Scenario()
@@ -272,7 +272,7 @@ Public Class NiteiCloseTests
         Assert.True(IsDBNull(Query("SELECT N_SYUGOU_JYUSYO FROM NITEI_MST").Rows(0)(0)))
     End Sub
 
-    ' J30: 「現場住所」 opens the map of the site's address in the web view; 「集合場所」 without an address says so; 詳細参照
+    ' 「現場住所」 opens the map of the site's address in the web view; 「集合場所」 without an address says so; 詳細参照
     ' (right click) on the main contact opens the contact screen in 参照 on that name of the customer (it has no such
     ' contact registered: the screen says so), and without a name says so.
     <Fact>
@@ -294,7 +294,7 @@ Public Class NiteiCloseTests
            End Sub)
     End Sub
 
-    ' J70/J71: 請求書発行 finds the closed job's billing lines of the chosen customer in the period, with subtotal, tax
+    ' 請求書発行 finds the closed job's billing lines of the chosen customer in the period, with subtotal, tax
     ' (ZALREVAN_SYSTEM's 10 %) and total; 「印刷画面」 hands the lines, the company of 環境設定 and the totals to the
     ' invoice report, a second time too. Without a customer chosen, or without dates, the print screen refuses.
     <Fact>

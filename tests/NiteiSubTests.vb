@@ -1,8 +1,8 @@
 Imports System.Reflection
 Imports PRIVIVEX
 
-' Jobs of the schedule detail 日程詳細 (Form_NITEI_Sub) and its selection dialogs: J16 loading, J17 customer and site,
-' J18 work items, J19–J22 vehicles, staff, equipment and subcontractors, J27 保存.
+' Jobs of the schedule detail 日程詳細 (Form_NITEI_Sub) and its selection dialogs: loading, customer and site,
+' work items, vehicles, staff, equipment and subcontractors, 保存.
 Public Class NiteiSubTests
 
     Private Shared ReadOnly Day As Date = #5/11/2026#
@@ -221,7 +221,7 @@ Public Class NiteiSubTests
         Return code
     End Function
 
-    ' J16: 「新規追加」 opens the detail on the calendar's day with the next schedule code, the customer choice open and
+    ' 「新規追加」 opens the detail on the calendar's day with the next schedule code, the customer choice open and
     ' the work areas shut until customer, site and day class are set; it makes the day's free rows of every vehicle and
     ' staff member for each day class. 「変更」 of a saved schedule loads it with its work item and assignments, the
     ' customer and site fixed.
@@ -252,7 +252,7 @@ Public Class NiteiSubTests
         Assert.Equal(6 + 1, Query("SELECT * FROM J_CAR_YOTEI WHERE SET_DAY='2026/05/11'").Rows.Count)
     End Sub
 
-    ' J17: 社名/事業所 lists only the customers who place orders (元請); the one double-clicked is set; 現場名 lists that
+    ' 社名/事業所 lists only the customers who place orders (元請); the one double-clicked is set; 現場名 lists that
     ' customer's sites and the one double-clicked brings its code, name and address; 日程クリア clears the site. A site
     ' name chosen from the customer's earlier schedules that is no registered site fills the schedule from the latest
     ' of them: contact, address, day class, times and its work items.
@@ -299,7 +299,7 @@ Public Class NiteiSubTests
         Assert.Equal({"N" & Yy & "0002"}, UI(Function() Cells(f.DataGridView_S_Yotei, "NYS_NITEI_CODE")))
     End Sub
 
-    ' J18: a double-clicked product becomes a work item with the counts of its category (a vehicle item one vehicle
+    ' A double-clicked product becomes a work item with the counts of its category (a vehicle item one vehicle
     ' and one person, a staff item one person), and the planned totals follow; an item outside the product list needs
     ' its category (and is added on confirmation); an item with a vehicle set is not removed, another is on
     ' confirmation; 保存 writes the items.
@@ -344,7 +344,7 @@ Public Class NiteiSubTests
                      Column("SELECT NITEI_CODE || '|' || OYA || '|' || SYOHIN_NAME || '|' || SAGYO_NAME || '|' || SYASU || '|' || NINZU || '|' || IFNULL(CAR_CODE, '') FROM N_SYOHIN ORDER BY ID"))
     End Sub
 
-    ' J19: a work item's 車両 slot opens the vehicle selection on the schedule's day and day class and the item's
+    ' A work item's 車両 slot opens the vehicle selection on the schedule's day and day class and the item's
     ' vehicle type, listing the vehicles of that type; the one double-clicked fills the slot and joins the 車両 list;
     ' the same vehicle for a second item, or a vehicle of another type, is refused with its message; a filled slot
     ' clicked again releases its vehicle; 保存 writes the vehicle's row of the schedule.
@@ -395,7 +395,7 @@ Public Class NiteiSubTests
         Assert.Empty(Messages.Where(Function(m) m <> "変更データを登録します、よろしいですか？" AndAlso m <> "データ保存終了！"))
     End Sub
 
-    ' J20: a 管理 slot opens the staff selection on the schedule's day and day class, listing the staff of that day;
+    ' A 管理 slot opens the staff selection on the schedule's day and day class, listing the staff of that day;
     ' the one double-clicked fills the first free slot and joins the 社員 list with the work item's product; the same
     ' staff member again is refused; a filled slot clicked again releases its staff member; 保存 writes the rows.
     <Fact>
@@ -434,7 +434,7 @@ Public Class NiteiSubTests
         Assert.Equal({"|" & s2 & "|佐藤花子"}, Column("SELECT IFNULL(SYAIN_CODE_1, '') || '|' || SYAIN_CODE_2 || '|' || SYAIN_NAME_2 FROM N_SYOHIN"))
     End Sub
 
-    ' J21: with 備品 in use, the 備品 tab's 追加 opens the equipment selection on the schedule's day and day class,
+    ' With 備品 in use, the 備品 tab's 追加 opens the equipment selection on the schedule's day and day class,
     ' listing the movable equipment of that day; the one double-clicked joins the schedule's equipment, once only;
     ' 予定から外す takes it off on confirmation; 保存 writes the equipment row of the schedule.
     <Fact>
@@ -474,7 +474,7 @@ Public Class NiteiSubTests
                      Column("SELECT BIHIN_CODE || '|' || BIHIN_NAME || '|' || BIHIN_NO || '|' || SET_DAY || '|' || DAY_CLASS || '|' || USER_CODE || '|' || NITEI_CODE || '|' || N_TIME_START || '|' || N_TIME_END FROM J_BIHIN_MOVE WHERE NITEI_CODE IS NOT NULL"))
     End Sub
 
-    ' J22: with 下請 in use, a work item's 下請 slot opens a customer selection of the subcontractors only; the one
+    ' With 下請 in use, a work item's 下請 slot opens a customer selection of the subcontractors only; the one
     ' double-clicked fills the slot and joins the 下請 list; the filled slot clicked again releases it; 保存 writes the
     ' subcontractor's row of the schedule.
     <Fact>
@@ -524,7 +524,7 @@ Public Class NiteiSubTests
         Assert.Equal({"1", "2", "0"}, UI(Function() {f.ComboBox_Uke_JITU_TIME_KYUKEI.Text, f.ComboBox_Uke_Zangyo_Time.Text, f.ComboBox_Uke_Chikoku_Time.Text}))
     End Sub
 
-    ' J27: 保存 lists every required field left empty and writes nothing; filled in, it asks first (Cancel writes
+    ' 保存 lists every required field left empty and writes nothing; filled in, it asks first (Cancel writes
     ' nothing), then writes the schedule with its work items and staff, tells 「データ保存終了！」 and closes; the next
     ' new schedule takes the next code.
     <Fact>

@@ -1,10 +1,10 @@
 Imports PRIVIVEX.PRIVIVEXDataSetTableAdapters
 Imports DS = PRIVIVEX.PRIVIVEXDataSet
 
-' Jobs of the schedule list 日程表 (Form_NITEI, issue 12): J9 browsing a day range, J10 the sub-list checkboxes, J11
-' 保存, J12 詳細参照, J13 the maps, J14 新規追加 and J15 変更. Day classes and customers are entered through
+' Jobs of the schedule list 日程表 (Form_NITEI): browsing a day range, the sub-list checkboxes,
+' 保存, 詳細参照, the maps, 新規追加 and 変更. Day classes and customers are entered through
 ' 管理ステータス and 取引先; the schedules, with their items, assignments and billing lines, are written through the
-' TableAdapters' Update, as the detail form's 保存 writes them (its own jobs are issue 13's).
+' TableAdapters' Update, as the detail form's 保存 writes them.
 Public Class NiteiTests
 
     Private Shared Sub Add(ByVal adapter As Object, ByVal table As DataTable, ByVal ParamArray values() As Object)
@@ -87,7 +87,7 @@ Public Class NiteiTests
         list.詳細参照ToolStripMenuItem.PerformClick()
     End Sub
 
-    ' J9: 日程表 opens on today's schedules (not tomorrow's, not a deleted one) with their count and the billing, pay
+    ' 日程表 opens on today's schedules (not tomorrow's, not a deleted one) with their count and the billing, pay
     ' and difference totals (a pay left empty counts nothing); the 社員, 車両 and 請求情報 tabs list the day's rows
     ' with the names of the schedule a row is assigned to. 「>」 moves to tomorrow, and a range on the calendar lists
     ' both days.
@@ -124,7 +124,7 @@ Public Class NiteiTests
         Assert.Empty(Messages)
     End Sub
 
-    ' J9: the schedule shown on opening and each one chosen in the list show their own work items, staff and vehicles;
+    ' The schedule shown on opening and each one chosen in the list show their own work items, staff and vehicles;
     ' the assigned staff count turns pink when it differs from the planned one.
     <Fact>
     Public Sub ChosenScheduleShowsItsItemsStaffAndVehicles()
@@ -148,7 +148,7 @@ Public Class NiteiTests
            End Sub)
     End Sub
 
-    ' J9: the day classes entered in 管理ステータス fill the 日付区分 filter, which narrows the schedules and the staff
+    ' The day classes entered in 管理ステータス fill the 日付区分 filter, which narrows the schedules and the staff
     ' and vehicle tabs to that class; 現場未終了 and 請求書〆未終了 leave out the ended and the closed schedules.
     <Fact>
     Public Sub FiltersNarrowTheListByDayClassAndOpenFlags()
@@ -182,7 +182,7 @@ Public Class NiteiTests
            End Sub)
     End Sub
 
-    ' J10: with equipment, other charges and subcontractors used (other charges shown from the start) and output lines
+    ' With equipment, other charges and subcontractors used (other charges shown from the start) and output lines
     ' not used, as set in 環境設定, 日程表 offers those checkboxes, loads and shows the ticked lists of the chosen
     ' schedule, and loads and shows the others once they are ticked.
     <Fact>
@@ -221,7 +221,7 @@ Public Class NiteiTests
         Assert.Empty(Messages)
     End Sub
 
-    ' J11: the 備考 and meeting place typed into the list for the second schedule are saved by 「保存」; the first keeps
+    ' The 備考 and meeting place typed into the list for the second schedule are saved by 「保存」; the first keeps
     ' its own.
     <Fact>
     Public Sub SaveWritesTheEditedHeaderFields()
@@ -240,7 +240,7 @@ Public Class NiteiTests
         Assert.Equal({Code("N", 2), "雨天時は中止", "新宿駅東口"}, rows.Rows(1).ItemArray.Select(Function(v) CStr(v)).ToArray())
     End Sub
 
-    ' J12: 「詳細参照」 on the company, contact and site names and on the staff and vehicle lists opens 取引先, 担当者,
+    ' 「詳細参照」 on the company, contact and site names and on the staff and vehicle lists opens 取引先, 担当者,
     ' 現場, 社員 and 車両 on the schedule's records; an empty contact, and a schedule without company or site, give their
     ' messages and open nothing.
     <Fact>
@@ -291,7 +291,7 @@ Public Class NiteiTests
         Assert.Equal({"担当者が未設定です！", "会社が未設定です！", "現場情報は登録されていません！"}, Messages.ToArray())
     End Sub
 
-    ' J13: 「現場」 opens the web view inside the main window on the site's address, and 「集合」 on the meeting place;
+    ' 「現場」 opens the web view inside the main window on the site's address, and 「集合」 on the meeting place;
     ' a schedule without a meeting place gives its message and opens none. (Mono's web view has no engine to show the
     ' map page.)
     <Fact>
@@ -314,7 +314,7 @@ Public Class NiteiTests
         Assert.Equal({"住所が登録されていません"}, Messages.ToArray())
     End Sub
 
-    ' J14: 「新規追加」 opens the schedule detail for a new schedule, with a new code, on the day chosen in the calendar.
+    ' 「新規追加」 opens the schedule detail for a new schedule, with a new code, on the day chosen in the calendar.
     <Fact>
     Public Sub NewScheduleOpensTheDetailOnTheCalendarDay()
         Dim main = StartMain()
@@ -331,7 +331,7 @@ Public Class NiteiTests
            End Sub)
     End Sub
 
-    ' J14: once the 100 days of the trial have passed, without a share key, 日程表 offers no 「新規追加」.
+    ' Once the 100 days of the trial have passed, without a share key, 日程表 offers no 「新規追加」.
     <Fact>
     Public Sub NewScheduleIsOfferedOnlyWithinTheTrial()
         Fresh()
@@ -349,7 +349,7 @@ Public Class NiteiTests
         Assert.False(UI(Function() list.Button_Data_Add.Visible))
     End Sub
 
-    ' J15: 「変更」 opens the chosen schedule in the detail, as does a double click on a row (the earlier detail closes),
+    ' 「変更」 opens the chosen schedule in the detail, as does a double click on a row (the earlier detail closes),
     ' and 「詳細参照」 on the list opens it for reference.
     <Fact>
     Public Sub ChangeOpensTheChosenScheduleInTheDetail()

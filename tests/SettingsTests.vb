@@ -1,7 +1,7 @@
-' Jobs of 初期: the day classes of 管理ステータス (J69), products (J65–J68), starter data (J75) and the notices (J76).
+' Jobs of 初期: the day classes of 管理ステータス, products, starter data and the notices.
 Public Class SettingsTests
 
-    ' J69: two day classes with their default start and end times, added through 管理ステータス, are saved to
+    ' Two day classes with their default start and end times, added through 管理ステータス, are saved to
     ' J_STATUS_MST in order and offered by the list the schedule forms read.
     <Fact>
     Public Sub DayClassesAreAddedWithTheirTimes()
@@ -49,7 +49,7 @@ Public Class SettingsTests
         Assert.Equal({"平日 1", "休日 3", "祝日 2", "特別 4"}, rows.Rows.Cast(Of DataRow)().Select(Function(r) r(0) & " " & r(1)).ToArray())
     End Sub
 
-    ' J75: 初期商品設定 opens the starter-data screen on ZALREVAN_MAKE.mdb's SYOKUSYU, with its notice; J76: the items
+    ' 初期商品設定 opens the starter-data screen on ZALREVAN_MAKE.mdb's SYOKUSYU, with its notice; the items
     ' still being made only tell so.
     <Fact>
     Public Sub StarterDataScreenAndNoticesShowTheirMessages()

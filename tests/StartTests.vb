@@ -1,6 +1,6 @@
 Public Class StartTests
 
-    ' J1: the main window starts on the database files that the build makes, opens the database, reads the system row
+    ' The main window starts on the database files that the build makes, opens the database, reads the system row
     ' and records the share-key ID and the install day on the first start.
     <Fact>
     Public Sub MainWindowStartsAndRecordsTheFirstStart()

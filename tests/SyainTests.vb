@@ -90,7 +90,7 @@ Public Class SyainTests
              "('" & c1 & "','2025/05/28','山田太郎','佐藤工業','倉庫','作業員',1000), ('" & c2 & "','2025/06/03','佐藤花子','山田建設','本社ビル','作業員',3000)")
     End Sub
 
-    ' J48: the kana tabs narrow the list by furigana; a tab without staff empties the form and locks its panels.
+    ' The kana tabs narrow the list by furigana; a tab without staff empties the form and locks its panels.
     <Fact>
     Public Sub BrowseStaffByKanaTab()
         Dim main = StartMain()
@@ -110,7 +110,7 @@ Public Class SyainTests
         Assert.Equal("佐藤花子,鈴木一郎,山田太郎", Listed(f))
     End Sub
 
-    ' J49: 新規追加 gives the next S code; 保存 refuses a missing name, then saves; an edit and a (soft) delete are saved.
+    ' 新規追加 gives the next S code; 保存 refuses a missing name, then saves; an edit and a (soft) delete are saved.
     <Fact>
     Public Sub RegisterEditAndDeleteStaff()
         Dim main = StartMain()
@@ -152,7 +152,7 @@ Public Class SyainTests
         Assert.Equal("佐藤花子,山田太郎", Listed(f))
     End Sub
 
-    ' J49 rules: 保存 refuses text that is no number or date; a new staff member with a name already registered is
+    ' 保存 refuses text that is no number or date; a new staff member with a name already registered is
     ' saved only when the user confirms the duplicate warning.
     <Fact>
     Public Sub SaveChecksNumbersDatesAndDuplicates()
@@ -192,7 +192,7 @@ Public Class SyainTests
         Assert.Equal(2, Query("SELECT * FROM J_SYAIN WHERE SYAIN_NAME='山田太郎'").Rows.Count)
     End Sub
 
-    ' J50: 写真登録 copies the chosen file into the data folder as <code>_<file> and keeps the name in the record.
+    ' 写真登録 copies the chosen file into the data folder as <code>_<file> and keeps the name in the record.
     <Fact>
     Public Sub RegisterPhoto()
         Dim main = StartMain()
@@ -215,7 +215,7 @@ Public Class SyainTests
         Assert.Equal(UI(Function() Drawing.Image.FromFile(IO.Path.Combine(Folder, "NOTHING.JPG")).Width), UI(Function() f.PictureBox_Sya.Image.Width))
     End Sub
 
-    ' J51: 予定日作成 adds one availability row per day of the period for the chosen day class, once; 予定登録 saves
+    ' 予定日作成 adds one availability row per day of the period for the chosen day class, once; 予定登録 saves
     ' edits of the rows and 削除 (right-click) removes one at once.
     <Fact>
     Public Sub MakeAvailabilityDays()
@@ -252,7 +252,7 @@ Public Class SyainTests
         Assert.Equal(0, Query("SELECT * FROM J_SYAIN_YOTEI WHERE SYAIN_CODE='" & c1 & "'").Rows.Count)
     End Sub
 
-    ' J51 rule: 設定 takes the period from the month and a closing day (the day after the previous month's closing day
+    ' 設定 takes the period from the month and a closing day (the day after the previous month's closing day
     ' to this month's), from the month alone, or from dates; without a month it refuses.
     <Fact>
     Public Sub PeriodFromMonthAndClosingDay()
@@ -283,7 +283,7 @@ Public Class SyainTests
         Assert.Equal("2025/01/30-2025/02/02", period())
     End Sub
 
-    ' J52: for the chosen staff member and period, 日程表 lists the jobs with their sales, cost and balance totals
+    ' For the chosen staff member and period, 日程表 lists the jobs with their sales, cost and balance totals
     ' (filter 現場未終了 keeps the open ones) and 給与 lists the pay lines with their total.
     <Fact>
     Public Sub WorkResultsAndPayLinesForPeriod()
@@ -304,7 +304,7 @@ Public Class SyainTests
         Assert.Equal("32000", UI(Function() f.TextBox_Mei_Kei.Text))
     End Sub
 
-    ' J53: 印刷画面 hands the report the chosen staff member's pay lines of the period, its total and the company
+    ' 印刷画面 hands the report the chosen staff member's pay lines of the period, its total and the company
     ' (set in 環境設定); an unset period gives 「印刷のステータス設定エラー」.
     <Fact>
     Public Sub PrintPayStatement()
@@ -338,7 +338,7 @@ Public Class SyainTests
         Assert.Equal({"印刷のステータス設定エラー"}, Messages)
     End Sub
 
-    ' J54: 単価Aから商品作成 copies every type-A product (商品管理) into the staff member's prices; 単価登録 saves an
+    ' 単価Aから商品作成 copies every type-A product (商品管理) into the staff member's prices; 単価登録 saves an
     ' edited price; 削除 (right-click) removes one price at once.
     <Fact>
     Public Sub StaffPricesFromProducts()
@@ -380,7 +380,7 @@ Public Class SyainTests
         Assert.Equal({code & " 作業員 11000 15000"}, prices())
     End Sub
 
-    ' J55: CSV保存 writes the current staff and the company block; CSV読込 adds the rows whose name is not registered,
+    ' CSV保存 writes the current staff and the company block; CSV読込 adds the rows whose name is not registered,
     ' with new S codes, and skips the header.
     <Fact>
     Public Sub CsvSaveAndRead()
@@ -448,7 +448,7 @@ Public Class SyainTests
         End Function
     End Class
 
-    ' J56: 地図表示 opens a new web window on the 座標 address, and one on the goo map of 住所1; without them it says so.
+    ' 地図表示 opens a new web window on the 座標 address, and one on the goo map of 住所1; without them it says so.
     <Fact>
     Public Sub ShowMaps()
         Dim main = StartMain()

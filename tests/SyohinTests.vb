@@ -1,5 +1,5 @@
-' Jobs of 商品管理 (Form_Syohin, 初期 › 商品管理 or the toolbar's 商品管理): browse (J65), add/edit/delete/reorder (J66),
-' copy the type-A products into another type (J67), CSV保存 / CSV読込 (J68); and the prices that billing reads from them.
+' Jobs of 商品管理 (Form_Syohin, 初期 › 商品管理 or the toolbar's 商品管理): browse, add/edit/delete/reorder,
+' copy the type-A products into another type, CSV保存 / CSV読込; and the prices that billing reads from them.
 Public Class SyohinTests
 
     ' A day class through 管理ステータス, as SettingsTests does.
@@ -33,7 +33,7 @@ Public Class SyohinTests
         Return Query(sql).Rows(0).ItemArray.Select(Function(v) If(IsDBNull(v), "", CStr(v))).ToArray()
     End Function
 
-    ' J65: the list shows the current products of the chosen kind tab and price type; the name, work and 予定表示
+    ' The list shows the current products of the chosen kind tab and price type; the name, work and 予定表示
     ' filters narrow it, and the count follows.
     <Fact>
     Public Sub ProductsAreBrowsedByKindTypeAndFilters()
@@ -72,7 +72,7 @@ Public Class SyohinTests
            End Sub)
     End Sub
 
-    ' J66: products added on tab A get an SO code, type A, the current flags, the kind and the chosen day class with
+    ' Products added on tab A get an SO code, type A, the current flags, the kind and the chosen day class with
     ' its times; a price is changed, a product moved up within its name and another deleted on confirmation.
     <Fact>
     Public Sub ProductsAreAddedEditedReorderedAndDeleted()
@@ -111,7 +111,7 @@ Public Class SyohinTests
         Assert.Equal("4tトラック(運搬)を商品から削除します。", Messages.Last())
     End Sub
 
-    ' J66, the mistake the code checks for: 保存 without a product name is refused and saves nothing; キャンセル drops
+    ' The mistake the code checks for: 保存 without a product name is refused and saves nothing; キャンセル drops
     ' the new row, and gives an edited row back its price.
     <Fact>
     Public Sub SavingWithoutANameIsRefusedAndCancelUndoes()
@@ -137,7 +137,7 @@ Public Class SyohinTests
         Assert.Equal({"15000", "20000"}, Query("SELECT MONEY_URI FROM J_SYOHIN_MST ORDER BY MONEY_URI").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))).ToArray())
     End Sub
 
-    ' J67: on tab B 単価Aから商品コピー adds every type-A product not yet in B, with its prices; a second copy adds none
+    ' On tab B 単価Aから商品コピー adds every type-A product not yet in B, with its prices; a second copy adds none
     ' and leaves a price changed in B.
     <Fact>
     Public Sub TypeAProductsAreCopiedIntoAnotherType()
@@ -163,7 +163,7 @@ Public Class SyohinTests
         Assert.Equal({"22000", "15000"}, b.Rows(1).ItemArray.Skip(1).Take(2).Select(Function(v) CStr(v)).ToArray())
     End Sub
 
-    ' J68: CSV保存 writes the current products with their prices into the CSV folder; CSV読込 of that file adds back
+    ' CSV保存 writes the current products with their prices into the CSV folder; CSV読込 of that file adds back
     ' the one deleted since (and only that one); CSV保存 without prices leaves the amounts empty.
     <Fact>
     Public Sub ProductsAreSavedToCsvAndReadBack()

@@ -15,7 +15,7 @@ Public Class ToolTests
         Next
     End Sub
 
-    ' J72: the calculator of the toolbar: digits, operators and ＝, the percentage, C and CE, keys, 税込/税抜 at the tax
+    ' The calculator of the toolbar: digits, operators and ＝, the percentage, C and CE, keys, 税込/税抜 at the tax
     ' rate of ZALREVAN_SYSTEM (10 in the shipped row) and コピー to the clipboard.
     <Fact>
     Public Sub CalculatorComputesAndCopies()
@@ -102,7 +102,7 @@ Public Class ToolTests
         End Function
     End Class
 
-    ' J73: the web view opens on the start URL of 環境設定 and hands the browser the typed address, back, forward and
+    ' The web view opens on the start URL of 環境設定 and hands the browser the typed address, back, forward and
     ' the home, map and train URLs, the address bar showing each URL that it opens.
     <Fact>
     Public Sub WebViewNavigatesToTheSetUrls()
@@ -155,7 +155,7 @@ Public Class ToolTests
            End Sub)
     End Sub
 
-    ' J74: 宛名印刷 lists the customers, sites, contacts and staff by the kana tab of their reading, deleted ones only
+    ' 宛名印刷 lists the customers, sites, contacts and staff by the kana tab of their reading, deleted ones only
     ' when 削除データ表示 is ticked.
     <Fact>
     Public Sub AddressListFiltersByKanaAndDeletion()

@@ -97,7 +97,7 @@ Public Class TorihikiTests
         Return UI(Function() f.DataGridView_Torihiki.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("TORIHIKINAMEDataGridViewTextBoxColumn").Value)).ToArray())
     End Function
 
-    ' J31: the list shows the customers of the chosen kana tab (by furigana), and the deleted ones only on request.
+    ' The list shows the customers of the chosen kana tab (by furigana), and the deleted ones only on request.
     <Fact>
     Public Sub BrowseCustomersByKanaTabAndDeletedOnRequest()
         Dim main = StartMain()
@@ -132,7 +132,7 @@ Public Class TorihikiTests
         Assert.Equal({True, True}, UI(Function() TextDrawn(f.DataGridView_Torihiki)))
     End Sub
 
-    ' J32: a new customer gets the next T code of the year and is saved only with its name, furigana and TEL1; a second
+    ' A new customer gets the next T code of the year and is saved only with its name, furigana and TEL1; a second
     ' one with the same TEL1 is warned about and saved on OK; an edit is saved; 削除 marks the row, saved with 保存.
     <Fact>
     Public Sub RegisterEditAndDeleteCustomers()
@@ -193,7 +193,7 @@ Public Class TorihikiTests
            End Sub)
     End Sub
 
-    ' J40: a contact is registered for the customer picked in the selection dialog, with its name and furigana required;
+    ' A contact is registered for the customer picked in the selection dialog, with its name and furigana required;
     ' edited; and 削除 marks it, saved with 保存.
     <Fact>
     Public Sub RegisterEditAndDeleteContacts()
@@ -254,7 +254,7 @@ Public Class TorihikiTests
         Assert.Equal(1, UI(Function() f.DataGridView_Tan.RowCount))
     End Sub
 
-    ' J35: 担当者追加 opens 担当者 with a new contact of the customer; once saved it is in the customer's contact list.
+    ' 担当者追加 opens 担当者 with a new contact of the customer; once saved it is in the customer's contact list.
     ' 現場追加 opens 現場 with a new site of the customer; once saved it is in the customer's site list, and a double
     ' click on it opens it in 現場.
     <Fact>
@@ -304,7 +304,7 @@ Public Class TorihikiTests
         Assert.Equal({CStr(site("GENBA_CODE")), "History_Flg='0' And TORIHIKI_CODE='" & aoki & "'"}, UI(Function() {g.TextBox_Genba_Code.Text, g.BindingSource_Genba.Filter}))
     End Sub
 
-    ' J38: 地図表示 hands the 座標 field to the web view as its address (empty: 「座標データが登録されていません」); 住所1
+    ' 地図表示 hands the 座標 field to the web view as its address (empty: 「座標データが登録されていません」); 住所1
     ' hands goo's map search for the address (after showing the address's bytes); 検索 hands goo's postcode search.
     <Fact>
     Public Sub MapsAndPostcodeOfTheCustomerGoToTheWebView()
@@ -329,7 +329,7 @@ Public Class TorihikiTests
         Assert.True(UI(Function() main.MDIChildWeb.Visible AndAlso main.MDIChildWeb.MdiParent Is main))
     End Sub
 
-    ' J36: CSV保存 writes the current customers (not the deleted ones) in code order under a header, then the own
+    ' CSV保存 writes the current customers (not the deleted ones) in code order under a header, then the own
     ' company, into the file chosen in the save dialog (offered in the CSV folder as TORIHIKI_yyyyMMddHHmm.csv).
     <Fact>
     Public Sub CustomersAreSavedAsCsv()
@@ -360,7 +360,7 @@ Public Class TorihikiTests
         Assert.StartsWith("会社名：", lines(7))
     End Sub
 
-    ' J36: CSV保存 into a file that is there already replaces it; a name holding a comma is written in quotes.
+    ' CSV保存 into a file that is there already replaces it; a name holding a comma is written in quotes.
     <Fact>
     Public Sub CsvSaveReplacesTheChosenFileAndQuotesAComma()
         Dim main = StartMain()
@@ -376,7 +376,7 @@ Public Class TorihikiTests
         Assert.Equal(1, lines.Count(Function(l) l.StartsWith("コード,")))
     End Sub
 
-    ' J37: CSV読込 of a file that CSV保存 wrote adds, under new T codes, the customers whose name is not among the current
+    ' CSV読込 of a file that CSV保存 wrote adds, under new T codes, the customers whose name is not among the current
     ' ones (here the one deleted since), skipping the header and stopping at the own-company block.
     <Fact>
     Public Sub CustomersAreReadFromCsv()
@@ -405,7 +405,7 @@ Public Class TorihikiTests
         Assert.Equal("追加情報は有りません", Messages.Last())
     End Sub
 
-    ' J39: in the selection dialog opened from 担当者's 社名, 新規追加 and Save register a customer with only its name and
+    ' In the selection dialog opened from 担当者's 社名, 新規追加 and Save register a customer with only its name and
     ' TEL1 (next T code, flags "0", entry day); a double click then hands it to the contact.
     <Fact>
     Public Sub QuickAddCustomerInTheSelectionDialog()
@@ -466,7 +466,7 @@ Public Class TorihikiTests
         Assert.Equal({"赤井商事"}, tab("全て"))
     End Sub
 
-    ' J33: 単価Aから商品作成 gives the customer its own price row for each type-A product (entered in 商品管理) it lacks;
+    ' 単価Aから商品作成 gives the customer its own price row for each type-A product (entered in 商品管理) it lacks;
     ' a price edited in the grid is written by 単価登録; right-click 削除 removes a price row at once.
     <Fact>
     Public Sub MaintainPricesOfTheCustomer()
@@ -515,7 +515,7 @@ Public Class TorihikiTests
         Assert.Equal({aoki & ",作業員,18000,A"}, prices())
     End Sub
 
-    ' J34: 日程一覧 lists the customer's current schedules of the period set by 設定 — two dates (both days included), or a
+    ' 日程一覧 lists the customer's current schedules of the period set by 設定 — two dates (both days included), or a
     ' month up to its closing day (the customer's 業務〆 of 先方1, or 末日) — with their count and billing, payment and
     ' difference totals; 現場未終了 keeps the open ones. A month left empty gets 「年月が未設定です。」.
     ' The schedules and their closed amounts come from 日程詳細 (jobs of the schedule screens); here they are put into
