@@ -874,20 +874,20 @@ Public Class Form_Main
     ''' time, then reports the name to the user.
     ''' </summary>
     Private Sub Db_Bak_Copy()
-        Dim aa As String
-        Dim bb As String
-        aa = Format(Now, "yyyy/MM/dd HH:mm:ss")
+        Dim sNow As String
+        Dim sBakName As String
+        sNow = Format(Now, "yyyy/MM/dd HH:mm:ss")
         ' The name takes characters 1-4, 6-7, 9-10, 12-13 and 15-16 of Now in the yyyy/MM/dd HH:mm:ss
         ' layout, which gives "PRIVIVEX-" plus twelve digits down to the minute at any hour, for
         ' example PRIVIVEX-202401010930.mdb.
-        bb = "PRIVIVEX-" + Mid(aa, 1, 4) + Mid(aa, 6, 2) + Mid(aa, 9, 2) + Mid(aa, 12, 2) + Mid(aa, 15, 2) + ".mdb"
+        sBakName = "PRIVIVEX-" + Mid(sNow, 1, 4) + Mid(sNow, 6, 2) + Mid(sNow, 9, 2) + Mid(sNow, 12, 2) + Mid(sNow, 15, 2) + ".mdb"
         ' Because the name stops at the minute, a second backup in the same minute deletes and
         ' replaces the first.
-        If My.Computer.FileSystem.FileExists(BackUpPath & "\" & bb) = True Then
-            My.Computer.FileSystem.DeleteFile(BackUpPath & "\" & bb)
+        If My.Computer.FileSystem.FileExists(BackUpPath & "\" & sBakName) = True Then
+            My.Computer.FileSystem.DeleteFile(BackUpPath & "\" & sBakName)
         End If
-        My.Computer.FileSystem.CopyFile(CurPath & "\" & "PRIVIVEX.mdb", BackUpPath & "\" & bb)
-        MsgBox("旧データは" & bb & "で保存しました。")
+        My.Computer.FileSystem.CopyFile(CurPath & "\" & "PRIVIVEX.mdb", BackUpPath & "\" & sBakName)
+        MsgBox("旧データは" & sBakName & "で保存しました。")
 
     End Sub
 

@@ -95,7 +95,7 @@ Partial Public Class Form_TorihikiSaki
     Private Sub Button_Map_View2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Map_View2.Click
 
 
-        Dim kkk As String = ""
+        Dim sByteText As String = ""
         If (Me.TextBox_Jyusho1.Text) <> "" Then
 
             Dim s As String = Me.TextBox_Jyusho1.Text
@@ -108,20 +108,20 @@ Partial Public Class Form_TorihikiSaki
             ' shows as 10 characters. This is only shown in the message; the URL below uses the
             ' address escaped for the query string.
             For Each b As Byte In byteArray
-                kkk = kkk & ChrW(b)
+                sByteText = sByteText & ChrW(b)
             Next
 
-            MsgBox(kkk)       '表示　エンコードした住所
+            MsgBox(sByteText)       '表示　エンコードした住所
 
-            Dim aaa As String
+            Dim sURL As String
 
-            aaa = "http://map.goo.ne.jp/search.php?MT=" & Uri.EscapeDataString(s) & "&sw=0&from=web"
+            sURL = "http://map.goo.ne.jp/search.php?MT=" & Uri.EscapeDataString(s) & "&sw=0&from=web"
 
             Form_Main.MDIChildWeb = New Form_WEB_VIEW()
             Form_Main.MDIChildWeb.MdiParent = Form_Main
             Form_Main.MDIChildWeb.Show()
             Form_Main.MDIChildWeb.Activate()
-            Form_Main.MDIChildWeb.WebBrowser1.Navigate(aaa)
+            Form_Main.MDIChildWeb.WebBrowser1.Navigate(sURL)
 
         Else
             MsgBox("住所が登録されていません")
@@ -151,14 +151,14 @@ Partial Public Class Form_TorihikiSaki
 
 
         If (Me.TextBox_Zip.Text) <> "" Then
-            Dim aaa As String
+            Dim sURL As String
 
-            aaa = "http://postcode.goo.ne.jp/search.php?MT=" & Me.TextBox_Zip.Text & "&kind=2&kana="  ''//郵便番号から住所検索
+            sURL = "http://postcode.goo.ne.jp/search.php?MT=" & Me.TextBox_Zip.Text & "&kind=2&kana="  ''//郵便番号から住所検索
             Form_Main.MDIChildWeb = New Form_WEB_VIEW()
             Form_Main.MDIChildWeb.MdiParent = Form_Main
             Form_Main.MDIChildWeb.Show()
             Form_Main.MDIChildWeb.Activate()
-            Form_Main.MDIChildWeb.WebBrowser1.Navigate(aaa)
+            Form_Main.MDIChildWeb.WebBrowser1.Navigate(sURL)
         Else
             MsgBox("住所が登録されていません")
         End If
@@ -410,7 +410,7 @@ Partial Public Class Form_TorihikiSaki
 
         Dim reader As New FileIO.TextFieldParser(filename)
         Dim currentRow As String()
-        Dim aa As Integer, bb As Integer
+        Dim LineCount As Integer, AddCount As Integer
         Dim TKokID As String
         Dim Last_No As Integer
         Dim Kokyaku_Code As String
@@ -439,7 +439,7 @@ Partial Public Class Form_TorihikiSaki
 
         ' 読込
         While Not reader.EndOfData
-            aa = aa + 1
+            LineCount = LineCount + 1
             Try
                 ' 1行を項目ごとに読込み
                 currentRow = reader.ReadFields()
@@ -463,7 +463,7 @@ Partial Public Class Form_TorihikiSaki
                 Fax = Replace(currentRow(8), "'", "''")             ''//FAX
                 Keisyou = Replace(currentRow(9), "'", "''")         ''//敬称
 
-                Dim strSQL As String, ZZZ As Integer
+                Dim strSQL As String, NameCount As Integer
 
                 strSQL = "SELECT COUNT(*) From T_KAISYA WHERE History_Flg='0' And Division_Flg='0'"
 
@@ -471,13 +471,13 @@ Partial Public Class Form_TorihikiSaki
 
                 tblReader = Access_Execute(strSQL)
                 tblReader.Read()
-                ZZZ = tblReader(0)                      ''//TORIHIKI_NAME　項目
+                NameCount = tblReader(0)                      ''//TORIHIKI_NAME　項目
                 tblReader.Close()
 
-                ' The first line is the header written by the CSV export, so aa > 1 skips it. Each
+                ' The first line is the header written by the CSV export, so LineCount > 1 skips it. Each
                 ' insert is committed before the next row's count runs, so a name repeated later
                 ' in the same file is found and not added twice.
-                If ZZZ = 0 And aa > 1 Then
+                If NameCount = 0 And LineCount > 1 Then
                     ' The number advances only for rows actually inserted, so new codes stay
                     ' consecutive after the last existing one.
                     Last_No = Last_No + 1
@@ -519,12 +519,12 @@ Partial Public Class Form_TorihikiSaki
                     strSQL = strSQL & ")"
                     Call Access_Execute(strSQL)
                     Call Access_Commit()
-                    bb = bb + 1
+                    AddCount = AddCount + 1
                 End If
 
             Catch ex As FileIO.MalformedLineException
                 ' A malformed line is reported and skipped; the loop goes on with the next line,
-                ' and aa has already counted it.
+                ' and LineCount has already counted it.
                 MsgBox("Line " & ex.Message & "is not valid and will be skipped.")
             End Try
         End While
@@ -535,10 +535,10 @@ Partial Public Class Form_TorihikiSaki
         ' Reloads T_KAISYA so the bound grid shows the inserted rows.
         Me.TableAdapter_T_KAISYA.Fill(Me.PriviVexDataSet1.T_KAISYA)
 
-        If bb = 0 Then
+        If AddCount = 0 Then
             MsgBox("追加情報は有りません")
         Else
-            MsgBox(bb & "件追加しました")
+            MsgBox(AddCount & "件追加しました")
         End If
 
     End Sub
