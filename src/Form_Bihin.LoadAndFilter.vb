@@ -284,8 +284,8 @@ Partial Public Class Form_Bihin
                 ' With a numeric closing day N, the period runs from the day after N in the
                 ' previous month up to N in the chosen month. For N = 20 that is the 21st of the
                 ' previous month through the 20th.
-                sLDay = sTukiDay & "/" & sLDay
-                starDay = DateAdd("m", -1, CDate(sLDay))
+                sLDay = Sime_Day_Get(CDate(sTukiDay & "/01"), sLDay)
+                starDay = Sime_Day_Get(DateAdd("m", -1, CDate(sLDay)), ComboBox_Y_Simebi.Text)
                 starDay = DateAdd("d", +1, CDate(starDay))
                 finDay = sLDay
             End If

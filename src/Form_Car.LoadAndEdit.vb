@@ -202,8 +202,8 @@ Partial Public Class Form_Car
                 KIKAN_ED_DAY = DateAdd("m", 1, CDate(KIKAN_ST_DAY))
                 KIKAN_ED_DAY = DateAdd("d", -1, CDate(KIKAN_ED_DAY))
             ElseIf IsNumeric(Month_SIME) Then
-                YO_UP = TsG & "/" & Month_SIME
-                KIKAN_ST_DAY = DateAdd("m", -1, CDate(YO_UP))
+                YO_UP = Sime_Day_Get(CDate(TsG & "/01"), Month_SIME)
+                KIKAN_ST_DAY = Sime_Day_Get(DateAdd("m", -1, CDate(YO_UP)), Month_SIME)
                 KIKAN_ST_DAY = DateAdd("d", 1, CDate(KIKAN_ST_DAY))
                 KIKAN_ED_DAY = YO_UP
             End If

@@ -118,8 +118,8 @@ Partial Public Class Form_Genba_Mst
                 r_ed_day = DateAdd("d", -1, CDate(r_ed_day))
 
             ElseIf IsNumeric(w_month) = True Then
-                wstg1 = Nengetu + "/" + w_month
-                r_st_day = DateAdd("m", -1, CDate(wstg1))
+                wstg1 = Sime_Day_Get(CDate(Nengetu + "/01"), w_month)
+                r_st_day = Sime_Day_Get(DateAdd("m", -1, CDate(wstg1)), w_month)
                 r_st_day = DateAdd("d", +1, CDate(r_st_day))
                 r_ed_day = wstg1
 

@@ -339,8 +339,8 @@ Partial Public Class Form_SYAIN
                 Day_T = DateAdd("d", -1, CDate(Day_T))
             ElseIf IsNumeric(BFR_Txt) = True Then
                 Dim AAA As String
-                AAA = CHK_Txt & "/" & BFR_Txt
-                Day_F = CDate(DateAdd("m", -1, CDate(AAA)))
+                AAA = Sime_Day_Get(CDate(CHK_Txt & "/01"), BFR_Txt)
+                Day_F = CDate(Sime_Day_Get(DateAdd("m", -1, CDate(AAA)), BFR_Txt))
                 Day_F = CDate(DateAdd("d", 1, CDate(Day_F)))
                 Day_T = AAA
             End If

@@ -566,10 +566,10 @@ Partial Public Class Form_TorihikiSaki
                 d2 = DateAdd("d", -1, CDate(d2)) '末日取得
             ElseIf IsNumeric(Y_Simebi) Then
                 '数値の場合
-                w_str = Y_Str & "/" & Y_Simebi
+                w_str = Sime_Day_Get(CDate(Y_Str & "/01"), Y_Simebi)
                 ' A numeric closing day N runs from the day after N in the previous month through
                 ' N of the chosen month, e.g. closing day 20 gives the 21st to the 20th.
-                d1 = DateAdd("m", -1, CDate(w_str)) '1月マイナス
+                d1 = Sime_Day_Get(DateAdd("m", -1, CDate(w_str)), Y_Simebi) '1月マイナス
                 d1 = DateAdd("d", 1, CDate(d1)) '1日プラス
                 d2 = w_str
             End If

@@ -769,6 +769,14 @@ Module Module_PRIVIVEX
 
     End Function
     '------------------------------------------------------------------------------
+    Public Function Sime_Day_Get(ByVal fDay As Date, ByVal fSime As String) As String
+        '------------------------------------------------------------------------------
+        ' Closing day fSime in the month of fDay; a day past the month's last day (30 in February)
+        ' closes on the last day.
+        Sime_Day_Get = Mid(fDay, 1, 8) & Format(Math.Min(Val(fSime), Val(Month_LastDay_Get(fDay))), "00")
+
+    End Function
+    '------------------------------------------------------------------------------
     Public Function PuruDataGet_Time() As String
         '------------------------------------------------------------------------------
         Dim TimeStr As String = "00:00" & vbCrLf

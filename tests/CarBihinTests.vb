@@ -496,6 +496,17 @@ Public Class CarBihinTests
         Assert.Equal({first.AddMonths(-1).AddDays(20).ToString("yyyy/MM/dd"), first.AddDays(19).ToString("yyyy/MM/dd"),
                       first.ToString("yyyy/MM/dd"), first.AddMonths(1).AddDays(-1).ToString("yyyy/MM/dd")}, period)
         Assert.Equal({"年月が未設定です。"}, Messages.ToArray())
+        ' A closing day past the month's end closes on its last day.
+        Dim shortMonths = UI(Function()
+                                 c.ComboBox_Y_Month.Text = "2025/02"
+                                 c.ComboBox_Y_Simebi.Text = "30"
+                                 c.Button_Y_Day_Set.PerformClick()
+                                 b.ComboBox_Y_Month.Text = "2025/04"
+                                 b.ComboBox_Y_Simebi.Text = "31"
+                                 b.Button_Y_Day_Set.PerformClick()
+                                 Return {c.TextBox_YO_Start.Text, c.TextBox_YO_End.Text, b.TextBox_YO_Start.Text, b.TextBox_YO_End.Text}
+                             End Function)
+        Assert.Equal({"2025/01/31", "2025/02/28", "2025/04/01", "2025/04/30"}, shortMonths)
     End Sub
 
     ' 予定日作成 makes at most 101 days, from the first day of the period on.

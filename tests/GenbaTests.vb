@@ -439,6 +439,11 @@ Public Class GenbaTests
                            g.ComboBox_Y_Simebi.SelectedItem = "20"
                            g.Button_Y_Day_Set.PerformClick()
                            look()
+                           g.ComboBox_Y_Month.Text = "2026/06"
+                           g.ComboBox_Y_Simebi.Text = "31"
+                           g.Button_Y_Day_Set.PerformClick()
+                           look()
+                           g.ComboBox_Y_Month.Text = "2026/05"
                            g.ComboBox_Y_Simebi.SelectedItem = "末日"
                            g.Button_Y_Day_Set.PerformClick()
                            g.ComboBox_Y_Day_Kubun.SelectedItem = "夜勤"
@@ -447,6 +452,7 @@ Public Class GenbaTests
                        End Function)
         Assert.Equal({"2026/05/01-2026/05/31 2026/05/01,2026/05/31 2/30000//30000",
                       "2026/04/21-2026/05/20 2026/04/30,2026/05/01 2/15000//15000",
+                      "2026/06/01-2026/06/30 2026/06/01 1/40000//40000",
                       "2026/05/01-2026/05/31 2026/05/31 1/20000//20000"}, shown)
         Assert.Equal({"年月が未設定です。"}, Messages)
     End Sub

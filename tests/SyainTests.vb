@@ -281,6 +281,14 @@ Public Class SyainTests
         Assert.Equal("2025/03/01-2025/03/31", period())
         SetPeriod(f, #1/30/2025#, #2/2/2025#)
         Assert.Equal("2025/01/30-2025/02/02", period())
+        ' A closing day past the month's end closes on its last day.
+        UI(Sub()
+               f.RadioButton_SEL_Tuki.Checked = True
+               f.ComboBox_Y_Month.Text = "2025/02"
+               f.ComboBox_Y_Simebi.Text = "30"
+               f.Button_Y_Day_Set.PerformClick()
+           End Sub)
+        Assert.Equal("2025/01/31-2025/02/28", period())
     End Sub
 
     ' For the chosen staff member and period, 日程表 lists the jobs with their sales, cost and balance totals

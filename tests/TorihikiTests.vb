@@ -563,6 +563,12 @@ Public Class TorihikiTests
         Assert.Equal("2025/12/01 2025/12/31 3 12000 4500 7500", shown())
         Assert.Equal({"N250003", "N250004", "N250005"}, UI(Function() c.DataGridView_NITEI_VIEW.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(CType(r.DataBoundItem, DataRowView)("NITEI_CODE"))).ToArray()))
         UI(Sub()
+               c.ComboBox_Y_Month.Text = "2025/11"
+               c.ComboBox_Y_Simebi.Text = "31"
+               c.Button_Y_Day_Set.PerformClick()
+           End Sub)
+        Assert.Equal("2025/11/01 2025/11/30 2 3000 1100 1900", shown())
+        UI(Sub()
                c.ComboBox_Y_Month.Text = ""
                c.Button_Y_Day_Set.PerformClick()
            End Sub)
