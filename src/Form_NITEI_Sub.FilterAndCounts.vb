@@ -79,14 +79,16 @@ Partial Public Class Form_NITEI_Sub
         ' This handler overwrites the B_Move, N_BUAI and N_Other filters that Filter_Cng builds,
         ' with different columns (USER_CODE, DAY_CLASS, Division_Flg), so whichever of the two ran
         ' last decides what those grids show.
-        BindingSource_B_Move.Filter = "History_Flg='0' And Division_Flg='0' And SET_DAY='" & TextBox_N_Set_Day.Text & "' And DAY_CLASS='" & ComboBox_Day_Class.Text & "'"
+        ' An empty day or day class is taken as Filter_Cng takes it: today, and any class.
+        BindingSource_B_Move.Filter = "History_Flg='0' And Division_Flg='0' And SET_DAY='" & If(TextBox_N_Set_Day.Text = "", Mid(Now, 1, 10), TextBox_N_Set_Day.Text) & "'"
+        If ComboBox_Day_Class.Text <> "" Then BindingSource_B_Move.Filter += " And DAY_CLASS='" & ComboBox_Day_Class.Text & "'"
         BindingSource_B_Move.Filter += " And USER_CODE='" & TextBox_N_NITEI_CODE.Text & "'"
 
         BindingSource_N_BUAI.Filter = "History_Flg='0' And Division_Flg='0'"
-        BindingSource_N_BUAI.Filter += " And BUAI_SERIAL Is Null Or BUAI_SERIAL Like '" & TextBox_N_NITEI_CODE.Text & "%'"
+        BindingSource_N_BUAI.Filter += " And (BUAI_SERIAL Is Null Or BUAI_SERIAL Like '" & TextBox_N_NITEI_CODE.Text & "%')"
 
         BindingSource_N_Other.Filter = "History_Flg='0' And Division_Flg='0'"
-        BindingSource_N_Other.Filter += " And NOTHER_SERIAL Is Null Or NOTHER_SERIAL Like '" & TextBox_N_NITEI_CODE.Text & "%'"
+        BindingSource_N_Other.Filter += " And (NOTHER_SERIAL Is Null Or NOTHER_SERIAL Like '" & TextBox_N_NITEI_CODE.Text & "%')"
     End Sub
 
     Private Sub TextBox_Torihiki_Code_TextChanged(sender As Object, e As EventArgs) Handles TextBox_N_Torihiki_Code.TextChanged

@@ -252,6 +252,32 @@ Public Class NiteiSubTests
         Assert.Equal(6 + 1, Query("SELECT * FROM J_CAR_YOTEI WHERE SET_DAY='2026/05/11'").Rows.Count)
     End Sub
 
+    ' The job code's own filter of the equipment, parts and other-charge grids keeps this schedule's current rows:
+    ' an empty day class stands for any class, as in the other filters, and rows of a deleted schedule (DIVISION_FLG
+    ' 9) stay out whatever their serial.
+    <Fact>
+    Public Sub TheJobCodeFilterKeepsThisSchedulesCurrentRows()
+        StartMain()
+        Dim f = NewSchedule()
+        Dim shown = UI(Function()
+                           Dim code = f.TextBox_N_NITEI_CODE.Text
+                           For Each t As DataTable In {f.PriviVexDataSet1.J_BIHIN_MOVE, f.PriviVexDataSet1.N_BUAI, f.PriviVexDataSet1.N_OTHER}
+                               For Each division In {"0", "9"}
+                                   Dim r = t.NewRow()
+                                   r("HISTORY_FLG") = "0" : r("DIVISION_FLG") = division : r("SET_DAY") = "2026/05/11"
+                                   For Each col In {"USER_CODE", "BUAI_SERIAL", "NOTHER_SERIAL"}
+                                       If t.Columns.Contains(col) Then r(col) = code & If(col = "USER_CODE", "", "_01")
+                                   Next
+                                   If t.Columns.Contains("DAY_CLASS") Then r("DAY_CLASS") = "平日"
+                                   t.Rows.Add(r)
+                               Next
+                           Next
+                           Handler(f, "TextBox_NITEI_CODE_TextChanged1", f.TextBox_N_NITEI_CODE, EventArgs.Empty)
+                           Return {f.ComboBox_Day_Class.Text, f.BindingSource_B_Move.Count, f.BindingSource_N_BUAI.Count, f.BindingSource_N_Other.Count}
+                       End Function)
+        Assert.Equal(New Object() {"", 1, 1, 1}, shown)
+    End Sub
+
     ' 社名/事業所 lists only the customers who place orders (元請); the one double-clicked is set; 現場名 lists that
     ' customer's sites and the one double-clicked brings its code, name and address; 日程クリア clears the site. A site
     ' name chosen from the customer's earlier schedules that is no registered site fills the schedule from the latest
