@@ -92,9 +92,9 @@ Public Class Form_Num_Inp
     '* 計算処理 (+-*/%)
     Private Sub Keisan()
         vNum = CDbl(MaskedTextBox1.Text)
-        ' With no pending operator, or a stored value of zero, nothing is calculated and the shown
-        ' number only becomes the stored operand.
-        If (oNum <> 0 And kMode <> "") Then
+        ' With no pending operator, nothing is calculated and the shown number only becomes the
+        ' stored operand.
+        If (kMode <> "") Then
             If kMode = "+" Then
                 tNum = oNum + vNum
             ElseIf kMode = "-" Then

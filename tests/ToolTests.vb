@@ -15,8 +15,8 @@ Public Class ToolTests
         Next
     End Sub
 
-    ' The calculator of the toolbar: digits, operators and ＝, the percentage, C and CE, keys, 税込/税抜 at the tax
-    ' rate of ZALREVAN_SYSTEM (10 in the shipped row) and コピー to the clipboard.
+    ' The calculator of the toolbar: digits, operators and ＝ (on a shown 0 too), the percentage, C and CE, keys,
+    ' 税込/税抜 at the tax rate of ZALREVAN_SYSTEM (10 in the shipped row) and コピー to the clipboard.
     <Fact>
     Public Sub CalculatorComputesAndCopies()
         Dim main = StartMain()
@@ -36,6 +36,9 @@ Public Class ToolTests
                            c.Button_Hiku.PerformClick() : c.Button_7.PerformClick() : c.Button_CE.PerformClick()
                            seen.Add(c.MaskedTextBox1.Text)
                            c.Button_C.PerformClick()
+                           c.Button_Hiku.PerformClick() : c.Button_5.PerformClick() : c.Button_Ret.PerformClick()
+                           seen.Add(c.MaskedTextBox1.Text)
+                           c.Button_C.PerformClick()
                            Key(c, Keys.D1, Keys.NumPad0, Keys.D0, Keys.D0, Keys.Divide, Keys.D8, Keys.Back, Keys.D4, Keys.Enter)
                            seen.Add(c.MaskedTextBox1.Text)
                            c.Button_Zei_P.PerformClick()
@@ -45,7 +48,7 @@ Public Class ToolTests
                            c.Button_Copy.PerformClick()
                            Return seen
                        End Function)
-        Assert.Equal({"15", "60", "30", "30", "250", "275", "247.5"}, shown)
+        Assert.Equal({"15", "60", "30", "30", "-5", "250", "275", "247.5"}, shown)
         Assert.Equal("247.5", UI(Function() Clipboard.GetText()))
         Assert.True(UI(Function() main.ToolStripButton_Num_Inp.Checked))
     End Sub
